@@ -1,0 +1,63 @@
+Partial Class frmHausrat
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents imgSumme As System.Windows.Forms.PictureBox
+    Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
+    Public WithEvents mnuDatei As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents sepOpen As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuSicherung As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuWiederherst As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents sepImport As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuImport As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuSep3 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuEnde As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuPrint As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuSeiteDrucken As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuListeDrucken As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuSep2 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuAdresse As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuNeuAdr As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuAdrDelete As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuSepDat As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuDatCopy As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuExport As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuExportExcel As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuSepExp As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents sepNewGrp As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuCSV As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuFoto As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuBildHolen As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuFotoLoeschen As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuExtras As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuBrief As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents sepgeb As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents sepMoJa As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuDokument As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuAnsicht As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuTabellenansicht As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuOPt As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuPsw As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuVerkn As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents sepSicherung As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuAnzStart As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuTabellen As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuListShowAlle As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents sepFotos As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuFotosTab As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents sepAlleAnz As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuTabFontSize As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnu8 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnu9 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnu10 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnu12 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuHilfe As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuHilfeListe As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuHilfeBrief As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents SepInfo As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents mnuInfo As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents Toolbar1 As System.Windows.Forms.ToolStrip
+    Public WithEvents _Toolbar1_Button1 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents tlbDuplizieren As System.Windows.Forms.ToolStripButton
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmHausrat
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents mnuExcel7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHilfeFoto As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHilfeHtml As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuProgramme As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepText As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuEmailSenden As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cboFilterList1 As System.Windows.Forms.ComboBox
+    Friend WithEvents HyperlinksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblFreiX As System.Windows.Forms.TextBox
+    Friend WithEvents txtFrei As System.Windows.Forms.TextBox
+    Friend WithEvents TextverarbeitungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFontListe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnDokHolen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnKalender As System.Windows.Forms.Button
+    Friend WithEvents grdPrint As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents txtAnmAnzZeilen As System.Windows.Forms.TextBox
+    Friend WithEvents List1 As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents imgNext As System.Windows.Forms.PictureBox
+    Public WithEvents imgLast As System.Windows.Forms.PictureBox
+    Public WithEvents imgNew As System.Windows.Forms.PictureBox
+    Public WithEvents imgFirst As System.Windows.Forms.PictureBox
+    Public WithEvents imgPrev As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelFoto As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btnAlle As System.Windows.Forms.Button
+    Friend WithEvents mnuSicherungBeiEnde As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPfadSicherung As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepAlleLab As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuEtiketten As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbEtikettten As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuHilfeEtiketten As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDoublesDel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbBlue As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbYel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbCyan As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbWithe As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuResetLabel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbThumbnail As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cboRaum As System.Windows.Forms.ComboBox
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents stbPfadFoto As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btnGarAnf As System.Windows.Forms.Button
+    Friend WithEvents lblFilterRaum As System.Windows.Forms.TextBox
+End Class

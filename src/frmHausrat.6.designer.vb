@@ -1,0 +1,65 @@
+Partial Class frmHausrat
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblFilterKat As System.Windows.Forms.TextBox
+    Friend WithEvents lblFilter As System.Windows.Forms.TextBox
+    Friend WithEvents mnuDokHolen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents stbPfadDok As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents mnuDokOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFotoOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDelDok As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDokOpenAuswahl As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuFotoOpenWith As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnHoleDatum As System.Windows.Forms.Button
+    Friend WithEvents btnRechnGar As System.Windows.Forms.Button
+    Friend WithEvents stbAnzDs As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents mnuPrintGarLz As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepPrGar As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuDok2Holen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDok2Open As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuDok2OpenAusw As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDelDok2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAlleDoks As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepDoks As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuInvNrNew As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmdInternet As System.Windows.Forms.Button
+    Friend WithEvents cmdEmail As System.Windows.Forms.Button
+    Friend WithEvents mnuRaumNewDB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSumNewRechn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepNeuRechn As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sepDel As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sepDupl As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents cmdPrintAnm As System.Windows.Forms.Button
+    Friend WithEvents btnAnmBig2 As System.Windows.Forms.Button
+    Friend WithEvents mnuDsNrNew As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMonate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTage As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepGarantie As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sepSwAus As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuHilfeGar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDruckKartei As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepKartei As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+
+    Friend WithEvents a As System.Windows.Forms.TabPage
+    Friend WithEvents b As System.Windows.Forms.TabPage
+    Friend WithEvents c As System.Windows.Forms.TabPage
+    Friend WithEvents d As System.Windows.Forms.TabPage
+    Friend WithEvents e As System.Windows.Forms.TabPage
+    Friend WithEvents f As System.Windows.Forms.TabPage
+    Friend WithEvents g As System.Windows.Forms.TabPage
+    Friend WithEvents h As System.Windows.Forms.TabPage
+    Friend WithEvents i As System.Windows.Forms.TabPage
+    Friend WithEvents j As System.Windows.Forms.TabPage
+    Friend WithEvents k As System.Windows.Forms.TabPage
+    Friend WithEvents l As System.Windows.Forms.TabPage
+    Friend WithEvents m As System.Windows.Forms.TabPage
+    Friend WithEvents n As System.Windows.Forms.TabPage
+    Friend WithEvents o As System.Windows.Forms.TabPage
+End Class
