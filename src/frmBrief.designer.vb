@@ -66,4 +66,8 @@ Partial Class frmBrief
     Friend WithEvents s As System.Windows.Forms.TabPage
     Friend WithEvents t As System.Windows.Forms.TabPage
     Friend WithEvents u As System.Windows.Forms.TabPage
+    Friend WithEvents btnLogo As System.Windows.Forms.Button
+    Friend WithEvents mnuLogo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDelLogo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHilfe As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -1337,4 +1337,106 @@ Partial Class frmExtras
         Me.ResumeLayout(False)
 
     End Sub
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Wird vom Windows Form-Designer benötigt.
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents btnRezepte As System.Windows.Forms.Button
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnHhb As System.Windows.Forms.Button
+    Friend WithEvents btnAdr As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnTermine As System.Windows.Forms.Button
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents fraText As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox As System.Windows.Forms.ListBox
+    Friend WithEvents DelVorname As System.Windows.Forms.Button
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents btnSaveLinks As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lblText_10 As System.Windows.Forms.TextBox
+    Friend WithEvents lblText_9 As System.Windows.Forms.TextBox
+    Friend WithEvents lblText_8 As System.Windows.Forms.TextBox
+    Friend WithEvents lblText_7 As System.Windows.Forms.TextBox
+    Friend WithEvents lblText_6 As System.Windows.Forms.TextBox
+    Friend WithEvents lblText_5 As System.Windows.Forms.TextBox
+    Friend WithEvents lblText_4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblText_3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblText_2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblText_1 As System.Windows.Forms.TextBox
+    Friend WithEvents btnOpenLink_10 As System.Windows.Forms.Button
+    Friend WithEvents btnOpenLink_9 As System.Windows.Forms.Button
+    Friend WithEvents btnOpenLink_8 As System.Windows.Forms.Button
+    Friend WithEvents btnOpenLink_7 As System.Windows.Forms.Button
+    Friend WithEvents btnOpenLink_6 As System.Windows.Forms.Button
+    Friend WithEvents btnOpenLink_5 As System.Windows.Forms.Button
+    Friend WithEvents txtLink_4 As System.Windows.Forms.TextBox
+    Friend WithEvents btnOpenLink_4 As System.Windows.Forms.Button
+    Friend WithEvents txtLink_3 As System.Windows.Forms.TextBox
+    Friend WithEvents btnOpenLink_3 As System.Windows.Forms.Button
+    Friend WithEvents txtLink_2 As System.Windows.Forms.TextBox
+    Friend WithEvents btnOpenLink_2 As System.Windows.Forms.Button
+    Friend WithEvents txtLink_1 As System.Windows.Forms.TextBox
+    Friend WithEvents btnOpenLink_1 As System.Windows.Forms.Button
+    Friend WithEvents TabVers As System.Windows.Forms.TabPage
+    Friend WithEvents cmdInternet As System.Windows.Forms.Button
+    Friend WithEvents cmdEmail As System.Windows.Forms.Button
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents txtVers_11 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtVers_8 As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents txtVers_10 As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txtVers_7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtVers_4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtVers_3 As System.Windows.Forms.TextBox
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class

@@ -1288,4 +1288,99 @@ Partial Class frmTabelle
         Me.PerformLayout()
 
     End Sub
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Wird vom Windows Form-Designer benötigt.
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents tlbTabClose As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabClose As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExcel7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExpExcAuswNew As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuExcelOld As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExpExcAusw As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepNewGrp As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCSV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExpCsvGrp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSepExp As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuMarkiertToNewDB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAnsicht As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBack As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTabShowAlle As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepFotos As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuDelAusw As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRowDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sepAlleAnz As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuEinstTab As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEuro As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFontGruppe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTabFontSize As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSepSave As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuExtListe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuColWith As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepKennung As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuKennung As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuListen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSortDruck As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSortDrkTxt As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepAuswDrL As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuAuswDruckListe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSpaltenOnOff As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuClose1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHilfe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHilfeListe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SepInfo As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Toolbar1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents _Toolbar1_Button1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbPrintDs As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _Toolbar1_Button13 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _Toolbar1_Button16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbDelAusw As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbAuswahlReset As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _Toolbar1_Button19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbBlue As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbGolRed As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbYellow As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbCyan As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbGrau As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlbWithe As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbEuro As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _Toolbar1_Button21 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblCount As System.Windows.Forms.Label
+    Friend WithEvents lblLavender As System.Windows.Forms.Label
+    Friend WithEvents lblYellow As System.Windows.Forms.Label
+    Friend WithEvents lblCyan As System.Windows.Forms.Label
+    Friend WithEvents lblWithe As System.Windows.Forms.Label
+    Friend WithEvents cmdFind As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class

@@ -1,0 +1,5 @@
+' SKELETON (temporary)
+Public Class frmAuswahlUSB
+    Inherits System.Windows.Forms.Form
+
+End Class

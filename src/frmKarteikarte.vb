@@ -1,0 +1,5 @@
+' SKELETON (temporary)
+Public Class frmKarteikarte
+    Inherits System.Windows.Forms.Form
+
+End Class

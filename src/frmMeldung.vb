@@ -1,0 +1,5 @@
+' SKELETON (temporary)
+Public Class frmMeldung
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,5 @@
+' SKELETON (temporary)
+Partial Public Class frmTabelle
+    Private Sub SummenNeuBerechnen()
+    End Sub
+End Class
