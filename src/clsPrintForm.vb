@@ -99,11 +99,11 @@ Public Class clsPrintForm
     Public Sub SaveAsJpg(ByVal mFrm As Form, ByVal Filename As String, Optional ByVal Ratio As Integer = 85)
 
         Try
-            Using bmp As New Bitmap(m_Frm.Width, m_Frm.Height)
+            Using bmp As New Bitmap(mFrm.Width, mFrm.Height)
 
                 Dim rec As New Rectangle
 
-                rec.Size = m_Frm.Size
+                rec.Size = mFrm.Size
                 mFrm.DrawToBitmap(bmp, rec)
 
                 ' Jpeg image quality
@@ -132,7 +132,7 @@ Public Class clsPrintForm
 
         Dim codecs() As ImageCodecInfo = ImageCodecInfo.GetImageEncoders()
 
-        For index = 0 To codecs.Length
+        For index = 0 To codecs.Length - 1
 
             If codecs(index).MimeType = mimeType Then
                 Return codecs(index)

@@ -236,10 +236,9 @@ Public Class frmAlleBilder
                 .PrintParameters.PrintPreviewDialog.PrintPreviewControl.AutoZoom = True
                 .PrintGrid("Bilder", C1.Win.C1FlexGrid.PrintGridFlags.FitToPageWidth Or C1.Win.C1FlexGrid.PrintGridFlags.ShowPreviewDialog Or C1.Win.C1FlexGrid.PrintGridFlags.ShowPrintDialog, "", "")
 
-                .Cols(3).Visible = True
-                .Rows(0).Visible = True
-
             End If
+            .Cols(3).Visible = True
+            .Rows(0).Visible = True
         End With
     End Sub
 
@@ -338,7 +337,7 @@ Public Class frmAlleBilder
                 ' This is the starting width. The loop only widens the column, so it ends up as
                 ' wide as the widest thumbnail.
                 .Cols(4).WidthDisplay = 60
-                .Rows(4).HeightDisplay = 60
+                .Rows(3).HeightDisplay = 60
                 .Cols(4).ImageAlign = C1.Win.C1FlexGrid.ImageAlignEnum.Scale
                 .Redraw = False
                 For rw = 3 To .Rows.Count - 1

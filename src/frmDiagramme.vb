@@ -86,7 +86,7 @@ Public Class frmDiagramme
 
         DiagramTyp()
 
-        If Diagr.ChartLabels.LabelsCollection.Count = 0 Then
+        If Diagr.ChartLabels.LabelsCollection.Count > 0 Then
             For x = 0 To Diagr.ChartLabels.LabelsCollection.Count - 1
                 Diagr.ChartLabels(x).Compass = ComboBox2.SelectedIndex
             Next x
@@ -555,6 +555,7 @@ Public Class frmDiagramme
     ''' </summary>
     Private Sub mnuNord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNord.Click
         ComboBox2.SelectedIndex = 0
+        ComboBox2_DropDownClosed(Nothing, Nothing)
         mnuSued.Checked = False
         mnuOst.Checked = False
         mnuWest.Checked = False
@@ -563,6 +564,7 @@ Public Class frmDiagramme
 
     Private Sub mnuSued_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSued.Click
         ComboBox2.SelectedIndex = 4
+        ComboBox2_DropDownClosed(Nothing, Nothing)
         mnuNord.Checked = False
         mnuOst.Checked = False
         mnuWest.Checked = False
@@ -572,6 +574,7 @@ Public Class frmDiagramme
 
     Private Sub mnuOst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOst.Click
         ComboBox2.SelectedIndex = 2
+        ComboBox2_DropDownClosed(Nothing, Nothing)
         mnuNord.Checked = False
         mnuSued.Checked = False
         mnuWest.Checked = False
@@ -581,6 +584,7 @@ Public Class frmDiagramme
 
     Private Sub mnuWest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWest.Click
         ComboBox2.SelectedIndex = 6
+        ComboBox2_DropDownClosed(Nothing, Nothing)
         mnuNord.Checked = False
         mnuSued.Checked = False
         mnuOst.Checked = False
@@ -870,8 +874,8 @@ Public Class frmDiagramme
         Try
             If My.Computer.FileSystem.FileExists(PfadUser & "Diagr.txt") Then
                 Dim FileAtt As Short
-                FileAtt = GetAttr("Diagr.txt")
-                If (FileAtt And vbReadOnly) Then SetAttr("Diagr.txt", vbNormal)
+                FileAtt = GetAttr(PfadUser & "Diagr.txt")
+                If (FileAtt And vbReadOnly) Then SetAttr(PfadUser & "Diagr.txt", vbNormal)
                 Kill(PfadUser & "Diagr.txt")
                 MessageBox.Show("Die gespeicherten Einstellungen wurden gelöscht. Starten Sie jetzt die Diagrammansicht neu")
                 ' Saving is turned off and hidden so that deactivating the window does not write

@@ -277,9 +277,8 @@ Public Class frmDoksImport
             Exit Sub
         End If
         '
-        xDel = True
         Dim fname As String = CStr(List1.GetData(List1.Row, PfadDok1))
-        If MessageBox.Show("Soll der Eintrag  " & vbNewLine & fname & vbNewLine & " wirklich entfernt werden?", "Eintrag löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then List1.SetData(List1.Row, PfadDok1, "")
+        If MessageBox.Show("Soll der Eintrag  " & vbNewLine & fname & vbNewLine & " wirklich entfernt werden?", "Eintrag löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then List1.SetData(List1.Row, PfadDok1, "") : xDel = True
     End Sub
 
     Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
@@ -294,8 +293,7 @@ Public Class frmDoksImport
             Exit Sub
         End If
         '
-        xDel = True
         Dim fname As String = CStr(List1.GetData(List1.Row, PfadDok2))
-        If MessageBox.Show("Soll der Eintrag  " & vbNewLine & fname & vbNewLine & " wirklich entfernt werden?", "Eintrag löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then List1.SetData(List1.Row, PfadDok2, "")
+        If MessageBox.Show("Soll der Eintrag  " & vbNewLine & fname & vbNewLine & " wirklich entfernt werden?", "Eintrag löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then List1.SetData(List1.Row, PfadDok2, "") : xDel = True
     End Sub
 End Class

@@ -33,7 +33,7 @@ Partial Public Class frmEtiketten
 
     End Sub
 
-    Private Sub chkFontSize_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub chkFontSize_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles chkFontSize.MouseClick
 
         Dim CR As C1.Win.C1FlexGrid.CellRange
         '--- Suchschema    für die Label (ohne Zusatzfelder) : x=7, 15,       ,63 ->(64-4) Zeilen*1,  y=0,2
@@ -68,7 +68,7 @@ Partial Public Class frmEtiketten
 
     End Sub
 
-    Private Sub ListBox1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ListBox1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseClick
 
         Dim CR As C1.Win.C1FlexGrid.CellRange
         '--- Suchschema    für die Label (ohne Zusatzfelder) : x=7, 15,       ,63 ->(64-4) Zeilen*1,  y=0,2
@@ -102,7 +102,7 @@ Partial Public Class frmEtiketten
 
 
     Private Sub btnHilfe_Click(ByVal sender As System.Object, _
-                        ByVal e As System.EventArgs)
+                        ByVal e As System.EventArgs) Handles btnHilfe.Click
 
         Dim hilfe As New frmHilfeEtiketten
         ' ShowDialog blocks until the help window is closed.
@@ -137,7 +137,7 @@ Partial Public Class frmEtiketten
     End Sub
 
 
-    Private Sub cboZeile6_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboZeile6_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboZeile6.DropDownClosed
         'Mit Click wird bereits bei der "Überschrift" ausgelöst
 
         Dim x, y As Integer
@@ -189,7 +189,7 @@ Partial Public Class frmEtiketten
 
     End Sub
 
-    Private Sub btnAlle_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnAlle_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnAlle.MouseClick
 
         Dim i As Integer = 0
 

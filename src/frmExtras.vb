@@ -50,7 +50,7 @@ Partial Public Class frmExtras
 	''' associated application. An empty box or a missing target raises an exception, which ends in
 	''' the message box. The other link buttons follow the same pattern.
 	''' </summary>
-	Private Sub btnOpenLink_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnOpenLink_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenLink_5.Click
 		' Open the associated file.
 		Try
 			Process.Start(txtLink_5.Text)
@@ -59,7 +59,7 @@ Partial Public Class frmExtras
 		End Try
 	End Sub
 
-	Private Sub btnOpenLink_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnOpenLink_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenLink_6.Click
 		' Open the associated file.
 		Try
 			Process.Start(txtLink_6.Text)
@@ -68,7 +68,7 @@ Partial Public Class frmExtras
 		End Try
 	End Sub
 
-	Private Sub btnOpenLink_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnOpenLink_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenLink_7.Click
 		' Open the associated file.
 		Try
 			Process.Start(txtLink_7.Text)
@@ -77,7 +77,7 @@ Partial Public Class frmExtras
 		End Try
 	End Sub
 
-	Private Sub btnOpenLink_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnOpenLink_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenLink_8.Click
 		' Open the associated file.
 		Try
 			Process.Start(txtLink_8.Text)
@@ -86,7 +86,7 @@ Partial Public Class frmExtras
 		End Try
 	End Sub
 
-	Private Sub btnOpenLink_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnOpenLink_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenLink_9.Click
 		' Open the associated file.
 		Try
 			Process.Start(txtLink_9.Text)
@@ -95,7 +95,7 @@ Partial Public Class frmExtras
 		End Try
 	End Sub
 
-	Private Sub btnOpenLink_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnOpenLink_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenLink_10.Click
 		' Open the associated file.
 		Try
 			Process.Start(txtLink_10.Text)
@@ -108,7 +108,7 @@ Partial Public Class frmExtras
 	''' This also fires when AuswahlBaustein fills the box in code, so inserting a snippet counts as
 	''' an edit.
 	''' </summary>
-	Private Sub TextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub TextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox.TextChanged
 		EdTextBox = True
 	End Sub
 
@@ -117,53 +117,53 @@ Partial Public Class frmExtras
 	''' For example, a caption "Mahnung" reads pfadTxtBst &amp; "Mahnung.txt". Only a mouse click
 	''' loads a snippet; selecting a button with the keyboard does not.
 	''' </summary>
-	Private Sub txtBst1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtBst1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtBst1.MouseClick
 		txtPfad = pfadTxtBst & txtBst1.Text & ".txt"
 		AuswahlBaustein()
 	End Sub
 
-	Private Sub txtBst2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtBst2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtBst2.MouseClick
 		txtPfad = pfadTxtBst & txtBst2.Text & ".txt"
 		AuswahlBaustein()
 	End Sub
 
-	Private Sub txtBst3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtBst3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtBst3.MouseClick
 		txtPfad = pfadTxtBst & txtBst3.Text & ".txt"
 		AuswahlBaustein()
 	End Sub
 
 
-	Private Sub txtBst4_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtBst4_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtBst4.MouseClick
 		txtPfad = pfadTxtBst & txtBst4.Text & ".txt"
 		AuswahlBaustein()
 	End Sub
 
-	Private Sub txtBst5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtBst5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtBst5.MouseClick
 		txtPfad = pfadTxtBst & txtBst5.Text & ".txt"
 		AuswahlBaustein()
 	End Sub
 
-	Private Sub txtBst6_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtBst6_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtBst6.MouseClick
 		txtPfad = pfadTxtBst & txtBst6.Text & ".txt"
 		AuswahlBaustein()
 	End Sub
 
-	Private Sub txtBst7_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtBst7_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtBst7.MouseClick
 		txtPfad = pfadTxtBst & txtBst7.Text & ".txt"
 		AuswahlBaustein()
 	End Sub
 
-	Private Sub txtBst8_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtBst8_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtBst8.MouseClick
 		txtPfad = pfadTxtBst & txtBst8.Text & ".txt"
 		AuswahlBaustein()
 	End Sub
 
-	Private Sub txtBst9_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtBst9_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtBst9.MouseClick
 		txtPfad = pfadTxtBst & txtBst9.Text & ".txt"
 		AuswahlBaustein()
 	End Sub
 
-	Private Sub txtBst10_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtBst10_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtBst10.MouseClick
 		txtPfad = pfadTxtBst & txtBst10.Text & ".txt"
 		AuswahlBaustein()
 	End Sub
@@ -206,7 +206,7 @@ Partial Public Class frmExtras
 	''' <summary>
 	''' Any key counts as an edit, including arrow and navigation keys.
 	''' </summary>
-	Private Sub txtVers_1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_1.KeyDown
 		edVers = True
 	End Sub
 
@@ -214,127 +214,127 @@ Partial Public Class frmExtras
 	''' A right click counts as an edit because the TextBox context menu offers Cut, Paste and
 	''' Delete.
 	''' </summary>
-	Private Sub txtVers_1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_1.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_2.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_2.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_3.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_3.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_4.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_4.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_5.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_5.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_6_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_6_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_6.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_6.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_7.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_7.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_8_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_8_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_8.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_8_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_8_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_8.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_9_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_9_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_9.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_9_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_9_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_9.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_10_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_10_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_10.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_10_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_10_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_10.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_11_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_11_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_11.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_11_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_11_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_11.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_12_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_12_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_12.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_12_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_12_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_12.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
 	End Sub
 
-	Private Sub txtVers_13_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub txtVers_13_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtVers_13.KeyDown
 		edVers = True
 	End Sub
 
-	Private Sub txtVers_13_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub txtVers_13_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtVers_13.MouseDown
 		If e.Button = Windows.Forms.MouseButtons.Right Then
 			edVers = True
 		End If
@@ -344,7 +344,7 @@ Partial Public Class frmExtras
 	''' Slot 0 stays empty. Slots 1 to 5 take these fields in this order, so a reader of goBrief
 	''' depends on these positions.
 	''' </summary>
-	Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
 		' Bemerkung zum VN zum Brief
 		ReDim goBrief(5)
 		goBrief(1) = txtVers_1.Text
@@ -358,22 +358,31 @@ Partial Public Class frmExtras
 		frmBrief.ShowDialog()
 	End Sub
 
-	Private Sub Button9_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub Button9_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button9.Click
 		' Without a style argument, Shell starts the program minimized with focus and returns
 		' without waiting.
 		Shell("rundll32.exe shell32.dll,Control_RunDLL")
 	End Sub
 
-	Private Sub Button10_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub Button10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button10.Click
 		Shell("Taskmgr.exe shell32.dll,Control_RunDLL")
 	End Sub
 
-	Private Sub cmdEmail_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub cmdEmail_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdEmail.Click
 		' Tab indices are zero-based, so this selects the third tab.
 		TabControl1.SelectTab(2)
 		EmailAdr = txtVers_6.Text
 		TextBox1.Text = EmailAdr
 		txtBetreff.Text = "Vers.-Nr.: " & txtVers_2.Text
+		EmailListeLaden()
+		TextBox.Focus()
+	End Sub
+
+	''' <summary>
+	''' The item list of the E-Mail tab: the rows of datBank that have a service e-mail, and the
+	''' text snippets. Used by cmdEmail and by Load for Tag "Email".
+	''' </summary>
+	Private Sub EmailListeLaden()
 		TabListeEinrichten()
 		' datBank is read as tab-separated Unicode text. The row layout must match what
 		' TabListeEinrichten prepares.
@@ -398,13 +407,12 @@ Partial Public Class frmExtras
 		Next
 		List1.Redraw = True
 		HoleTextbausteine()
-		TextBox.Focus()
 	End Sub
 
 	''' <summary>
 	''' Late-bound COM automation; this compiles only with Option Strict Off.
 	''' </summary>
-	Private Sub cmdInternet_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub cmdInternet_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdInternet.Click
 		Dim myIE As Object = Nothing
 		Try
 			' erstellen des Application Objektes Internet Explorer

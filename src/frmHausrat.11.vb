@@ -23,7 +23,7 @@ Partial Public Class frmHausrat
         If newLabel = "" Or newLabel = lblInternet.Text Then Exit Sub
         lblInternet.Text = newLabel
 
-        Me.List1.Cols(GarDauer).Caption = newLabel
+        Me.List1.Cols(Internet).Caption = newLabel
         SaveLabels()
 
     End Sub
@@ -118,6 +118,7 @@ Partial Public Class frmHausrat
         MessageBox.Show(msg, "Bezeichnungsfelder anpassen", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         ' NameLabel is True only while the rename dialog is open.
         NameLabel = True
+        frmUmbenennen.txtBenutzer.Text = newLabel
         If frmUmbenennen.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             newLabel = frmUmbenennen.txtBenutzer.Text
         End If

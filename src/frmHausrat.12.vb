@@ -18,6 +18,7 @@ Partial Public Class frmHausrat
         Dim intSP As Integer
 
         NoRowColChange = True ' um RowColChange auszuschalten
+        gef = False
 
         'Visible zurücksetzen
         List1.Redraw = False
@@ -417,7 +418,7 @@ Partial Public Class frmHausrat
 
         If txtModNr.Text <> "" Then strText += LTrim(lblModellNr.Text) + ": " + txtModNr.Text + vbCrLf
 
-        If txtSerienNr.Text <> "" Then strText += LTrim(lblModellNr.Text) + ": " + txtSerienNr.Text + vbCrLf
+        If txtSerienNr.Text <> "" Then strText += LTrim(lblSerienNr.Text) + ": " + txtSerienNr.Text + vbCrLf
 
         If txtInventarNr.Text <> "" Then strText += LTrim(lblInventarNr.Text) + ": " + txtInventarNr.Text + vbCrLf
 

@@ -180,16 +180,16 @@ Partial Public Class frmHausrat
         If stckEd = True Then
             stckEd = False
 
-            ' The line total and grand total are recalculated only for a non-zero unit price. The
-            ' quantity is still written to the grid.
+            ' The line total is recalculated only for a non-zero unit price. The quantity is still
+            ' written to the grid, and the grand total is summed after the new line total is in it.
             If txtPreisJeStck.Text <> 0 Then
                 txtEinkPreis.Text = CDbl(txtPreisJeStck.Text) * CDbl(txtStck.Text)
                 txtEinkPreis.Text = Format(txtEinkPreis.Text, "Standard")
-                lblSumGes.Text = List1.Aggregate(AggregateEnum.Sum, 1, EinkPreis, List1.Rows.Count - 1, EinkPreis)
-                lblSumGes.Text = Format(lblSumGes.Text, "Standard")
             End If
             List1.SetData(List1.Row, Stueck, txtStck.Text)
             List1.SetData(List1.Row, EinkPreis, txtEinkPreis.Text)
+            lblSumGes.Text = List1.Aggregate(AggregateEnum.Sum, 1, EinkPreis, List1.Rows.Count - 1, EinkPreis)
+            lblSumGes.Text = Format(lblSumGes.Text, "Standard")
             List1.SetData(1, SumGes, lblSumGes.Text)
         End If
 

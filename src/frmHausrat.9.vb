@@ -243,7 +243,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button
 #Region "Weiss"
     Private Sub tlbWithe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbWithe.Click
         Me.List1.Styles.Alternate.BackColor = Color.White
-        TabColor = "White"
+        TabColor = "Withe"
         ' actColor is read back from the grid style after it is set, so it holds the colour
         ' actually applied.
         actColor = Me.List1.Styles.Alternate.BackColor

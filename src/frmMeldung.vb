@@ -1,5 +1,6 @@
-' SKELETON (temporary)
+''' <summary>
+''' Einfaches Meldungsfenster mit OK (nur von frmHausrat.Button1_Click geöffnet, das nirgends angebunden ist).
+''' </summary>
 Public Class frmMeldung
-    Inherits System.Windows.Forms.Form
 
 End Class

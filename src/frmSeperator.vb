@@ -51,10 +51,10 @@ Public Class frmSeperator
         numColumns = StringCount(strValue, ";")
 
         ' More semicolons than lines means more than one per line on average. For example, 40
-        ' semicolons in 10 lines passes. The message only appears while the separator from the
-        ' import screen is also a semicolon.
+        ' semicolons in 10 lines passes. The message only appears while the import screen uses
+        ' another separator.
         If numColumns > numRows Then
-            If txtDelimiter.Text = ";" Then
+            If txtDelimiter.Text <> ";" Then
                 Dim msg As String
                 msg = "Das Trennzeichen in der CSV-Datei ist Semikolon"
                 MessageBox.Show(msg, "Ermittlung Trennzeichen", MessageBoxButtons.OK, _

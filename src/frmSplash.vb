@@ -120,19 +120,19 @@ Friend Class frmSplash
 
     End Sub
 
-    Private Sub filFiles_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub filFiles_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles filFiles.DoubleClick
         Dim t As FileAttributes
-        t = File.GetAttributes(filFiles.Text)
+        t = File.GetAttributes(PfadUser & filFiles.Text)
 
         If (t And FileAttributes.ReadOnly) <> 0 Then
-            File.SetAttributes(filFiles.Text, CType(0, FileAttributes))
+            File.SetAttributes(PfadUser & filFiles.Text, CType(0, FileAttributes))
         End If
 
         GoStart()
 
     End Sub
 
-    Private Sub filFiles_MouseMove1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub filFiles_MouseMove1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles filFiles.MouseMove
         ToolTip1.SetToolTip(filFiles, filFiles.Text & " öffnen")
 
     End Sub
@@ -349,16 +349,16 @@ Friend Class frmSplash
                 WriteLine(Globale_Variablen.fnr, Globale_Variablen.PfadDatenbank)
                 FileClose(Globale_Variablen.fnr)
             Catch ex As Exception
-                MessageBox.Show("Fehler beim Schreiben der Datei PfadDatenAdr.dat")
+                MessageBox.Show("Fehler beim Schreiben der Datei PfadDatenHsr.dat")
             End Try
         End If
         myMessage = ""
         If ctnp Then
             ctnp = False
             myMessage = "Sollte die automatische Übertragung der Daten nicht funktionieren, müssen Sie die Daten manuell kopieren."
-            myMessage += ControlChars.CrLf & "Kopieren Sie dafür den gesamten Inhalt des Ordners:  VR-Hausratverwaltung "
+            myMessage += ControlChars.CrLf & "Kopieren Sie dafür den gesamten Inhalt des Ordners:  LORDETRA-Hausratverwaltung "
             myMessage += ControlChars.CrLf & "in den Ordner:  " & Globale_Variablen.PfadDatenbank
-            myMessage += ControlChars.CrLf & "HINWEIS:  Sie finden den Ordner [VR-Hausratverwaltung] unter " & ControlChars.CrLf & "C:\Benutzer\(Ihr Benutzername)\Dokumente\....  "
+            myMessage += ControlChars.CrLf & "HINWEIS:  Sie finden den Ordner [LORDETRA-Hausratverwaltung] unter " & ControlChars.CrLf & "C:\Benutzer\(Ihr Benutzername)\Dokumente\....  "
             MessageBox.Show(myMessage)
             myMessage = "Bereits vorhandene Datenbanken wurden in den neuen Ordner kopiert."
             myMessage += ControlChars.CrLf & "Um auf den Standardpfad zurück zu setzen, benutzen Sie das Menü"
@@ -393,7 +393,7 @@ Friend Class frmSplash
             myMessage = "Der benutzterdefinierte Pfad wurde auf den Standardpfad zurückgesetzt."
             myMessage += ControlChars.CrLf & "Sollte die Übertragung der Daten nicht funktioniert haben, " & _
             "kopieren Sie den gesamten Inhalt des Ordners Daten nach: " & ControlChars.CrLf & _
-            "C:\Benutzer\Ihr Benutzername\Dokummente\VR-Hausratverwaltung\Daten\...."
+            "C:\Benutzer\Ihr Benutzername\Dokummente\LORDETRA-Hausratverwaltung\Daten\...."
             MessageBox.Show(myMessage)
         Else
             Dim myMessage As String
@@ -406,7 +406,7 @@ Friend Class frmSplash
     End Sub
 
     ''' <summary>
-    ''' Copies PfadDatenbank &amp; "Daten\" into &lt;MyDocuments&gt;\VR-Hausratverwaltung\Daten\,
+    ''' Copies PfadDatenbank &amp; "Daten\" into &lt;MyDocuments&gt;\LORDETRA-Hausratverwaltung\Daten\,
     ''' overwriting existing files. Example: "D:\Hsr\" is copied from "D:\Hsr\Daten\". With an empty
     ''' PfadDatenbank the source is "Daten\" relative to the current directory.
     ''' </summary>
@@ -421,7 +421,7 @@ Friend Class frmSplash
 
         pfad = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         If Not pfad.EndsWith("\") Then pfad += "\"
-        pfad += "VR-Hausratverwaltung"
+        pfad += "LORDETRA-Hausratverwaltung"
         If Not Directory.Exists(pfad) Then
             Directory.CreateDirectory(pfad)
         Else
@@ -432,7 +432,7 @@ Friend Class frmSplash
             End If
         End If
         If Not pfad.EndsWith("\") Then pfad += "\"
-        pfad += "Daten"                      ' "VR-Hausratverwaltung\Daten
+        pfad += "Daten"                      ' "LORDETRA-Hausratverwaltung\Daten
         If Not pfad.EndsWith("\") Then pfad += "\"
         If Not Directory.Exists(pfad) Then
             Directory.CreateDirectory(pfad)
@@ -555,6 +555,12 @@ Friend Class frmSplash
         frm.ShowDialog()
         frm.Close()
         Me.Opacity = 1
+        filFiles.Items.Clear()
+        For Each sFile In My.Computer.FileSystem.GetFiles(Globale_Variablen.PfadUser, FileIO.SearchOption.SearchTopLevelOnly, "*.dat", "*.dvw", "*.ivw")
+            sFile = Path.GetFileName(sFile)
+            filFiles.Items.Add(sFile)
+        Next
+        If filFiles.Items.Count > 0 Then filFiles.SelectedIndex = 0
     End Sub
 
     ''' <summary>

@@ -331,7 +331,7 @@ Public Class frmSuchen
             Dim col2 = New SolidBrush(Color.Green)
             Dim sValue As String
             Dim totwidth As Single = 0
-            If s.Contains(txtSuche.Text) Then
+            If s.IndexOf(txtSuche.Text, StringComparison.CurrentCultureIgnoreCase) >= 0 Then
                 'Suchwort in Zelle farbig markieren:
                 For i As Integer = 0 To s.Length - 1
                     If f = False Then
@@ -356,7 +356,7 @@ Public Class frmSuchen
                 Next
             End If
 
-            If s.Contains(txtSuche2.Text) Then
+            If s.IndexOf(txtSuche2.Text, StringComparison.CurrentCultureIgnoreCase) >= 0 Then
                 'Suchwort 2 in Zelle farbig markieren:
                 For i As Integer = 0 To s.Length - 1
                     If f = False Then
@@ -473,6 +473,8 @@ Public Class frmSuchen
         End With
         If MessageBox.Show("Mit Farbe drucken?", "Drucken Liste", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
             grdTabelle.Styles.Alternate.BackColor = Color.White
+        Else
+            grdTabelle.Styles.Alternate.BackColor = Globale_Variablen.actColor
         End If
         ' The fixed column is left out of the printout and shown again after PrintGrid returns.
         grdTabelle.Cols(0).Visible = False
@@ -483,8 +485,7 @@ Public Class frmSuchen
 
         ' Tabs split the header and footer into parts. In the footer text, {0} is the page number
         ' and {1} the page count.
-        grdTabelle.PrintGrid("Daten Hausrat", PrintGridFlags.ShowPreviewDialog _
-                             Or PrintGridFlags.ShowPrintDialog, _
+        grdTabelle.PrintGrid("Daten Hausrat", PrintGridFlags.ShowPreviewDialog, _
                              "Tabelle Hausrat" & ControlChars.Tab & ControlChars.Tab & Format(DateTime.Now, "d"), _
                              ControlChars.Tab & ControlChars.Tab & "Seite {0} von {1}")
         grdTabelle.Cols(0).Visible = True

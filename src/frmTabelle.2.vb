@@ -26,10 +26,10 @@ Partial Public Class frmTabelle
             With grdTabelle
 
 
-                ' Column 1 is the photo column. Thumbnails are sized against this 80-pixel display
-                ' width.
-                .Cols(1).WidthDisplay = 80
-                .Rows(1).HeightDisplay = 80
+                ' Column 1 is the photo column. Thumbnails are sized against this display width of
+                ' FotoGroesse pixels (80 at the start; tlbPlus/tlbMinus change it).
+                .Cols(1).WidthDisplay = FotoGroesse
+                .Rows(1).HeightDisplay = FotoGroesse
 
                 .Cols(1).ImageAlign = C1.Win.C1FlexGrid.ImageAlignEnum.CenterCenter
 
@@ -56,14 +56,16 @@ Partial Public Class frmTabelle
                             'Determine the aspect ratio for the image.
                             IRatio = Picture1.Image.Width() / Picture1.Image.Height()
                             tlbMinus.Visible = True
+                            tlbPlus.Visible = True
 
-                            ' Landscape pictures scale to height 80/ratio, others to 80*ratio. For
-                            ' example, 1600x1200 gives ratio 1.333 and height 60, 1200x1600 gives
-                            ' ratio 0.75 and height 60, and a square picture keeps 80.
+                            ' Landscape pictures scale to height FotoGroesse/ratio, others to
+                            ' FotoGroesse*ratio. For example, with 80, 1600x1200 gives ratio 1.333
+                            ' and height 60, 1200x1600 gives ratio 0.75 and height 60, and a square
+                            ' picture keeps 80.
                             If IRatio > 1 Then
-                                IHeight = CLng(80 / IRatio)
+                                IHeight = CLng(FotoGroesse / IRatio)
                             Else
-                                IHeight = CLng(80 * IRatio)
+                                IHeight = CLng(FotoGroesse * IRatio)
                             End If
 
                             ' The cell gets its own image loaded from the file. Picture1 is only
@@ -94,7 +96,7 @@ Partial Public Class frmTabelle
 
     End Sub
 
-    Private Sub tlbMitFotos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbMitFotos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbMitFotos.Click, mnuFotosTab.Click
 
         ' The photo column is made visible before the thumbnails are built.
         grdTabelle.Cols(1).Visible = True
@@ -111,7 +113,7 @@ Partial Public Class frmTabelle
 
     End Sub
 
-    Private Sub tlbOhneFotos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbOhneFotos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbOhneFotos.Click, mnuFotosAusblenden.Click
 
         grdTabelle.Cols(1).Visible = False
         Dim Ci As Integer = 0
@@ -129,6 +131,8 @@ Partial Public Class frmTabelle
         tlbMinus.Visible = False
         tlbMitFotos.Enabled = True
         tlbOhneFotos.Enabled = False
+        mnuFotosTab.Enabled = True
+        mnuFotosAusblenden.Enabled = False
         mnuAlleSpalten.Enabled = True
         tlbPlus.Visible = False
         tlbMinus.Visible = False

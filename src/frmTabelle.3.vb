@@ -230,6 +230,11 @@ Partial Public Class frmTabelle
                 Case SerienNr : mnuSerienNr.Checked = False
                 Case Kategorie : mnuKategorie.Checked = False
                 Case SumGes : mnuSumGes.Checked = False
+                Case SumSchaetzw : mnuSumSchaetzw.Checked = False
+                Case GarAnfang : mnuGarAnfang.Checked = False
+                Case GarDauer : mnuGarLaufzeit.Checked = False
+                Case GarRest : mnuGarRest.Checked = False
+                Case GarEnde : mnuGarEnde.Checked = False
                 Case Hersteller : mnuHersteller.Checked = False
                 Case Raum : mnuRaum.Checked = False
                 Case Schaetzwert : mnuSchaetzwert.Checked = False

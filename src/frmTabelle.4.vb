@@ -33,7 +33,7 @@ Partial Public Class frmTabelle
 
 #Region "Jahr Filter"
 
-    Private Sub cboYear_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboYear_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboYear.DropDownClosed
 
         Dim strYear As String = cboYear.Text
         Dim datYear As DateTime
@@ -77,7 +77,7 @@ Partial Public Class frmTabelle
                         SummenNeuBerechnen()
                         MessageBox.Show("Keine Daten mit dem Jahr [" & cboYear.Text & "] gefunden.", "Filtern", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Else
-                        actColor = grdTabelle.Styles.Alternate.BackColor
+                        aktColor = grdTabelle.Styles.Alternate.BackColor
                         .Styles.Alternate.BackColor = Color.White
                         lblSumme.Text = dSumme
                         lblSumme.Text = Format(lblSumme.Text, "Standard")
@@ -116,7 +116,7 @@ Partial Public Class frmTabelle
 
 #Region "Tabellen Layout"
 
-    Private Sub tlbZeilenUmbr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbZeilenUmbr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbZeilenUmbr.Click
 
         Dim zeile As Integer = 0
 
@@ -162,7 +162,7 @@ Partial Public Class frmTabelle
 
 #Region "Summen Kategorie"
 
-    Private Sub mnuZwSum_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mnuZwSum_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuZwSum.Click
 
         Dim gefundenKat, bezeichnung As String
         Dim kCount, row, lastRow As Integer
@@ -314,7 +314,7 @@ Partial Public Class frmTabelle
 
 #Region "Sortieren"
 
-    Private Sub grdTabelle_AfterSort(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.SortColEventArgs)
+    Private Sub grdTabelle_AfterSort(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.SortColEventArgs) Handles grdTabelle.AfterSort
 
         Select Case e.Col
             ' Subtotals are only offered after a sort on column index 3, because the summing
@@ -328,7 +328,7 @@ Partial Public Class frmTabelle
         End Select
     End Sub
 
-    Private Sub btnResetSumKat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnResetSumKat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetSumKat.Click
 
         With grdTabelle
             ' Cutting back to the header row and reloading from datBank drops the subtotal rows
@@ -356,9 +356,8 @@ Partial Public Class frmTabelle
 
 #Region "Drucken"
 
-    Private Sub mnuSortDrkTxt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuSortDrkTxt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSortDrkTxt.Click
 
-        Dim c As Integer
         Dim txt As String = ""
         Dim frmText As New frmDruckText
 
@@ -369,6 +368,13 @@ Partial Public Class frmTabelle
             ' An empty header prints the list without a title.
             txt = ""
         End If
+
+        ListeDrucken(txt)
+    End Sub
+
+    Private Sub ListeDrucken(ByVal txt As String)
+
+        Dim c As Integer
 
         grdTabelle.BorderStyle = C1.Win.C1FlexGrid.Util.BaseControls.BorderStyleEnum.None
         grdTabelle.Styles.Fixed.BackColor = Color.White
@@ -417,7 +423,7 @@ Partial Public Class frmTabelle
 #End Region
 
 #Region "Sort. buttons"
-    Private Sub tlbZws_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbZws_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbZws.Click
         mnuZwSum_Click(Nothing, Nothing)
     End Sub
 
@@ -434,21 +440,21 @@ Partial Public Class frmTabelle
 
             'alternierende Zeilen färben
             Dim styCol As CellStyle = .Styles.Add("alt")
-            ' The colour names must match exactly; any other value leaves the alternate colour as
-            ' it was.
+            ' The colour names must match exactly; any other value leaves the style "alt" without
+            ' a colour of its own.
             Select Case GridColor
                 Case "Lavender"
-                    .Styles.Alternate.BackColor = Color.LightSteelBlue
+                    styCol.BackColor = Color.LightSteelBlue
                 Case "Cyan"
-                    .Styles.Alternate.BackColor = Color.LightCyan
+                    styCol.BackColor = Color.LightCyan
                 Case "Yellow"
-                    .Styles.Alternate.BackColor = Color.LightYellow
+                    styCol.BackColor = Color.LightYellow
                 Case "Withe"
-                    .Styles.Alternate.BackColor = Color.White
+                    styCol.BackColor = Color.White
                 Case "GolRed"
-                    .Styles.Alternate.BackColor = Color.PaleGoldenrod
+                    styCol.BackColor = Color.PaleGoldenrod
                 Case "Grau"
-                    .Styles.Alternate.BackColor = Color.Gainsboro
+                    styCol.BackColor = Color.Gainsboro
             End Select
 
             Dim alternate As Boolean = False
@@ -510,7 +516,7 @@ Partial Public Class frmTabelle
 
 #Region "Zeilen-Höhe anpassen"
 
-    Private Sub tlbRowAnp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbRowAnp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbRowAnp.Click
 
         Dim zeile As Integer = 0
         With grdTabelle

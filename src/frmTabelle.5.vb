@@ -6,7 +6,7 @@ Partial Public Class frmTabelle
     ''' Exports every row in the old .xls format; IncludeFixedCells also writes the fixed header
     ''' rows and columns.
     ''' </summary>
-    Private Sub mnuExcelOld_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuExcelOld_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExcelOld.Click
         Dim xResult As Boolean
         Dim xFileName As String = ""
         Dim xDialog As New SaveFileDialog
@@ -42,7 +42,7 @@ Partial Public Class frmTabelle
     ''' Same export, limited to the selected rows; with no rows selected the user is told to select
     ''' some and nothing is written.
     ''' </summary>
-    Private Sub mnuExpExcAusw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuExpExcAusw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExpExcAusw.Click
         If grdTabelle.Rows.Selected.Count = 0 Then
             MessageBox.Show("Es sind keine Zeilen ausgewählt! Wählen Sie zuerst die zu exportierenden Zeilen per Maus + [STRG]-Taste aus.", "Markierte Artikel exportieren", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
@@ -75,7 +75,7 @@ Partial Public Class frmTabelle
     ''' Exports the selected rows to .xlsx; the OpenXml flag on SaveGrid selects that format,
     ''' matching the dialog's extension.
     ''' </summary>
-    Private Sub mnuExpExcAuswNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuExpExcAuswNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExpExcAuswNew.Click
         If grdTabelle.Rows.Selected.Count = 0 Then
             MessageBox.Show("Es sind keine Zeilen ausgewählt! Wählen Sie zuerst die zu exportierenden Zeilen per Maus + [STRG]-Taste aus.", "Markierte Artikel exportieren", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else

@@ -100,8 +100,8 @@ Partial Public Class frmTabelle
             'Default Werte
             '
             tSize = 9
-            fName = "Arial"
-            fBold = 0
+            tName = "Arial"
+            tBold = False
             GridColor = "Yellow"
 
             '
@@ -265,7 +265,7 @@ Partial Public Class frmTabelle
 
     End Sub
 
-    Private Sub _Toolbar1_Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _Toolbar1_Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Toolbar1_Button21.Click, TabClose.Click, mnuBack.Click
         Me.Close()
     End Sub
 

@@ -23,13 +23,15 @@ Public Class frmUmrechnungsFaktor
       Select Case Asc(e.KeyChar)
          Case 44, 46
             With TextBox1
-               ' In an empty or fully selected box, a comma or period becomes "0,"; a comma
-               ' already past the start blocks another.
+               ' In an empty or fully selected box, a comma or period becomes "0,"; after digits
+               ' it becomes ","; a comma already past the start blocks another.
                If .Text.IndexOf(",") < 1 Then
                   If .TextLength = 0 Or .SelectionLength = .TextLength Then
                      If .SelectionLength > 0 Then .Text = ""
                      .AppendText("0,")
                      e.Handled = True
+                  Else
+                     e.KeyChar = ","c
                   End If
                Else
                   e.Handled = True

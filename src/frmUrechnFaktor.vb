@@ -47,6 +47,10 @@ Public Class frmUrechnFaktor
                             .AppendText("0,")
                             ' Zeichen bearbeitet, nicht weiterverarbeiten.
                             e.Handled = True
+                        Else
+                            ' Nach Ziffern wird auch "." als "," eingesetzt, sonst liest CDbl
+                            ' "1.0685" als 10685.
+                            e.KeyChar = ","c
                         End If
                     Else
                         ' Ja, es ist bereits ein Trennzeichen vorhanden.

@@ -1,0 +1,159 @@
+Imports System.Drawing.Printing
+
+Public Class FensterTests
+
+    ' Rendert die Seiten einer Druckvorschau über einen PreviewPrintController und schließt sie.
+    Private Shared Function Seiten(vorschau As PrintPreviewDialog) As PreviewPageInfo()
+        Dim pc As New PreviewPrintController
+        vorschau.Document.PrintController = pc
+        vorschau.Document.Print()
+        vorschau.Close()
+        Return pc.GetPreviewPageInfo()
+    End Function
+
+    ' True, wenn auf der Seite etwas gezeichnet ist (ein nicht weißer Bildpunkt).
+    Private Shared Function Beschrieben(seite As Image) As Boolean
+        Using bmp As New Bitmap(seite)
+            For x As Integer = 0 To bmp.Width - 1 Step 3
+                For y As Integer = 0 To bmp.Height - 1 Step 3
+                    If bmp.GetPixel(x, y).GetBrightness() < 0.5 Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
+
+    Private Shared Function Hauptfenster() As frmHausrat
+        Leeren()
+        Dim sofa = NeueZeile("Sofa", "Möbel", "Wohnzimmer")
+        sofa(Hersteller) = "Polstermann"
+        SchreibeInventar("Wohnung.ivw", sofa, NeueZeile("Lampe", "Licht", "Flur"))
+        Return StarteHauptfenster("Wohnung.ivw")
+    End Function
+
+    ' Symbol "Karteikarte DIN A4": das Fenster zeigt den Artikel, Drucken zeigt die Seite in der Vorschau.
+    <Fact>
+    Public Sub SeiteA4ZeigtArtikelUndDrucktIhn()
+        Dim haupt = Hauptfenster()
+        haupt.List1.Row = 2
+        Assert.Equal("Sofa", haupt.txtBeschreibung.Text)
+        haupt.tlbListeDrucken.PerformClick()
+        Warten()
+        Dim seite = Application.OpenForms.OfType(Of frmDruckSeite)().Single()
+        Assert.Equal("Sofa", seite.lblTitel.Text)
+        Assert.Contains(seite.pnlSeite.Controls.Cast(Of Control)(), Function(c) c.Text = "Polstermann")
+
+        Dim bilder As PreviewPageInfo() = Nothing
+        Antworten(Function(f)
+                      If TypeOf f IsNot PrintPreviewDialog Then Return False
+                      bilder = Seiten(CType(f, PrintPreviewDialog))
+                      Return True
+                  End Function)
+        seite.btnDrucken.PerformClick()
+        Assert.Equal(1, bilder.Length)
+        Assert.True(Beschrieben(bilder(0).Image))
+        Assert.True(seite.tlsSeite.Visible)
+        seite.Close()
+        haupt.Hide()
+    End Sub
+
+    ' Menü "Drucken Karteikarte DIN A5": die Vorschau im Fenster ist eine beschriebene A5-Seite.
+    <Fact>
+    Public Sub KarteikarteIstEineA5Seite()
+        Dim haupt = Hauptfenster()
+        Dim bilder As PreviewPageInfo() = Nothing
+        Antworten(Function(f)
+                      Dim karte = TryCast(f, frmKarteikarte)
+                      If karte Is Nothing Then Return False
+                      Dim pc As New PreviewPrintController
+                      karte.docKarte.PrintController = pc
+                      karte.docKarte.Print()
+                      bilder = pc.GetPreviewPageInfo()
+                      karte.btnSchliessen.PerformClick()
+                      Return True
+                  End Function)
+        haupt.mnuDruckKartei.PerformClick()
+        Assert.Equal(1, bilder.Length)
+        Assert.Equal(New Size(583, 827), bilder(0).PhysicalSize)
+        Assert.True(Beschrieben(bilder(0).Image))
+        haupt.Hide()
+    End Sub
+
+    ' "Drucken mit Auswahl Zeilen + Spalten": gedruckt werden die gewählten Spalten der gewählten Zeilen.
+    <Theory>
+    <InlineData(False, 3)>
+    <InlineData(True, 2)>
+    Public Sub AuswahlDrucktGewaehlteZeilenUndSpalten(nurMarkierte As Boolean, zeilen As Integer)
+        Dim haupt = Hauptfenster()
+        For r As Integer = 1 To haupt.List1.Rows.Count - 1
+            haupt.List1.Rows(r).Selected = (r = 2)
+        Next
+        Dim druck As frmPrintAuswSp = Nothing
+        Dim bilder As PreviewPageInfo() = Nothing
+        Dim zeilenGedruckt As Integer, herstellerDa, kategorieDa As Boolean
+        Antworten(Function(f)
+                      druck = TryCast(f, frmPrintAuswSp)
+                      If druck Is Nothing Then Return False
+                      druck.clbSpalten.SetItemChecked(Hersteller - 2, True)
+                      druck.clbSpalten.SetItemChecked(Kategorie - 2, False)
+                      druck.optMarkiert.Checked = nurMarkierte
+                      druck.BeginInvoke(New Action(AddressOf druck.btnDrucken.PerformClick))
+                      Return True
+                  End Function)
+        Antworten(Function(f)
+                      If TypeOf f IsNot PrintPreviewDialog Then Return False
+                      zeilenGedruckt = druck.grdDruck.Rows.Count
+                      herstellerDa = druck.grdDruck.Cols(Hersteller).Visible
+                      kategorieDa = druck.grdDruck.Cols(Kategorie).Visible
+                      bilder = Seiten(CType(f, PrintPreviewDialog))
+                      Return True
+                  End Function)
+        Antworten(Function(f)
+                      If f IsNot druck Then Return False
+                      f.Close()
+                      Return True
+                  End Function)
+        haupt.mnuPrintAusw.PerformClick()
+        Assert.Equal(1, bilder.Length)
+        Assert.Equal(zeilen, zeilenGedruckt)
+        Assert.True(herstellerDa)
+        Assert.False(kategorieDa)
+        haupt.Hide()
+    End Sub
+
+    ' Suchfenster, Knopf Spaltenauswahl: OK blendet die abgewählten Spalten aus und die gewählten ein.
+    <Fact>
+    Public Sub SpaltenauswahlBlendetSpaltenEinUndAus()
+        Dim haupt = Hauptfenster()
+        Dim raumDa, kaufdatumDa As Boolean, beschriftung As String = "", erwartet As String = Nothing
+        Antworten(Function(f)
+                      Dim suche = TryCast(f, frmSuchen)
+                      If suche Is Nothing Then Return False
+                      suche.BeginInvoke(New Action(AddressOf suche.Button3.PerformClick))
+                      Return True
+                  End Function)
+        Antworten(Function(f)
+                      Dim ausw = TryCast(f, frmSpaltenAusw)
+                      If ausw Is Nothing Then Return False
+                      beschriftung = CStr(ausw.clbSpalten.Items(Raum - 2))
+                      erwartet = SuchForm.grdTabelle.Cols(Raum).Caption
+                      ausw.clbSpalten.SetItemChecked(Raum - 2, False)
+                      ausw.clbSpalten.SetItemChecked(Kaufdatum - 2, True)
+                      ausw.OK_Button.PerformClick()
+                      Return True
+                  End Function)
+        Antworten(Function(f)
+                      If TypeOf f IsNot frmSuchen Then Return False
+                      raumDa = SuchForm.grdTabelle.Cols(Raum).Visible
+                      kaufdatumDa = SuchForm.grdTabelle.Cols(Kaufdatum).Visible
+                      f.Close()
+                      Return True
+                  End Function)
+        haupt.btnFormSuche.PerformClick()
+        Assert.Equal(erwartet, beschriftung)
+        Assert.False(raumDa)
+        Assert.True(kaufdatumDa)
+        haupt.Hide()
+    End Sub
+
+End Class
