@@ -271,7 +271,7 @@ Partial Public Class frmBrief
     Private Sub mnuHilfe_Click(sender As Object, e As EventArgs) Handles mnuHilfe.Click
         frmHilfeBriefbox.ShowDialog()
     End Sub
-    Private Sub btnLogoDel_Click(sender As Object, e As EventArgs)
+    Private Sub btnLogoDel_Click(sender As Object, e As EventArgs) Handles btnLogoDel.Click
         mnuDelLogo_Click(Nothing, Nothing)
     End Sub
 
@@ -293,16 +293,19 @@ Partial Public Class frmBrief
     ''' List1.Row, so that row must be the one shown.
     ''' </summary>
     Private Sub txtVorname_TextChanged(sender As Object, e As EventArgs) Handles txtVorname.TextChanged
+        If AdrLaden Then Exit Sub
         If VersToBrief = False Then
             List1.SetData(List1.Row, 3, txtVorname.Text)
         End If
     End Sub
     Private Sub txtNachname_TextChanged(sender As Object, e As EventArgs) Handles txtNachname.TextChanged
+        If AdrLaden Then Exit Sub
         If VersToBrief = False Then
             List1.SetData(List1.Row, 2, txtNachname.Text)
         End If
     End Sub
     Private Sub txtNameZhd_TextChanged(sender As Object, e As EventArgs) Handles txtNameZhd.TextChanged
+        If AdrLaden Then Exit Sub
 
         If VersToBrief = False Then
             List1.SetData(List1.Row, 11, txtNameZhd.Text)
@@ -310,6 +313,7 @@ Partial Public Class frmBrief
 
     End Sub
     Private Sub txtZuHd_TextChanged(sender As Object, e As EventArgs) Handles txtZuHd.TextChanged
+        If AdrLaden Then Exit Sub
 
         If VersToBrief = False Then
             List1.SetData(List1.Row, 10, txtZuHd.Text)
@@ -317,6 +321,7 @@ Partial Public Class frmBrief
 
     End Sub
     Private Sub txtStrasse_TextChanged(sender As Object, e As EventArgs) Handles txtStrasse.TextChanged
+        If AdrLaden Then Exit Sub
 
         If VersToBrief = False Then
             List1.SetData(List1.Row, 4, txtStrasse.Text)
@@ -324,6 +329,7 @@ Partial Public Class frmBrief
 
     End Sub
     Private Sub txtPlZ_TextChanged(sender As Object, e As EventArgs) Handles txtPlZ.TextChanged
+        If AdrLaden Then Exit Sub
 
         If VersToBrief = False Then
             List1.SetData(List1.Row, 5, txtPlZ.Text)
@@ -331,6 +337,7 @@ Partial Public Class frmBrief
 
     End Sub
     Private Sub txtOrt_TextChanged(sender As Object, e As EventArgs) Handles txtOrt.TextChanged
+        If AdrLaden Then Exit Sub
 
         If VersToBrief = False Then
             List1.SetData(List1.Row, 6, txtOrt.Text)
@@ -338,6 +345,7 @@ Partial Public Class frmBrief
 
     End Sub
     Private Sub txtLKZ_TextChanged(sender As Object, e As EventArgs) Handles txtLKZ.TextChanged
+        If AdrLaden Then Exit Sub
 
         If VersToBrief = False Then
             List1.SetData(List1.Row, 8, txtLKZ.Text)
@@ -346,6 +354,7 @@ Partial Public Class frmBrief
     End Sub
 
     Private Sub txtLand_TextChanged(sender As Object, e As EventArgs) Handles txtLand.TextChanged
+        If AdrLaden Then Exit Sub
 
         If VersToBrief = False Then
             List1.SetData(List1.Row, 7, txtLand.Text)
@@ -355,23 +364,27 @@ Partial Public Class frmBrief
     ''' Unlike the text boxes, the combo boxes write to the grid regardless of VersToBrief.
     ''' </summary>
     Private Sub cboAnrede_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboAnrede.SelectedIndexChanged
+        If AdrLaden Then Exit Sub
 
         List1.SetData(List1.Row, 9, cboAnrede.Text)
 
     End Sub
 
     Private Sub cboBriefanrede_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboBriefanrede.SelectedIndexChanged
+        If AdrLaden Then Exit Sub
 
         List1.SetData(List1.Row, 13, cboBriefanrede.Text)
 
     End Sub
 
     Private Sub cboTitel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboTitel.SelectedIndexChanged
+        If AdrLaden Then Exit Sub
 
         List1.SetData(List1.Row, 12, cboTitel.Text)
 
     End Sub
     Private Sub txtMtglnr_TextChanged(sender As Object, e As EventArgs) Handles txtMtglnr.TextChanged
+        If AdrLaden Then Exit Sub
         If VersToBrief = False Then
             List1.SetData(List1.Row, 14, txtMtglnr.Text)
         End If
@@ -381,7 +394,7 @@ Partial Public Class frmBrief
     ''' Asks for confirmation using the Nachname and Vorname columns. Redraw is off while the row is
     ''' removed, to avoid a repaint mid-change.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim AktZeile As Integer
         If MessageBox.Show("Die aktuelle Adresse " & List1.GetData(List1.Row, 2) & " " & List1.GetData(List1.Row, 3) & " wird gelöscht !!!", "Datensatz löschen",
                            MessageBoxButtons.OKCancel, MessageBoxIcon.Warning) = DialogResult.OK Then
@@ -392,7 +405,7 @@ Partial Public Class frmBrief
             AktZeile = AktZeile - 1
             If AktZeile > 1 Then
                 If List1.Rows.Count > AktZeile Then
-                    List1.Row = AktZeile - 1
+                    List1.Row = AktZeile
                 End If
             End If
             List1.RowSel = List1.Row
@@ -406,18 +419,18 @@ Partial Public Class frmBrief
     ''' Clearing the fields afterwards writes the empty values into that row through the TextChanged
     ''' handlers.
     ''' </summary>
-    Private Sub btnNeueAdr_Click(sender As Object, e As EventArgs)
+    Private Sub btnNeueAdr_Click(sender As Object, e As EventArgs) Handles btnNeueAdr.Click
         Dim AktZeile As Integer
         AktZeile = List1.Rows.Count - 1
         If List1.GetData(AktZeile, 2) = "" Then
             List1.Row = List1.Rows.Count - 1
-            List1.RowSel = 1
-            List1.Rows.Item(1).Selected = True
+            List1.RowSel = List1.Row
+            List1.Rows.Item(List1.Row).Selected = True
         Else
             List1.Rows.Count = List1.Rows.Count + 1
             List1.Row = List1.Rows.Count - 1
-            List1.RowSel = 1
-            List1.Rows.Item(1).Selected = True
+            List1.RowSel = List1.Row
+            List1.Rows.Item(List1.Row).Selected = True
         End If
         txtNachname.Text = ""
         txtVorname.Text = ""
@@ -478,10 +491,61 @@ Partial Public Class frmBrief
 
     End Sub
 
-    Private Sub btnLoadAdrVers_Click(sender As Object, e As EventArgs)
+    Private Sub btnLoadAdrVers_Click(sender As Object, e As EventArgs) Handles btnLoadAdrVers.Click
         LoadAdrVers()
     End Sub
 
     Private PfadAdrVers As String
+
+    ''' <summary>
+    ''' Shows only the addresses whose Nachname starts with the letter of the clicked register tab;
+    ''' the last tab "U-Z" takes U to Z. The first address shown becomes the recipient.
+    ''' </summary>
+    Private Sub TabControl1_MouseClick(sender As Object, e As MouseEventArgs) Handles TabControl1.MouseClick
+        Dim Buchstabe As String = UCase(TabControl1.SelectedTab.Name)
+        Dim Erste As Integer = 0
+        For Zeile As Integer = 1 To List1.Rows.Count - 1
+            Dim Anfang As String = UCase(Links(List1.GetData(Zeile, 2) & "", 1))
+            List1.Rows(Zeile).Visible = (Anfang = Buchstabe) Or (Buchstabe = "U" And Anfang Like "[U-Z]")
+            If List1.Rows(Zeile).Visible And Erste = 0 Then Erste = Zeile
+        Next
+        If Erste > 0 Then
+            List1.Row = Erste
+            List1.RowSel = Erste
+        End If
+    End Sub
+
+    Private Sub mnuAbstand_Click(sender As Object, e As EventArgs) Handles mnuAbstand1.Click, mnuAbstand15.Click, mnuAbstand2.Click, mnuAbstand25.Click, mnuAbstand3.Click
+        Opt(51) = sender.Tag
+        AbstandAnzeigen()
+    End Sub
+
+    Private Sub mnuSchriftBriefkopf_Click(sender As Object, e As EventArgs) Handles mnuSchriftBriefkopf.Click
+        FontDialog1.Font = OptSchrift(52)
+        If FontDialog1.ShowDialog() = DialogResult.OK Then
+            Opt(52) = New FontConverter().ConvertToInvariantString(FontDialog1.Font)
+        End If
+    End Sub
+
+    Private Sub mnuSchriftText_Click(sender As Object, e As EventArgs) Handles mnuSchriftText.Click
+        FontDialog1.Font = OptSchrift(53)
+        If FontDialog1.ShowDialog() = DialogResult.OK Then
+            Opt(53) = New FontConverter().ConvertToInvariantString(FontDialog1.Font)
+        End If
+    End Sub
+
+    Private Sub mnuTabRechts_Click(sender As Object, e As EventArgs) Handles mnuTabRechts.Click
+        PosTAB = "Rechts"
+        mnuTabMitteRechts.Checked = False
+        mnuTabRechts.Checked = True
+        PosTABSchreiben()
+    End Sub
+
+    Private Sub mnuTabMitteRechts_Click(sender As Object, e As EventArgs) Handles mnuTabMitteRechts.Click
+        PosTAB = "MitteRechts"
+        mnuTabRechts.Checked = False
+        mnuTabMitteRechts.Checked = True
+        PosTABSchreiben()
+    End Sub
 
 End Class

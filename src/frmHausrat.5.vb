@@ -158,6 +158,8 @@ Partial Public Class frmHausrat
 				mnuAnzStart.Checked = True
 				mnuOpen.Enabled = True
 				frmSplash.ShowDialog()
+				' Mono leaves this window disabled after a dialog shown during its Load.
+				Me.Enabled = True
 				If DeAkt = True Then
 					NoSave = True
 					Me.Close()
@@ -188,6 +190,8 @@ Partial Public Class frmHausrat
 
 			mnuAnzStart.Checked = True
 			frmSplash.ShowDialog()
+			' Mono leaves this window disabled after a dialog shown during its Load.
+			Me.Enabled = True
 			If DeAkt = True Then
 				NoSave = True
 				Me.Close()
