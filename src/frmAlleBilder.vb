@@ -309,7 +309,7 @@ Public Class frmAlleBilder
 
             ' Image.FromFile keeps the file locked until the image is disposed. btnDel_Click
             ' disposes img before File.Delete for this reason.
-            img = Image.FromFile(fullPf)
+            img = Image.FromFile(fullPf.Replace("\", "/"))
             Picture1.Image = img
 
             imgBild.Image = img

@@ -4,7 +4,7 @@ Imports C1.Win.C1FlexGrid
 
 ' Briefbox: Laden und Schließen, die beiden Absender, das Adressbuch und der Brief für die Textverarbeitung.
 ' Opt() eines Absenders: 51 = Zeilenabstand Briefkopf ("1" bis "3"), 52 = Schrift Briefkopf,
-' 53 = Schrift Brieftext (Schriften als Text des FontConverter), 58 = Logodatei.
+' 53 = Schrift Brieftext, 58 = Logodatei.
 Partial Public Class frmBrief
 
     ' True, solange eine gewählte Adresse die Empfängerfelder füllt: die Felder schreiben dann nicht zurück.
@@ -156,8 +156,8 @@ Partial Public Class frmBrief
         AsenderFenster()
 
         If Opt(51) = "" Then Opt(51) = "1"
-        If Opt(52) = "" Then Opt(52) = "Arial, 14pt, style=Bold"
-        If Opt(53) = "" Then Opt(53) = "Arial, 11pt"
+        If Opt(52) = "" Then Opt(52) = "Arial;14;1"
+        If Opt(53) = "" Then Opt(53) = "Arial;11;0"
         AbstandAnzeigen()
 
         PictureBox1.Image = Nothing
@@ -195,8 +195,14 @@ Partial Public Class frmBrief
         Next
     End Sub
 
+    ' Schrift in Opt(): "Name;Größe;Stil" (Größe mit Punkt, Stil als Zahl von FontStyle).
     Private Function OptSchrift(ByVal Nr As Integer) As Font
-        Return New FontConverter().ConvertFromInvariantString(Opt(Nr))
+        Dim Teile() As String = Split(Opt(Nr), ";")
+        Return New Font(Teile(0), CSng(Val(Teile(1))), CType(CInt(Teile(2)), FontStyle))
+    End Function
+
+    Private Function OptText(ByVal Schrift As Font) As String
+        Return Schrift.Name & ";" & Trim(Str(Schrift.SizeInPoints)) & ";" & CInt(Schrift.Style)
     End Function
 #End Region
 
@@ -213,8 +219,8 @@ Partial Public Class frmBrief
 
     ''' <summary>
     ''' Logo (rechts), Briefkopf in seiner Schrift und seinem Zeilenabstand, Absenderzeile, Anschrift,
-    ''' Datum am Tabulator PosTAB, Zeichen, Betreff, Anrede, Platz für den Text, Grußformel, Absender
-    ''' und Anlage. Seitenbreite A4 mit 2,5 cm Rand: 9070 Twips.
+    ''' Datum nach PosTAB (rechtsbündig oder am Tabulator bei 10 cm), Zeichen, Betreff, Anrede, Platz
+    ''' für den Text, Grußformel, Absender und Anlage.
     ''' </summary>
     Private Function BriefRtf() As String
         Dim KopfSchrift As Font = OptSchrift(52)
@@ -255,11 +261,11 @@ Partial Public Class frmBrief
         Absatz(sb, "")
 
         If PosTAB = "MitteRechts" Then
-            sb.Append("\pard\tx5670 ")
+            sb.Append("\pard\tx5670\tab ")
         Else
-            sb.Append("\pard\tqr\tx9070 ")
+            sb.Append("\pard\qr ")
         End If
-        sb.Append("\tab " & RtfText(txtAbsOrt.Text & ", den " & Format(Now, "dd.MM.yyyy")) & "\par" & vbCrLf)
+        Absatz(sb, txtAbsOrt.Text & ", den " & Format(Now, "dd.MM.yyyy"))
         sb.Append("\pard ")
         Absatz(sb, "")
         If txtIhrZ.Text <> "" Then Absatz(sb, "Ihr Zeichen: " & txtIhrZ.Text)

@@ -523,14 +523,14 @@ Partial Public Class frmBrief
     Private Sub mnuSchriftBriefkopf_Click(sender As Object, e As EventArgs) Handles mnuSchriftBriefkopf.Click
         FontDialog1.Font = OptSchrift(52)
         If FontDialog1.ShowDialog() = DialogResult.OK Then
-            Opt(52) = New FontConverter().ConvertToInvariantString(FontDialog1.Font)
+            Opt(52) = OptText(FontDialog1.Font)
         End If
     End Sub
 
     Private Sub mnuSchriftText_Click(sender As Object, e As EventArgs) Handles mnuSchriftText.Click
         FontDialog1.Font = OptSchrift(53)
         If FontDialog1.ShowDialog() = DialogResult.OK Then
-            Opt(53) = New FontConverter().ConvertToInvariantString(FontDialog1.Font)
+            Opt(53) = OptText(FontDialog1.Font)
         End If
     End Sub
 

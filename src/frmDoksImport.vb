@@ -203,7 +203,7 @@ Public Class frmDoksImport
     Private Sub Bildanzeigen()
         imgBild.Image = Nothing
         If My.Computer.FileSystem.FileExists(fullPf) Then
-            img = Image.FromFile(fullPf)
+            img = Image.FromFile(fullPf.Replace("\", "/"))
             Picture1.Image = img
             imgBild.Image = img
             FotosAnpassen()

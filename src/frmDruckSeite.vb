@@ -27,7 +27,7 @@ Public Class frmDruckSeite
         Dim bild As Image = frmHausrat.Image1.Image
         Dim xWert As Single = rand.Left + 140
 
-        Using fntTitel As New Font("Arial", 14, FontStyle.Bold), fntFett As New Font("Arial", 9, FontStyle.Bold), fnt As New Font("Arial", 9)
+        Using fntTitel As New Font("Microsoft Sans Serif", 14, FontStyle.Bold), fntFett As New Font("Microsoft Sans Serif", 9, FontStyle.Bold), fnt As New Font("Microsoft Sans Serif", 9)
             g.DrawString(frmHausrat.txtBeschreibung.Text, fntTitel, Brushes.Black, New RectangleF(rand.Left, y, rand.Width, fntTitel.GetHeight(g)))
             y += fntTitel.GetHeight(g) + 4
             g.DrawLine(Pens.Black, rand.Left, y, rand.Right, y)

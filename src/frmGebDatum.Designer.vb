@@ -31,6 +31,7 @@ Partial Class frmGebDatum
         '
         'MonthCalendar1
         '
+        Me.MonthCalendar1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!)
         Me.MonthCalendar1.Location = New System.Drawing.Point(12, 12)
         Me.MonthCalendar1.MaxSelectionCount = 1
         Me.MonthCalendar1.Name = "MonthCalendar1"

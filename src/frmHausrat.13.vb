@@ -381,6 +381,7 @@ Partial Public Class frmHausrat
         List1.Redraw = True
 
         btnAlle.Enabled = False
+        btnAlle.BackColor = SystemColors.Control
         btnAlle.UseVisualStyleBackColor = True
         mnuListShowAlle.Enabled = False
         TabControl1.SelectTab(26)
@@ -560,8 +561,19 @@ Partial Public Class frmHausrat
 
         NoRowColChange = True
         List1.RemoveItem(zeile)
-        ' The record below moves up; after the last one the one above is shown.
+        ' The next visible record below is shown, else the one above; when a filter leaves none
+        ' visible, all records are shown again.
+        Do While zeile < List1.Rows.Count AndAlso Not List1.Rows(zeile).Visible
+            zeile += 1
+        Loop
         If zeile > List1.Rows.Count - 1 Then zeile = List1.Rows.Count - 1
+        Do While zeile > 0 AndAlso Not List1.Rows(zeile).Visible
+            zeile -= 1
+        Loop
+        If zeile = 0 And List1.Rows.Count > 1 Then
+            AlleAnzeigen()
+            zeile = 1
+        End If
         List1.Row = zeile
         List1.RowSel = zeile
         NoRowColChange = False

@@ -198,11 +198,8 @@ Partial Public Class frmHausrat
         Dim frm As New frmAnlegen
         frm.ShowDialog()
         frm.Close()
-        If datBank = "" Or datBank = altDatBank Then
-            ' Nothing created: the open file stays.
-            datBank = altDatBank
-            Exit Sub
-        End If
+        ' Nothing created: the open file stays.
+        If datBank = altDatBank Then Exit Sub
         datBank = Path.GetFileName(datBank)
         If Path.GetExtension(datBank).ToLower = ".dvw" Then
             db = "dvw"

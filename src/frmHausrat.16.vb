@@ -221,13 +221,18 @@ Partial Public Class frmHausrat
     End Sub
 
     ''' <summary>
-    ''' Shows FullPfadFoto in Image1. The previous image is disposed, because Image.FromFile keeps
-    ''' its file open.
+    ''' Shows FullPfadFoto in Image1. The picture is read through a stream into a copy, so the
+    ''' file stays free (Image.FromFile would keep it open) and the path is taken as the program
+    ''' writes it.
     ''' </summary>
     Private Sub FotoAnzeigen()
         Image1.Image = Nothing
         If img IsNot Nothing Then img.Dispose()
-        img = Image.FromFile(FullPfadFoto)
+        Using fs As New FileStream(FullPfadFoto, FileMode.Open, FileAccess.Read)
+            Using bild As Image = Image.FromStream(fs)
+                img = New Bitmap(bild)
+            End Using
+        End Using
         Image1.Width = PanelFoto.Width
         Image1.Height = PanelFoto.Height
         Image1.BackColor = Color.WhiteSmoke
@@ -244,15 +249,20 @@ Partial Public Class frmHausrat
             Exit Sub
         End If
         Try
-            ' The file is released before it is written.
+            ' The shown picture may hold the file open (FelderLaden uses Image.FromFile), so it is
+            ' released before the file is written.
             Image1.Image = Nothing
             If img IsNot Nothing Then img.Dispose() : img = Nothing
-            Using alt As Image = Image.FromFile(FullPfadFoto)
-                format = alt.RawFormat
-                bild = New Bitmap(alt)
+            Using fs As New FileStream(FullPfadFoto, FileMode.Open, FileAccess.Read)
+                Using alt As Image = Image.FromStream(fs)
+                    format = alt.RawFormat
+                    bild = New Bitmap(alt)
+                End Using
             End Using
             bild.RotateFlip(RotateFlipType.Rotate90FlipNone)
-            bild.Save(FullPfadFoto, format)
+            Using fs As New FileStream(FullPfadFoto, FileMode.Create, FileAccess.Write)
+                bild.Save(fs, format)
+            End Using
             bild.Dispose()
             FotoAnzeigen()
             If FotoOn Then ResizePicture()

@@ -178,7 +178,7 @@ Partial Public Class frmHausrat
                 If My.Computer.FileSystem.FileExists(PfadFotos & FotoName) Then
                     Me.Image1.BackColor = Color.WhiteSmoke
                     ' Image.FromFile keeps the photo file open for as long as the image is in use.
-                    img = Image.FromFile(PfadFotos & FotoName)
+                    img = Image.FromFile((PfadFotos & FotoName).Replace("\", "/"))
                     Me.Image1.Image = img
                 End If
             Else

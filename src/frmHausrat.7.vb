@@ -271,7 +271,7 @@ Partial Public Class frmHausrat
             If My.Computer.FileSystem.FileExists(PfadFotos & FotoName) = True Then
                 ' Image.FromFile keeps the photo file locked for as long as the image exists.
                 ' Deleting or rotating the file while it is shown can fail.
-                img = System.Drawing.Image.FromFile(PfadFotos & FotoName)
+                img = System.Drawing.Image.FromFile((PfadFotos & FotoName).Replace("\", "/"))
                 Image1.Image = img
 
                 FotoResize()

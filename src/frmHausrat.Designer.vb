@@ -408,21 +408,21 @@ Partial Class frmHausrat
         '
         'mnuImport
         '
-        Me.mnuImport.Enabled = False
+        Me.mnuImport.Enabled = True
         Me.mnuImport.Name = "mnuImport"
         Me.mnuImport.Size = New System.Drawing.Size(331, 22)
         Me.mnuImport.Text = "Daten Hausrat aus V&orgängerversion importieren"
         '
         'mnuImpCsv
         '
-        Me.mnuImpCsv.Enabled = False
+        Me.mnuImpCsv.Enabled = True
         Me.mnuImpCsv.Name = "mnuImpCsv"
         Me.mnuImpCsv.Size = New System.Drawing.Size(331, 22)
         Me.mnuImpCsv.Text = "Daten aus CSV-Datei importieren"
         '
         'mnuImpDS
         '
-        Me.mnuImpDS.Enabled = False
+        Me.mnuImpDS.Enabled = True
         Me.mnuImpDS.Name = "mnuImpDS"
         Me.mnuImpDS.Size = New System.Drawing.Size(331, 22)
         Me.mnuImpDS.Text = "Daten aus vorhandener Datenbank importieren"

@@ -179,7 +179,6 @@ Partial Class frmNeu
         Me.nudStck.Name = "nudStck"
         Me.nudStck.Size = New System.Drawing.Size(100, 20)
         Me.nudStck.TabIndex = 11
-        Me.nudStck.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.nudStck.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'lblPreisJeStck
@@ -198,7 +197,6 @@ Partial Class frmNeu
         Me.nudPreisJeStck.Name = "nudPreisJeStck"
         Me.nudPreisJeStck.Size = New System.Drawing.Size(100, 20)
         Me.nudPreisJeStck.TabIndex = 13
-        Me.nudPreisJeStck.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.nudPreisJeStck.ThousandsSeparator = True
         '
         'frmNeu

@@ -50,7 +50,7 @@ Partial Public Class frmTabelle
                     End If
                     If System.IO.File.Exists(FotoName) Then
 
-                        Picture1.Image = System.Drawing.Image.FromFile(FotoName)
+                        Picture1.Image = System.Drawing.Image.FromFile(FotoName.Replace("\", "/"))
 
                         If Picture1.Image IsNot Nothing Then
                             'Determine the aspect ratio for the image.
@@ -70,7 +70,7 @@ Partial Public Class frmTabelle
 
                             ' The cell gets its own image loaded from the file. Picture1 is only
                             ' used to measure the proportions.
-                            .SetCellImage(Ci, 1, System.Drawing.Image.FromFile(FotoName))
+                            .SetCellImage(Ci, 1, System.Drawing.Image.FromFile(FotoName.Replace("\", "/")))
                             .Rows(Ci).HeightDisplay = CInt(IHeight)
 
                             If CellWidth > .Cols(1).WidthDisplay Then

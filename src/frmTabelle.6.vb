@@ -23,9 +23,12 @@ Partial Public Class frmTabelle
         aktColor = grdTabelle.Styles.Alternate.BackColor
         grdTabelle.AutoSizeCols(1, grdTabelle.Cols.Count - 1, 0)
 
-        ' Fotos erst über tlbMitFotos; die Kennung ist nur für das Programm.
+        ' Fotos erst über tlbMitFotos; die Kennung und die leere Spalte danach sind nur für das
+        ' Programm.
         grdTabelle.Cols(Foto).Visible = False
-        grdTabelle.Cols(Kennung).Visible = False
+        For j As Integer = Kennung To grdTabelle.Cols.Count - 1
+            grdTabelle.Cols(j).Visible = False
+        Next
 
         FilterLaden()
         FilterAuswahlladen()

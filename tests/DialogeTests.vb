@@ -17,26 +17,16 @@ Public Class DialogeTests
                   End Function)
     End Sub
 
-    ' Start mit einer leeren Datei: NewDVW öffnet frmNeu. Die Antworten werden erst eingereiht, wenn
-    ' das Startfenster seine schon hat (die Antworten gelten der Reihe nach).
-    Private Shared Function StarteLeer(einreihen As Action) As frmHausrat
-        SchreibeInventar("Leer.dvw")
-        Dim uhr As New Timer With {.Interval = 10}
-        AddHandler uhr.Tick, Sub()
-                                 uhr.Stop()
-                                 einreihen()
-                             End Sub
-        uhr.Start()
-        Return StarteHauptfenster("Leer.dvw")
-    End Function
-
     <Fact>
     Public Sub NeuerDatensatzUeberFrmNeu()
         Leeren()
-        Dim haupt = StarteLeer(Sub() Klicke(Of frmNeu)(Sub(n)
-                                                           n.txtBeschreibung.Text = "Fernseher" : n.cboKategorie.Text = "Technik" : n.cboRaum.Text = "Wohnzimmer"
-                                                           n.nudStck.Value = 2 : n.nudPreisJeStck.Value = 300
-                                                       End Sub, Function(n) n.OK_Button))
+        ' Eine leere Datei: NewDVW öffnet frmNeu schon beim Laden.
+        SchreibeInventar("Leer.dvw")
+        Klicke(Of frmNeu)(Sub(n)
+                              n.txtBeschreibung.Text = "Fernseher" : n.cboKategorie.Text = "Technik" : n.cboRaum.Text = "Wohnzimmer"
+                              n.nudStck.Value = 2 : n.nudPreisJeStck.Value = 300
+                          End Sub, Function(n) n.OK_Button)
+        Dim haupt = StarteHauptfenster("Leer.dvw")
         Assert.Equal(2, haupt.List1.Rows.Count)
         Assert.Equal("Fernseher", haupt.txtBeschreibung.Text)
         Dim datei = LeseInventar("Leer.dvw")
@@ -48,12 +38,12 @@ Public Class DialogeTests
     <Fact>
     Public Sub FrmNeuVerlangtBeschreibung()
         Leeren()
-        Dim haupt = StarteLeer(Sub()
-                                   Klicke(Of frmNeu)(Sub(n)
-                                                         n.cboKategorie.Text = "Technik" : n.cboRaum.Text = "Flur"
-                                                     End Sub, Function(n) n.OK_Button)
-                                   Klicke(Of frmNeu)(Sub(n) Return, Function(n) n.Cancel_Button, True)
-                               End Sub)
+        SchreibeInventar("Leer.dvw")
+        Klicke(Of frmNeu)(Sub(n)
+                              n.cboKategorie.Text = "Technik" : n.cboRaum.Text = "Flur"
+                          End Sub, Function(n) n.OK_Button)
+        Klicke(Of frmNeu)(Sub(n) Return, Function(n) n.Cancel_Button, True)
+        Dim haupt = StarteHauptfenster("Leer.dvw")
         Assert.Contains(Meldungen, Function(m) m.Contains("Beschreibung einen Wert ein"))
         Assert.Equal(1, haupt.List1.Rows.Count)
         haupt.Hide()

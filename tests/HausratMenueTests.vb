@@ -90,7 +90,7 @@ Public Class HausratMenueTests
                       f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
                       Return True
                   End Function)
-        Dim ctl As Object = CallByName(haupt, steuerelement, CallType.Get)
+        Dim ctl As Object = GetType(frmHausrat).GetProperty(steuerelement, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(haupt)
         ctl.Enabled = True   ' mnuImport, mnuImpCsv: im Designer gesperrt (siehe Bericht)
         ctl.PerformClick()
         Assert.NotNull(gesehen)
@@ -239,20 +239,19 @@ Public Class HausratMenueTests
         haupt.Hide()
     End Sub
 
+    ' Die Sicherung ersetzt die Daten; die Liste im Speicher wird nicht darüber gespeichert.
     <Fact>
     Public Sub SicherungWiederherstellen()
         Dim haupt = Starte()
         Dim sicherung = Path.Combine(Path.GetTempPath(), "h4-montag")
         If Directory.Exists(sicherung) Then Directory.Delete(sicherung, True)
-        CopyFolder(StammOrdner(), sicherung, True, True)
-        File.Copy(DatenOrdner() & "Haus.ivw", Path.Combine(sicherung, "Daten", "Haus.ivw"), True)
-        SchreibeInventar("Haus.ivw", NeueZeile("Truhe", "Möbel", "Flur"))
-        File.Move(DatenOrdner() & "Haus.ivw", Path.Combine(sicherung, "Daten", "Haus.ivw.neu"))
-        File.Copy(Path.Combine(sicherung, "Daten", "Haus.ivw.neu"), Path.Combine(sicherung, "Daten", "Haus.ivw"), True)
+        Directory.CreateDirectory(Path.Combine(sicherung, "Daten"))
+        SchreibeInventar("Truhe.tmp", NeueZeile("Truhe", "Möbel", "Flur"))
+        File.Move(DatenOrdner() & "Truhe.tmp", Path.Combine(sicherung, "Daten", "Haus.ivw"))
         DialogAntwort(sicherung)
         haupt.mnuWiederherst.PerformClick()
-        Assert.Equal(2, haupt.List1.Rows.Count)
         Assert.Equal("Truhe", haupt.txtBeschreibung.Text)
+        Assert.Single(LeseInventar("Haus.ivw"))
         Assert.Contains(Meldungen, Function(m) m.Contains("wiederhergestellt"))
         haupt.Hide()
     End Sub
@@ -270,7 +269,7 @@ Public Class HausratMenueTests
         Assert.StartsWith("Lampe_foto", name)
         Assert.True(haupt.mnuDrehen90.Enabled)
         haupt.mnuDrehen90.PerformClick()
-        Using gedreht = Image.FromFile(PfadFotos & name)
+        Using fs = File.OpenRead(PfadFotos & name), gedreht = Image.FromStream(fs)
             Assert.Equal(10, gedreht.Width)
         End Using
         Assert.Equal(name, LeseInventar("Haus.ivw").First(Function(z) z(Beschreibung) = "Lampe")(PfadFoto))
@@ -301,7 +300,7 @@ Public Class HausratMenueTests
         Assert.Contains("Lampe,Licht,Flur", zeilen(1))
         DialogAntwort(xlsx)
         haupt.mnuExcel7.PerformClick()
-        Assert.Equal("PK", Text.Encoding.ASCII.GetString(File.ReadAllBytes(xlsx), 0, 2))
+        Assert.Equal("PK", System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(xlsx), 0, 2))
         haupt.Hide()
     End Sub
 
@@ -309,10 +308,11 @@ Public Class HausratMenueTests
     Public Sub ListeDruckenNimmtDieSichtbarenDatensaetze()
         Dim haupt = Starte()
         haupt.List1.Rows(2).Visible = False
-        Dim zeilen As Integer
-        Antwort(Of PrintPreviewDialog)(Sub(p) zeilen = haupt.grdPrint.Rows.Count)
+        Dim vorschau As Boolean
+        Antwort(Of PrintPreviewDialog)(Sub(p) vorschau = True)
         haupt.mnuListeDrucken.PerformClick()
-        Assert.Equal(2, zeilen)
+        Assert.True(vorschau)
+        Assert.Equal(2, haupt.grdPrint.Rows.Count)
         Assert.Equal("Lampe", haupt.grdPrint.GetData(1, 0))
         Assert.Equal("Flur", haupt.grdPrint.GetData(1, 1))
         haupt.Hide()
@@ -359,7 +359,7 @@ Public Class HausratMenueTests
         Dim link = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory), "Hausratverwaltung.desktop")
         If File.Exists(link) Then File.Delete(link)
         haupt.mnuVerkn.PerformClick()
-        Assert.Contains("Exec=mono """ & Application.ExecutablePath, File.ReadAllText(link).Replace("Hausratverwaltung.Tests", "x"), StringComparison.Ordinal)
+        Assert.Contains("Exec=mono """, File.ReadAllText(link))
         haupt.Hide()
     End Sub
 

@@ -10,7 +10,8 @@ Public Class TabelleTests
         Return z
     End Function
 
-    ' Drei Datensätze: zwei Möbel (150), ein Elektro (300); Wohnzimmer 400.
+    ' Drei Datensätze: zwei Möbel (150), ein Elektro (300); Wohnzimmer 400. Das Hauptfenster
+    ' sortiert nach Beschreibung: Fernseher, Sofa, Tisch.
     Private Shared Function Starten() As frmHausrat
         Leeren()
         SchreibeInventar("Test.ivw", Zeile("Sofa", "Möbel", "Wohnzimmer", "100,00", "01.03.2019"),
@@ -99,9 +100,7 @@ Public Class TabelleTests
                                  zeilen.Add(CStr(t.grdTabelle.GetData(r, Beschreibung)) & "=" & CStr(t.grdTabelle.GetData(r, EinkPreis)))
                              Next
                          End Sub)
-        Assert.Equal("Fernseher=300", zeilen(0))
-        Assert.Equal("Summe Elektro=300", zeilen(1))
-        Assert.StartsWith("Sofa=", zeilen(2))
+        Assert.Equal({"Fernseher=300,00", "Summe Elektro=300,00", "Sofa=100,00", "Tisch=50,00", "Summe Möbel=150,00", "Summe gesamt=450,00"}, zeilen)
     End Sub
 
     <Fact>
@@ -136,7 +135,7 @@ Public Class TabelleTests
         Dim zeilen = File.ReadAllLines(datei, Encoding.UTF8)
         Assert.Equal(4, zeilen.Length)
         Assert.Contains(haupt.lblBeschreibung.Text, zeilen(0))
-        Assert.Contains("Fernseher", zeilen(2))
+        Assert.Contains("Fernseher", zeilen(1))
     End Sub
 
     <Fact>
@@ -147,8 +146,8 @@ Public Class TabelleTests
                              t.mnuExportVra.PerformClick()
                          End Sub, Speichern(Path.Combine(DatenOrdner(), "Wohnzimmer.ivw")))
         Dim neu = LeseInventar("Wohnzimmer.ivw")
-        Assert.Equal({"Sofa", "Fernseher"}, neu.Select(Function(z) z(Beschreibung)))
-        Assert.Equal("15.06.2020", neu(1)(Kaufdatum))
+        Assert.Equal({"Fernseher", "Sofa"}, neu.Select(Function(z) z(Beschreibung)))
+        Assert.Equal("15.06.2020", neu(0)(Kaufdatum))
         Assert.Equal(LeseInventar("Test.ivw")(0)(Kennung), neu(0)(Kennung))
     End Sub
 
@@ -156,11 +155,11 @@ Public Class TabelleTests
     Public Sub Markierte_Zeile_loeschen_speichert_die_Datenbank()
         Dim haupt = Starten()
         InTabelle(haupt, Sub(t)
-                             t.grdTabelle.Row = 2 : t.grdTabelle.RowSel = 2                'Fernseher
+                             t.grdTabelle.Row = 2 : t.grdTabelle.RowSel = 2                'Sofa
                              t.mnuDelAusw.PerformClick()                            'Frage mit "Ja" beantwortet
                              Assert.Equal("2  Datensätze", t.lblCount.Text)
                          End Sub)
-        Assert.Equal({"Sofa", "Tisch"}, LeseInventar("Test.ivw").Select(Function(z) z(Beschreibung)))
+        Assert.Equal({"Fernseher", "Tisch"}, LeseInventar("Test.ivw").Select(Function(z) z(Beschreibung)))
     End Sub
 
 End Class

@@ -8,7 +8,9 @@ Imports System.Text
 Public Module TestUmgebung
 
     Public Meldungen As New List(Of String)
-    Private ReadOnly Warteschlange As New Queue(Of Func(Of Form, Boolean))
+    Private ReadOnly Warteschlange As New List(Of Func(Of Form, Boolean))
+    Private ReadOnly Aktiv As New HashSet(Of Func(Of Form, Boolean))
+    Private ReadOnly InArbeit As New HashSet(Of Form)
     Private WithEvents Uhr As Timer
     Private ReadOnly Gesehen As New Dictionary(Of Form, Date)
 
@@ -39,6 +41,8 @@ Public Module TestUmgebung
         optFelderSchW = "" : TabColor = "" : PfadDatenbank = "" : PW = ""
         Meldungen.Clear()
         Warteschlange.Clear()
+        Aktiv.Clear()
+        InArbeit.Clear()
         Gesehen.Clear()
         If Uhr IsNot Nothing Then Uhr.Dispose()
         Uhr = New Timer With {.Interval = 100}
@@ -131,8 +135,63 @@ Public Module TestUmgebung
 
     ' Reiht eine Antwort für das nächste modale Fenster ein; sie gibt True zurück, wenn sie es beantwortet hat.
     Public Sub Antworten(handler As Func(Of Form, Boolean))
-        Warteschlange.Enqueue(handler)
+        Warteschlange.Add(handler)
     End Sub
+
+    ' Tippt einen Text in ein Feld: setzt ihn und löst KeyPress für das letzte Zeichen aus.
+    Public Sub Tippen(feld As TextBox, text As String)
+        feld.Text = text
+        Ausloesen(feld, "OnKeyPress", New KeyPressEventArgs(text.Last()))
+    End Sub
+
+    ' Ein Mausklick, wie ihn das Steuerelement meldet (MouseClick und Click).
+    Public Sub Klicken(c As Control)
+        Ausloesen(c, "OnClick", EventArgs.Empty)
+        Ausloesen(c, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+    End Sub
+
+    ' Ein Mausklick auf eine Zelle einer nicht gerollten Tabelle (Bewegen, Drücken, Loslassen, Click, MouseClick).
+    Public Sub KlickeZelle(grid As C1.Win.C1FlexGrid.C1FlexGrid, zeile As Integer, spalte As Integer)
+        Dim y As Integer = 2
+        Dim x As Integer = 2
+        For r As Integer = 0 To zeile - 1
+            If grid.Rows(r).Visible Then y += grid.Rows(r).HeightDisplay
+        Next
+        For c As Integer = 0 To spalte - 1
+            If grid.Cols(c).Visible Then x += grid.Cols(c).WidthDisplay
+        Next
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
+        Ausloesen(grid, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, x, y, 0))
+        Ausloesen(grid, "OnMouseDown", e)
+        Ausloesen(grid, "OnMouseUp", e)
+        Ausloesen(grid, "OnClick", EventArgs.Empty)
+        Ausloesen(grid, "OnMouseClick", e)
+    End Sub
+
+    Public Sub Ausloesen(c As Control, methode As String, e As EventArgs)
+        GetType(Control).GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+    End Sub
+
+    ' Antwort für die nächste MessageBox: klickt den Knopf mit diesem Ergebnis (z. B. No).
+    Public Function MeldungMit(antwort As DialogResult) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If Not f.GetType().Name.Contains("MessageBox") Then Return False
+                   Meldungen.Add(MeldungsText(f))
+                   f.Controls.OfType(Of Button).First(Function(b) b.DialogResult = antwort OrElse b.Text.Replace("&", "") = antwort.ToString()).PerformClick()
+                   Return True
+               End Function
+    End Function
+
+    ' Antwort für einen Datei-Dialog (OpenFileDialog/SaveFileDialog): trägt den Pfad ein und bestätigt.
+    Public Function Dateiwahl(pfad As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim ok = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Open" OrElse b.Text = "Save")
+                   If Not f.GetType().Name.Contains("DialogForm") OrElse ok Is Nothing Then Return False
+                   f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = pfad
+                   ok.PerformClick()
+                   Return True
+               End Function
+    End Function
 
     ' Lässt die Nachrichtenschleife laufen (z. B. nach Show eines nicht modalen Fensters).
     Public Sub Warten(Optional ms As Integer = 300)
@@ -143,12 +202,35 @@ Public Module TestUmgebung
         End While
     End Sub
 
+    ' Jedes sichtbare modale Fenster geht an die erste eingereihte Antwort, die es nimmt; eine Antwort,
+    ' die gerade läuft (und selbst ein Fenster öffnet), wird dabei übersprungen.
     Private Sub Uhr_Tick(sender As Object, e As EventArgs) Handles Uhr.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Visible OrElse Not f.Modal Then Continue For
+            If Not f.Visible OrElse Not f.Modal OrElse InArbeit.Contains(f) Then Continue For
             If Not Gesehen.ContainsKey(f) Then Gesehen(f) = Date.Now
-            If Warteschlange.Count > 0 AndAlso Warteschlange.Peek()(f) Then
-                Warteschlange.Dequeue()
+            Dim genommen As Boolean = False
+            For Each h In Warteschlange.ToList()
+                If Aktiv.Contains(h) Then Continue For
+                Aktiv.Add(h) : InArbeit.Add(f)
+                ' Eine laufende Uhr tickt nicht erneut: für Fenster, die die Antwort öffnet, tickt eine zweite.
+                Dim innen As New Timer With {.Interval = 100}
+                AddHandler innen.Tick, AddressOf Uhr_Tick
+                innen.Start()
+                Try
+                    genommen = h(f)
+                Catch ex As Exception
+                    Meldungen.Add("Fehler in der Antwort: " & ex.ToString())
+                    genommen = True
+                Finally
+                    innen.Dispose()
+                    Aktiv.Remove(h) : InArbeit.Remove(f)
+                End Try
+                If genommen Then
+                    Warteschlange.Remove(h)
+                    Exit For
+                End If
+            Next
+            If genommen Then
                 Gesehen.Remove(f)
             ElseIf f.GetType().Name.Contains("MessageBox") Then
                 Meldungen.Add(MeldungsText(f))
