@@ -25,7 +25,7 @@ Public Class frmTextverarbeitung
             If Path.GetExtension(OpenFileDialog1.FileName).ToLower = ".rtf" Then
                 rtbText.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
             Else
-                rtbText.Text = File.ReadAllText(OpenFileDialog1.FileName, Encoding.GetEncoding(1252))
+                rtbText.Text = File.ReadAllText(OpenFileDialog1.FileName, Encoding.Default)
             End If
         Catch ex As Exception
             MessageBox.Show("Die Datei konnte nicht geöffnet werden." & vbNewLine & ex.Message, "Öffnen", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -36,7 +36,7 @@ Public Class frmTextverarbeitung
         If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Try
             If Path.GetExtension(SaveFileDialog1.FileName).ToLower = ".txt" Then
-                File.WriteAllText(SaveFileDialog1.FileName, rtbText.Text, Encoding.GetEncoding(1252))
+                File.WriteAllText(SaveFileDialog1.FileName, rtbText.Text, Encoding.Default)
             Else
                 rtbText.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.RichText)
             End If

@@ -28,11 +28,15 @@ Public Module TestUmgebung
         If Directory.Exists(StammOrdner()) Then Directory.Delete(StammOrdner(), True)
         Directory.CreateDirectory(DatenOrdner())
         Directory.SetCurrentDirectory(DatenOrdner())
+        ' Fenster früherer Tests werden hier freigegeben: Monos Finalizer nicht freigegebener Fenster
+        ' stürzen sonst am Ende des Laufs ab.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Dim forms As Object = Global.Hausratverwaltung.My.MyProject.Forms
         For Each f As FieldInfo In forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
             If f.Name.StartsWith("m_") AndAlso GetType(Form).IsAssignableFrom(f.FieldType) Then
                 Dim alt As Form = CType(f.GetValue(forms), Form)
-                If alt IsNot Nothing AndAlso alt.Visible Then alt.Hide()
+                If alt IsNot Nothing Then alt.Dispose()
                 f.SetValue(forms, Nothing)
             End If
         Next

@@ -53,7 +53,7 @@ Public Class TextverarbeitungTests
         TestUmgebung.Leeren()
         Dim quelle As String = Path.Combine(DatenOrdner(), "notiz.txt")
         Dim ziel As String = Path.Combine(DatenOrdner(), "kopie.txt")
-        File.WriteAllText(quelle, "Garantie für Waschmaschine", System.Text.Encoding.GetEncoding(1252))
+        File.WriteAllText(quelle, "Garantie für Waschmaschine", System.Text.Encoding.Default)
         Dim gelesen As String = ""
         MitTextverarbeitung(Sub(tv)
                                 TestUmgebung.Antworten(TestUmgebung.Dateiwahl(quelle))
@@ -64,7 +64,7 @@ Public Class TextverarbeitungTests
                                 tv.mnuSpeichern.PerformClick()
                             End Sub)
         Assert.Equal("Garantie für Waschmaschine", gelesen)
-        Assert.Equal("Garantie für Waschmaschine bis 2028", File.ReadAllText(ziel, System.Text.Encoding.GetEncoding(1252)))
+        Assert.Equal("Garantie für Waschmaschine bis 2028", File.ReadAllText(ziel, System.Text.Encoding.Default))
     End Sub
 
 End Class
