@@ -162,7 +162,7 @@ Partial Public Class frmBrief
 
         PictureBox1.Image = Nothing
         If Opt(58) <> "" And File.Exists(Opt(58)) Then
-            PictureBox1.Image = Image.FromFile(Opt(58))
+            PictureBox1.Image = Image.FromFile(Opt(58).Replace("\", "/"))
             PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
             PictureBox1.SetBounds(10, 10, grpBoxLogo.Width - 20, grpBoxLogo.Height - 20)
         End If

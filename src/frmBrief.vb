@@ -170,7 +170,7 @@ Partial Public Class frmBrief
 
             If Dateiname = "" Then
             Else
-                PictureBox1.Image = System.Drawing.Image.FromFile(Dateiname)
+                PictureBox1.Image = System.Drawing.Image.FromFile(Dateiname.Replace("\", "/"))
             End If
         Catch ex As Exception
             MessageBox.Show("Fehler " & ex.Message)

@@ -430,7 +430,7 @@ Partial Public Class frmHausrat
                 For zeile As Integer = 1 To .Rows.Count - 1
                     datei = .GetData(zeile, PfadFoto) & ""
                     If datei <> "" AndAlso File.Exists(PfadFotos & datei) Then
-                        Using bild As Image = Image.FromFile(PfadFotos & datei)
+                        Using bild As Image = Image.FromFile((PfadFotos & datei).Replace("\", "/"))
                             faktor = 80 / Math.Max(bild.Width, bild.Height)
                             breite = Math.Max(1, CInt(bild.Width * faktor))
                             hoehe = Math.Max(1, CInt(bild.Height * faktor))
