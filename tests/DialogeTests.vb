@@ -114,7 +114,6 @@ Public Class DialogeTests
         SchreibeInventar("Alt.dvw", NeueZeile("Rad", "Sport", "Keller"), NeueZeile("Ski", "Sport", "Keller"))
         Dim haupt = StarteHauptfenster("Haus.ivw")
         Klicke(Of frmImpVorhandenDs)(Sub(i) i.txtDatei.Text = DatenOrdner() & "Alt.dvw", Function(i) i.btnImport)
-        haupt.mnuImpDS.Enabled = True   ' im Designer gesperrt (siehe Bericht)
         haupt.mnuImpDS.PerformClick()
         Dim datei = LeseInventar("Haus.ivw")
         Assert.Equal(3, datei.Count)
@@ -134,7 +133,6 @@ Public Class DialogeTests
                                       f.DialogResult = DialogResult.Cancel
                                       Return True
                                   End Function)
-        haupt.mnuImpCsv.Enabled = True   ' im Designer gesperrt (siehe Bericht)
         haupt.mnuImpCsv.PerformClick()
         Return haupt
     End Function

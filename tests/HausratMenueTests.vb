@@ -91,7 +91,6 @@ Public Class HausratMenueTests
                       Return True
                   End Function)
         Dim ctl As Object = GetType(frmHausrat).GetProperty(steuerelement, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(haupt)
-        ctl.Enabled = True   ' mnuImport, mnuImpCsv: im Designer gesperrt (siehe Bericht)
         ctl.PerformClick()
         Assert.NotNull(gesehen)
         If typ Is GetType(frmHilfeSchaetzwert) Then Assert.Contains("Netto", CType(gesehen, frmHilfeSchaetzwert).txtHilfe.Text)
