@@ -155,6 +155,7 @@ Partial Class frmSplash
         Me.filFiles.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.filFiles.Cursor = System.Windows.Forms.Cursors.Hand
         Me.filFiles.FormattingEnabled = True
+        Me.filFiles.ForeColor = System.Drawing.SystemColors.WindowText
         Me.filFiles.Location = New System.Drawing.Point(260, 230)
         Me.filFiles.Name = "filFiles"
         Me.filFiles.Size = New System.Drawing.Size(221, 134)
