@@ -8,7 +8,7 @@ Partial Public Class frmSonderzeichen
         Dim ansi As Encoding = Encoding.GetEncoding(1252)
         Dim zeichen As String
         For Each fam As FontFamily In FontFamily.Families
-            cboFont.Items.Add(fam.Name)
+            If Not cboFont.Items.Contains(fam.Name) Then cboFont.Items.Add(fam.Name)
         Next
         ' Ein Zeichen je Zelle: Codes 1-255 der ANSI-Codepage, nicht druckbare bleiben leer.
         For n As Integer = 1 To 255
