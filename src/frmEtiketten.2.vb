@@ -18,7 +18,12 @@ Partial Public Class frmEtiketten
         List1.Cols(Raum).Caption = frmHausrat.lblRaum.Text
         cboGruppen_Read()
         FilterLaden()
+        ' Drei gleich breite Spalten ohne feste Spalte: Spalte x trägt die Etiketten x + 1, x + 4, ...
         tabDrucken.Cols.Count = 3
+        tabDrucken.Cols.Fixed = 0
+        For i = 0 To 2
+            tabDrucken.Cols(i).Width = 240
+        Next
         tabDrucken.Rows.Count = 65
         f = "Arial"
         sf = 9
