@@ -13,4 +13,21 @@ Public Class ProgrammStartTests
         haupt.Hide()
     End Sub
 
+    ' Laden und Speichern durch List1 lässt die Datei unverändert, auch mit mehrzeiliger Anmerkung,
+    ' Tabulator und Anführungszeichen.
+    <Fact>
+    Public Sub LadenUndSpeichernLaesstDateiUnveraendert()
+        TestUmgebung.Leeren()
+        Dim sofa = NeueZeile("Sofa", "Möbel", "Wohnzimmer")
+        sofa(Anmerkung) = "Bezug ""Leinen""" & vbCrLf & "Fleck" & vbTab & "links"
+        Dim lampe = NeueZeile("Lampe", "Licht", "Flur")
+        lampe(GarDauer) = "0"   ' so schreibt das Hauptfenster eine leere Laufzeit des gezeigten Datensatzes
+        TestUmgebung.SchreibeInventar("Haus.ivw", lampe, sofa)
+        Dim vorher As Byte() = File.ReadAllBytes(DatenOrdner() & "Haus.ivw")
+        Dim haupt = TestUmgebung.StarteHauptfenster("Haus.ivw")
+        haupt.Savelist1()
+        Assert.Equal(vorher, File.ReadAllBytes(DatenOrdner() & "Haus.ivw"))
+        haupt.Hide()
+    End Sub
+
 End Class
