@@ -23,7 +23,7 @@ Partial Class frmDelDokumente
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.lblInfo = New System.Windows.Forms.Label
-        Me.lstDokumente = New System.Windows.Forms.CheckedListBox
+        Me.lstDateien = New System.Windows.Forms.CheckedListBox
         Me.btnDelAuswahl = New System.Windows.Forms.Button
         Me.btnDelAlle = New System.Windows.Forms.Button
         Me.btnAbbrechen = New System.Windows.Forms.Button
@@ -38,14 +38,14 @@ Partial Class frmDelDokumente
         Me.lblInfo.Size = New System.Drawing.Size(400, 32)
         Me.lblInfo.TabIndex = 0
         '
-        'lstDokumente
+        'lstDateien
         '
-        Me.lstDokumente.CheckOnClick = True
-        Me.lstDokumente.FormattingEnabled = True
-        Me.lstDokumente.Location = New System.Drawing.Point(15, 44)
-        Me.lstDokumente.Name = "lstDokumente"
-        Me.lstDokumente.Size = New System.Drawing.Size(397, 214)
-        Me.lstDokumente.TabIndex = 1
+        Me.lstDateien.CheckOnClick = True
+        Me.lstDateien.FormattingEnabled = True
+        Me.lstDateien.Location = New System.Drawing.Point(15, 44)
+        Me.lstDateien.Name = "lstDateien"
+        Me.lstDateien.Size = New System.Drawing.Size(397, 214)
+        Me.lstDateien.TabIndex = 1
         '
         'btnDelAuswahl
         '
@@ -90,7 +90,7 @@ Partial Class frmDelDokumente
         Me.CancelButton = Me.btnAbbrechen
         Me.ClientSize = New System.Drawing.Size(426, 312)
         Me.Controls.Add(Me.lblInfo)
-        Me.Controls.Add(Me.lstDokumente)
+        Me.Controls.Add(Me.lstDateien)
         Me.Controls.Add(Me.btnDelAuswahl)
         Me.Controls.Add(Me.btnDelAlle)
         Me.Controls.Add(Me.btnAbbrechen)
@@ -106,7 +106,7 @@ Partial Class frmDelDokumente
 
     End Sub
     Friend WithEvents lblInfo As System.Windows.Forms.Label
-    Friend WithEvents lstDokumente As System.Windows.Forms.CheckedListBox
+    Friend WithEvents lstDateien As System.Windows.Forms.CheckedListBox
     Friend WithEvents btnDelAuswahl As System.Windows.Forms.Button
     Friend WithEvents btnDelAlle As System.Windows.Forms.Button
     Friend WithEvents btnAbbrechen As System.Windows.Forms.Button

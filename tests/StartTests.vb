@@ -143,12 +143,12 @@ Public Class StartTests
                          Klicken(s.lblStart)
                      End Sub,
                      Dialog(Of frmDelDokumente)(Sub(d)
-                                                    dokumente = d.lstDokumente.Items.Cast(Of String).ToArray()
+                                                    dokumente = d.lstDateien.Items.Cast(Of String).ToArray()
                                                     d.btnDelAlle.PerformClick()
                                                 End Sub),
                      Dialog(Of frmDelBilder)(Sub(d)
-                                                 bilder = d.lstBilder.Items.Cast(Of String).ToArray()
-                                                 d.lstBilder.SetItemChecked(0, True)
+                                                 bilder = d.lstDateien.Items.Cast(Of String).ToArray()
+                                                 d.lstDateien.SetItemChecked(0, True)
                                                  d.btnDelAuswahl.PerformClick()
                                              End Sub))
         Assert.Equal({"A.ivw"}, liste)
