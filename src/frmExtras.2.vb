@@ -136,33 +136,13 @@ Partial Public Class frmExtras
 		RichTextBox1.Paste()
 	End Sub
 
-	Private Sub btnOpenLink_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenLink_1.Click
+	''' <summary>
+	''' The links 1 to 4 open like 5 to 10: the link's text goes to Process.Start.
+	''' </summary>
+	Private Sub btnOpenLink_1bis4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenLink_1.Click, btnOpenLink_2.Click, btnOpenLink_3.Click, btnOpenLink_4.Click
+		Dim link As TextBox = {txtLink_1, txtLink_2, txtLink_3, txtLink_4}(Array.IndexOf({btnOpenLink_1, btnOpenLink_2, btnOpenLink_3, btnOpenLink_4}, sender))
 		Try
-			Process.Start(txtLink_1.Text)
-		Catch ex As System.Exception
-			MessageBox.Show("Fehler beim Öffnen des Dokuments! " & ex.Message)
-		End Try
-	End Sub
-
-	Private Sub btnOpenLink_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenLink_2.Click
-		Try
-			Process.Start(txtLink_2.Text)
-		Catch ex As System.Exception
-			MessageBox.Show("Fehler beim Öffnen des Dokuments! " & ex.Message)
-		End Try
-	End Sub
-
-	Private Sub btnOpenLink_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenLink_3.Click
-		Try
-			Process.Start(txtLink_3.Text)
-		Catch ex As System.Exception
-			MessageBox.Show("Fehler beim Öffnen des Dokuments! " & ex.Message)
-		End Try
-	End Sub
-
-	Private Sub btnOpenLink_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenLink_4.Click
-		Try
-			Process.Start(txtLink_4.Text)
+			Process.Start(link.Text)
 		Catch ex As System.Exception
 			MessageBox.Show("Fehler beim Öffnen des Dokuments! " & ex.Message)
 		End Try
