@@ -450,25 +450,6 @@ Partial Public Class frmHausrat
 #End Region
 
 #Region "Zusatzfelder"
-    ''' <summary>
-    ''' Sets the extra fields and their menus for optFelderSchW, as frmHausrat_Load does.
-    ''' </summary>
-    Private Sub ZusatzfelderModus()
-        mnuAlleSchWertAus.Text = "Alle Zusatz-Felder [Schätzwert usw.] ausblenden"
-        Select Case optFelderSchW
-            Case "MwStOn"
-                MenueNettoMwSt()
-                LadeMwst()
-            Case "WaehrungOn"
-                MenueZweiteWaehrung()
-            Case "AlleOff"
-                MenueAlleschWertAus()
-                mnuAlleSchWertAus.Text = "Alle Zusatz-Felder [Schätzwert usw.] einblenden"
-            Case Else
-                MenueSchaetzwert()
-        End Select
-    End Sub
-
     Private Sub mnuSchaetzwert2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSchaetzwert2.Click
         optFelderSchW = ""
         ZusatzfelderModus()

@@ -198,22 +198,7 @@ Partial Public Class frmHausrat
 			End If
 		End If
 		LadeEinstZusatzfelder()
-		Select Case optFelderSchW
-			Case ""
-				MenueSchaetzwert()
-				mnuAlleSchWertAus.Text = "Alle Zusatz-Felder [Schätzwert usw.] ausblenden"
-			Case "MwStOn"
-				MenueNettoMwSt()
-				mnuAlleSchWertAus.Text = "Alle Zusatz-Felder [Schätzwert usw.] ausblenden"
-				LadeMwst()
-			Case "WaehrungOn"
-				MenueZweiteWaehrung()
-				mnuAlleSchWertAus.Text = "Alle Zusatz-Felder [Schätzwert usw.] ausblenden"
-			Case "AlleOff"
-				MenueAlleschWertAus()
-				' Only "AlleOff" switches the menu text to einblenden.
-				mnuAlleSchWertAus.Text = "Alle Zusatz-Felder [Schätzwert usw.] einblenden"
-		End Select
+		ZusatzfelderModus()
 		' The title uses the bare file name, because datBank gets the full path only on the next
 		' lines.
 		Me.Text = sPfad & datBank
@@ -356,6 +341,28 @@ Partial Public Class frmHausrat
 		End If
 		mnuFontSizeAuto.Checked = Not fManuell
 
+	End Sub
+	''' <summary>
+	''' Sets the extra fields and their menus for optFelderSchW (at start and when the mode or the
+	''' file changes).
+	''' </summary>
+	Private Sub ZusatzfelderModus()
+		Select Case optFelderSchW
+			Case ""
+				MenueSchaetzwert()
+				mnuAlleSchWertAus.Text = "Alle Zusatz-Felder [Schätzwert usw.] ausblenden"
+			Case "MwStOn"
+				MenueNettoMwSt()
+				mnuAlleSchWertAus.Text = "Alle Zusatz-Felder [Schätzwert usw.] ausblenden"
+				LadeMwst()
+			Case "WaehrungOn"
+				MenueZweiteWaehrung()
+				mnuAlleSchWertAus.Text = "Alle Zusatz-Felder [Schätzwert usw.] ausblenden"
+			Case "AlleOff"
+				MenueAlleschWertAus()
+				' Only "AlleOff" switches the menu text to einblenden.
+				mnuAlleSchWertAus.Text = "Alle Zusatz-Felder [Schätzwert usw.] einblenden"
+		End Select
 	End Sub
 	Private Sub NewDVW()
 		Dim cmdT As String
