@@ -8,6 +8,8 @@ RUNNER="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tool
 # Die Tests leeren den Datenordner: sie laufen mit einem eigenen, leeren HOME.
 export HOME="$(mktemp -d)"
 export LANG=de_DE.UTF-8 MONO_IOMAP=all
+# Stand-ins für Windows-Programme, die das Programm startet (explorer, rundll32.exe, Taskmgr.exe).
+export PATH="$PWD/stubs:$PATH"
 RUN=(mono "$RUNNER" tests/bin/Debug/net48/Hausratverwaltung.Tests.dll -noshadow -parallel none -xml "$HOME/ergebnis.xml" "$@")
 status=0
 if [ -z "$DISPLAY" ]; then xvfb-run -a -s "-screen 0 1280x1024x24" "${RUN[@]}" || status=$?; else "${RUN[@]}" || status=$?; fi

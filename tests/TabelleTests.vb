@@ -138,6 +138,15 @@ Public Class TabelleTests
         Assert.Contains("Fernseher", zeilen(1))
     End Sub
 
+    ' Nach dem Excel-Export startet die Tabelle "explorer" (Stand-in in stubs/) und läuft weiter.
+    <Fact>
+    Public Sub Export_Excel_schreibt_Datei_und_zeigt_sie()
+        Dim haupt = Starten()
+        Dim datei = Path.Combine(DatenOrdner(), "Export.xlsx")
+        InTabelle(haupt, Sub(t) t.mnuExcel7.PerformClick(), Speichern(datei))
+        Assert.Equal("PK", Encoding.ASCII.GetString(File.ReadAllBytes(datei), 0, 2))
+    End Sub
+
     <Fact>
     Public Sub Export_Filter_Raum_in_neue_Datenbank()
         Dim haupt = Starten()
