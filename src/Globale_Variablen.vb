@@ -174,6 +174,16 @@ Public Module Globale_Variablen
         End If
     End Sub
 
+    ' Die Meldung der Demo-Version, wenn ein Datenbestand 5 Datensätze erreicht hat (wie in NewDVW).
+    Public Sub DemoGrenzeMelden()
+        MessageBox.Show("In der DEMO - Version können maximal 5 Datensätze angelegt werden!" & vbCrLf & _
+                        "In der Vollversion ist die Anzahl der Datensätze unbeschränkt", _
+                        "Einschränkung DEMO - Version", MessageBoxButtons.OK, _
+                        MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
+                        MessageBoxOptions.DefaultDesktopOnly, False)
+        frmInfo.ShowDialog()
+    End Sub
+
     ' Ganze Tage von heute bis zum Datum.
     Public Function ExactDays(ByVal ende As Date) As Integer
         Return (ende.Date - Date.Today).Days

@@ -21,7 +21,7 @@ Partial Public Class frmBrief
     Private Sub frmBrief_Load(sender As Object, e As EventArgs) Handles Me.Load
         pOptionen = PfadADR & "Optionen"
         Directory.CreateDirectory(pOptionen)
-        PfadAdrVers = PfadUser & "DatenVersicherung.dat"
+        PfadAdrVers = PfadADR & "DatenVersicherung.dat"
         PosTABLesen()
         xBenutzer = "1"
         mnuBenutzer1.Checked = True

@@ -190,7 +190,7 @@ Partial Public Class frmExtras
 	End Sub
 
 	''' <summary>
-	''' PfadUser\DatenVersicherung.dat holds txtVers_1..13 in this order, written with WriteLine, so
+	''' PfadADR\DatenVersicherung.dat holds txtVers_1..13 in this order, written with WriteLine, so
 	''' that frmBrief's LoadAdrVers reads them back with Input.
 	''' </summary>
 	Private Function VersFelder() As TextBox()
@@ -200,7 +200,7 @@ Partial Public Class frmExtras
 	Private Sub VersSpeichern()
 		Dim nr As Integer = FreeFile()
 		Try
-			FileOpen(nr, PfadUser & "DatenVersicherung.dat", OpenMode.Output)
+			FileOpen(nr, PfadADR & "DatenVersicherung.dat", OpenMode.Output)
 			For Each feld As TextBox In VersFelder()
 				WriteLine(nr, feld.Text)
 			Next
@@ -215,9 +215,9 @@ Partial Public Class frmExtras
 	Private Sub VersLaden()
 		Dim nr As Integer = FreeFile()
 		Dim s As String = ""
-		If Not File.Exists(PfadUser & "DatenVersicherung.dat") Then Exit Sub
+		If Not File.Exists(PfadADR & "DatenVersicherung.dat") Then Exit Sub
 		Try
-			FileOpen(nr, PfadUser & "DatenVersicherung.dat", OpenMode.Input)
+			FileOpen(nr, PfadADR & "DatenVersicherung.dat", OpenMode.Input)
 			For Each feld As TextBox In VersFelder()
 				Input(nr, s)
 				feld.Text = s

@@ -514,12 +514,7 @@ Partial Public Class frmHausrat
 
         If alt <= 0 Then Exit Sub
         If List1.Rows.Count > 5 Then
-            MessageBox.Show("In der DEMO - Version können maximal 5 Datensätze angelegt werden!" & vbCrLf & _
-                            "In der Vollversion ist die Anzahl der Datensätze unbeschränkt", _
-                            "Einschränkung DEMO - Version", MessageBoxButtons.OK, _
-                            MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
-                            MessageBoxOptions.DefaultDesktopOnly, False)
-            frmInfo.ShowDialog()
+            DemoGrenzeMelden()
             Exit Sub
         End If
 

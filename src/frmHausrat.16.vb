@@ -21,6 +21,8 @@ Partial Public Class frmHausrat
         frmSplash.Dispose()
         DeAkt = False
         frmSplash.ShowDialog()
+        ' Mono leaves this window disabled after the start window is hidden.
+        Me.Enabled = True
         ' GoStart hides the window after setting datBank and db; closing it sets DeAkt.
         If DeAkt = True Then
             DeAkt = False

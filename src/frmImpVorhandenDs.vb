@@ -31,12 +31,7 @@ Public Class frmImpVorhandenDs
             For i = 1 To List1.Rows.Count - 1
                 ' Rows.Count zählt die Kopfzeile mit: 6 heißt, 5 Datensätze sind schon da.
                 If .Rows.Count > 5 Then
-                    MessageBox.Show("In der DEMO - Version können maximal 5 Datensätze angelegt werden!" & vbCrLf & _
-                                    "In der Vollversion ist die Anzahl der Datensätze unbeschränkt", _
-                                    "Einschränkung DEMO - Version", MessageBoxButtons.OK, _
-                                    MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
-                                    MessageBoxOptions.DefaultDesktopOnly, False)
-                    frmInfo.ShowDialog()
+                    DemoGrenzeMelden()
                     Exit For
                 End If
                 .Rows.Count = .Rows.Count + 1

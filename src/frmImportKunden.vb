@@ -10,7 +10,7 @@ Public Class frmImportKunden
 
     Private Sub btnDatei_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDatei.Click
         Dim UserFile As Integer
-        Dim Filename As String = PfadUser & "oldPfad.dat"
+        Dim Filename As String = PfadADR & "oldPfad.dat"
 
         ' Der zuletzt benutzte Ordner steht als eine Zeichenkette in oldPfad.dat (wie frmSeperator sie liest).
         If File.Exists(Filename) Then
@@ -90,12 +90,7 @@ Public Class frmImportKunden
                     End If
                     ' Rows.Count zählt die Kopfzeile mit: 6 heißt, 5 Datensätze sind schon da.
                     If .Rows.Count > 5 Then
-                        MessageBox.Show("In der DEMO - Version können maximal 5 Datensätze angelegt werden!" & vbCrLf & _
-                                        "In der Vollversion ist die Anzahl der Datensätze unbeschränkt", _
-                                        "Einschränkung DEMO - Version", MessageBoxButtons.OK, _
-                                        MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
-                                        MessageBoxOptions.DefaultDesktopOnly, False)
-                        frmInfo.ShowDialog()
+                        DemoGrenzeMelden()
                         Exit While
                     End If
                     .Rows.Count = .Rows.Count + 1

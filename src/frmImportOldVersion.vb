@@ -3,7 +3,8 @@ Imports System.IO
 ''' <summary>
 ''' "Daten aus Vorgängerversion importieren": copies the inventory files of an old version (one
 ''' chosen *.dat file, or all *.dat/*.ivw/*.dvw files of a chosen folder) into PfadUser, and the
-''' Fotos and Dokumente folders beside them into PfadFotos and PfadDokumente.
+''' Fotos and Dokumente folders beside them into PfadFotos and PfadDokumente. The demo version
+''' keeps at most 5 records of each file.
 ''' </summary>
 Public Class frmImportOldVersion
 
@@ -44,6 +45,7 @@ Public Class frmImportOldVersion
                     If MessageBox.Show("Die Datenbank  " & Path.GetFileName(datei) & "  ist bereits vorhanden." & vbCrLf & "Soll sie überschrieben werden?", "Daten importieren", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Continue For
                 End If
                 File.Copy(datei, ziel, True)
+                DemoGrenze(ziel)
                 anzahl += 1
             Next
             If Directory.Exists(Path.Combine(ordner, "Fotos")) Then My.Computer.FileSystem.CopyDirectory(Path.Combine(ordner, "Fotos"), PfadFotos, True)
@@ -55,5 +57,15 @@ Public Class frmImportOldVersion
 
         MessageBox.Show(CStr(anzahl) & "  Datenbank(en) wurden importiert.", "Daten importieren", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.DialogResult = DialogResult.OK
+    End Sub
+
+    ' Demo-Version: eine importierte Datenbank behält ihre ersten 5 Datensätze (Zeile 0 ist die Kopfzeile).
+    Private Sub DemoGrenze(ByVal datei As String)
+        Dim liste As New C1.Win.C1FlexGrid.C1FlexGrid
+        liste.LoadGrid(datei, C1.Win.C1FlexGrid.FileFormatEnum.TextTab, C1.Win.C1FlexGrid.FileFlags.AsDisplayed, System.Text.Encoding.Unicode)
+        If liste.Rows.Count <= 6 Then Exit Sub
+        liste.Rows.Count = 6
+        liste.SaveGrid(datei, C1.Win.C1FlexGrid.FileFormatEnum.TextTab, C1.Win.C1FlexGrid.FileFlags.AsDisplayed, System.Text.Encoding.Unicode)
+        DemoGrenzeMelden()
     End Sub
 End Class

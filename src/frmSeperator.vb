@@ -8,7 +8,7 @@ Public Class frmSeperator
 
     Private Sub btnImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImport.Click
         Dim UserFile As Integer
-        Dim Filename As String = Globale_Variablen.PfadUser & "oldPfad.dat"
+        Dim Filename As String = Globale_Variablen.PfadADR & "oldPfad.dat"
 
         Label1.Visible = True
         Try

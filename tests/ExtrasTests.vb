@@ -125,6 +125,7 @@ Public Class ExtrasTests
                                                  End Sub))
         h.mnuBrief.PerformClick()
         Assert.Equal("Zeile 1" & vbCrLf & "Zeile 2", anmerkung)
+        Assert.Empty(Directory.GetFiles(DatenOrdner(), "*.dat"))
         Assert.Equal("Muster Versicherung AG|12345|Musterstadt|Hauptstraße 1|Versicherungs-Nr.: HR-4711", brief)
     End Sub
 

@@ -218,6 +218,7 @@ Public Class HausratMenueTests
         Assert.Equal("dvw", db)
         Assert.Equal(3, haupt.List1.Rows.Count)
         Assert.Equal("Rad", haupt.txtBeschreibung.Text)
+        Assert.True(haupt.Enabled)
         Assert.False(haupt.mnuDiagrKat.Visible)
         Assert.Equal(1, LeseInventar("Haus.ivw").Count)
         haupt.Hide()

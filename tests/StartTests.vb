@@ -254,6 +254,7 @@ Public Class StartTests
         Directory.Delete(Stick, True)
     End Sub
 
+    ' Eine alte Datei mit 7 Datensätzen kommt in der Demo-Version mit 5 an, eine mit einem ganz.
     <Fact>
     Public Sub ImportAusVorgaengerversion()
         Leeren()
@@ -263,6 +264,8 @@ Public Class StartTests
         Directory.CreateDirectory(alt & "Fotos")
         File.Copy(Daten("Haus.ivw"), alt & "Alt.dat")
         File.WriteAllText(alt & "Fotos/x.jpg", "x")
+        SchreibeInventar("Gross.dat", Enumerable.Range(1, 7).Select(Function(i) NeueZeile("D" & i, "K", "R")).ToArray())
+        File.Move(Daten("Gross.dat"), alt & "Gross.dat")
         Dim liste As String() = Nothing
         Startfenster(Sub(s)
                          s.mnuImport.PerformClick()
@@ -273,10 +276,13 @@ Public Class StartTests
                      Dialog(Of frmImportOldVersion)(Sub(i)
                                                         i.txtQuelle.Text = alt
                                                         i.btnImport.PerformClick()
-                                                    End Sub))
-        Assert.Equal({"Alt.dat", "Haus.ivw"}, liste)
+                                                    End Sub),
+                     Dialog(Of frmInfo)(Sub(i) i.Close()))
+        Assert.Equal({"Alt.dat", "Gross.dat", "Haus.ivw"}, liste)
         Assert.True(File.Exists(Daten("Fotos/x.jpg")))
         Assert.Equal("Sofa", LeseInventar("Alt.dat")(0)(Beschreibung))
+        Assert.Equal({"D1", "D2", "D3", "D4", "D5"}, LeseInventar("Gross.dat").Select(Function(z) z(Beschreibung)))
+        Assert.Contains(Meldungen, Function(m) m.Contains("DEMO - Version"))
     End Sub
 
 End Class
