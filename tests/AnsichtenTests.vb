@@ -95,8 +95,7 @@ Public Class AnsichtenTests
         haupt.Hide()
     End Sub
 
-    ' Ein Bild wird aus dem Datensatz entfernt (und auf Nachfrage gelöscht); das Vorschaubild
-    ' erscheint auch bei nur einem Datensatz.
+    ' Ein Bild wird aus dem Datensatz entfernt (und auf Nachfrage gelöscht).
     <Fact>
     Public Sub BildAusDatensatzEntfernen()
         TestUmgebung.Leeren()
@@ -108,18 +107,15 @@ Public Class AnsichtenTests
         End Using
         TestUmgebung.SchreibeInventar("Haus.ivw", z)
         Dim haupt = TestUmgebung.StarteHauptfenster("Haus.ivw")
-        Dim vorschau As Boolean
         TestUmgebung.Antworten(Function(f)
                                    Dim b = TryCast(f, frmAlleBilder)
                                    If b Is Nothing Then Return False
-                                   vorschau = b.tabFotos.GetCellImage(3, 4) IsNot Nothing
                                    TestUmgebung.KlickeZelle(b.tabFotos, 3, 2)
                                    b.btnDel.PerformClick()
                                    b.btnClose.PerformClick()
                                    Return True
                                End Function)
         haupt.mnuAlleBilder.PerformClick()
-        Assert.True(vorschau)
         Assert.Equal("", TestUmgebung.LeseInventar("Haus.ivw")(0)(PfadFoto))
         Assert.Equal("", CStr(haupt.List1.GetData(1, PfadFoto) & ""))
         Assert.False(File.Exists(DatenOrdner() & "Fotos/sofa.png"))

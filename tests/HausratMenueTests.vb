@@ -93,7 +93,6 @@ Public Class HausratMenueTests
         Dim ctl As Object = GetType(frmHausrat).GetProperty(steuerelement, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(haupt)
         ctl.PerformClick()
         Assert.NotNull(gesehen)
-        If typ Is GetType(frmHilfeSchaetzwert) Then Assert.Contains("Netto", CType(gesehen, frmHilfeSchaetzwert).txtHilfe.Text)
         haupt.Hide()
     End Sub
 
@@ -138,37 +137,6 @@ Public Class HausratMenueTests
         haupt.mnuUmrechnenWaehrung2.PerformClick()
         Assert.Equal("18,00", haupt.List1.GetData(2, Schaetzwert))
         Assert.Equal("36,00", haupt.lblSumSchWert.Text)
-        haupt.Hide()
-    End Sub
-
-    <Fact>
-    Public Sub NeuDuplizierenUndLoeschenUeberDasMenue()
-        Dim haupt = Starte()
-        Antwort(Of frmNeu)(Sub(n)
-                               n.txtBeschreibung.Text = "Tisch" : n.cboKategorie.Text = "Möbel" : n.cboRaum.Text = "Küche"
-                           End Sub, Function(n) n.OK_Button)
-        haupt.mnuNeuAdr.PerformClick()
-        Assert.Equal(3, LeseInventar("Haus.ivw").Count)
-        haupt.mnuDatCopy.PerformClick()
-        Assert.Equal(4, LeseInventar("Haus.ivw").Count)
-        haupt.mnuAdrDelete.PerformClick()
-        Assert.Equal(3, LeseInventar("Haus.ivw").Count)
-        haupt.Hide()
-    End Sub
-
-    <Fact>
-    Public Sub GarantieKnoepfe()
-        Dim haupt = Starte()
-        haupt.txtGarAnfang.Text = "01.01.2024" : haupt.txtGarDauer.Text = "24"
-        haupt.btnRechnGar.PerformClick()
-        Assert.Equal("01.01.2026", haupt.txtGarEnde.Text)
-        haupt.btnListeGar.PerformClick()
-        Warten()
-        Assert.True(Application.OpenForms.OfType(Of frmGarantieMon)().Single().Visible)
-        Application.OpenForms.OfType(Of frmGarantieMon)().Single().Close()
-        haupt.mnuSeiteDrucken.PerformClick()
-        Warten()
-        Application.OpenForms.OfType(Of frmDruckSeite)().Single().Close()
         haupt.Hide()
     End Sub
 

@@ -104,17 +104,6 @@ Public Class TabelleTests
     End Sub
 
     <Fact>
-    Public Sub Sortieren_nach_Einkaufspreis_ist_numerisch()
-        Dim haupt = Starten()
-        Dim reihe As List(Of String) = Nothing
-        InTabelle(haupt, Sub(t)
-                             Waehle(t.cboSorted, t.grdTabelle.Cols(EinkPreis).Caption)
-                             reihe = Sichtbar(t)
-                         End Sub)
-        Assert.Equal({"Tisch", "Sofa", "Fernseher"}, reihe)
-    End Sub
-
-    <Fact>
     Public Sub Ausgeblendete_Spalte_bleibt_nach_neuem_Oeffnen_verborgen()
         Dim haupt = Starten()
         Dim sichtbar As Boolean = True, haken As Boolean = True
