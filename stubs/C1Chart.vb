@@ -2,7 +2,6 @@
 ' keeps the type and member names the program calls and draws itself with GDI+: one bar or pie slice
 ' per series, header, legend, value labels, outlines, colour schemes and a plain 3D look. Copy to the
 ' clipboard, save as image, page setup, printing and a property dialog go through WinForms.
-' See c1-api.md §1.10-1.11 and §2.20 for what the callers rely on.
 Imports System.Collections
 Imports System.Collections.Generic
 Imports System.ComponentModel
@@ -455,7 +454,7 @@ Namespace C1.Win.C1Chart
       Dim f = LabelFont(), angle = LabelAngle()
       For Each lab In _labels.LabelsCollection.Items
         Dim sp As Spot, am = lab.AttachMethodData
-        If Not lab.Visible OrElse String.IsNullOrEmpty(lab.Text) OrElse lab.AttachMethod <> AttachMethodEnum.DataIndex Then Continue For
+        If Not lab.Visible OrElse String.IsNullOrEmpty(lab.Text) Then Continue For
         If am.GroupIndex <> 0 OrElse Not spots.TryGetValue(New Point(am.SeriesIndex, am.PointIndex), sp) Then Continue For
         Dim dx = sp.Dx, dy = sp.Dy, off As Single = lab.Offset
         Select Case lab.Compass
@@ -606,7 +605,7 @@ Namespace C1.Win.C1Chart
     Public Property Text As String = ""
     ''' <summary>Draws a line from the attach point to the label.</summary>
     Public Property Connected As Boolean
-    ''' <summary>Only DataIndex labels are drawn.</summary>
+    ''' <summary>Stored only: labels are attached by DataIndex.</summary>
     Public Property AttachMethod As AttachMethodEnum
     Public ReadOnly Property AttachMethodData As New AttachMethodData
   End Class
@@ -707,12 +706,9 @@ Namespace C1.Win.C1Chart
     Auto
   End Enum
   Public Enum AttachMethodEnum
-    Coordinate
-    DataCoordinate
     DataIndex
   End Enum
   Public Enum AnnotationMethodEnum
-    Values
     ValueLabels
   End Enum
   Public Enum ShadingEnum

@@ -1,8 +1,8 @@
 ' Stand-in for the commercial grid control C1FlexGrid: a self-painting WinForms grid that keeps
 ' rows and columns of typed cells (row 0 / column 0 fixed), loads and saves tab-separated text,
 ' writes Excel files, sorts, sums, finds, paints with cell styles and images, selects rows in
-' ListBox mode, resizes columns and prints through System.Drawing.Printing. Only the members that
-' src/ uses are here, with the behaviour the callers rely on (see shared/notes/c1-api.md).
+' ListBox mode, resizes columns and prints through System.Drawing.Printing. Its public members are
+' those src/ uses, with the behaviour the callers rely on.
 Option Strict Off
 Imports System.Collections
 Imports System.Collections.Generic
@@ -87,14 +87,9 @@ Namespace C1.Win.C1FlexGrid
     Public Event AfterSort As SortColEventHandler
     ''' <summary>Raised whenever Row (the cursor row) changes: by mouse, keys, code, loading, sorting or removing rows.</summary>
     Public Event RowColChange As EventHandler
-    ''' <summary>Raised after the selection was changed by mouse, keys, Row/RowSel/Select or loading.</summary>
-    Public Event SelChange As EventHandler
 
     Protected Overridable Sub OnRowColChange(e As EventArgs)
       RaiseEvent RowColChange(Me, e)
-    End Sub
-    Protected Overridable Sub OnSelChange(e As EventArgs)
-      RaiseEvent SelChange(Me, e)
     End Sub
 
     ' ---------------- simple properties ----------------
@@ -119,7 +114,7 @@ Namespace C1.Win.C1FlexGrid
       End Set
     End Property
 
-    ''' <summary>Designer string "cols,fixedCols,...,Columns:i{Width:w;Caption:"..";}\t...": the two counts and per-column Width/Caption/Visible are applied.</summary>
+    ''' <summary>Designer string "cols,fixedCols,...,Columns:i{Width:w;}\t...": the two counts and per-column Width are applied.</summary>
     Public Property ColumnInfo As String
       Get
         Return _columnInfo
@@ -141,11 +136,7 @@ Namespace C1.Win.C1FlexGrid
             Dim q = kv.IndexOf(":"c)
             If q < 0 Then Continue For
             Dim k = kv.Substring(0, q).Trim, v = kv.Substring(q + 1).Trim
-            Select Case k
-              Case "Width" : If Integer.TryParse(v, n) Then _cols(c).Width = n
-              Case "Caption" : _cols(c).Caption = v.Trim(""""c)
-              Case "Visible" : _cols(c).Visible = Not v.Equals("False", StringComparison.OrdinalIgnoreCase)
-            End Select
+            If k = "Width" AndAlso Integer.TryParse(v, n) Then _cols(c).Width = n
           Next
         Next
       End Set
@@ -237,15 +228,6 @@ Namespace C1.Win.C1FlexGrid
         Notify(_row)
       End Set
     End Property
-    ''' <summary>Cursor column.</summary>
-    Public Property Col As Integer
-      Get
-        Return _col
-      End Get
-      Set(value As Integer)
-        If value >= -1 AndAlso value < _cols.Count Then _col = value : ShowCol(value) : Repaint()
-      End Set
-    End Property
     ''' <summary>First scrollable row shown; setting it scrolls.</summary>
     Public Property TopRow As Integer
       Get
@@ -310,7 +292,6 @@ Namespace C1.Win.C1FlexGrid
     Private Sub Notify(oldRow As Integer)
       Repaint()
       If oldRow <> _row Then OnRowColChange(EventArgs.Empty)
-      OnSelChange(EventArgs.Empty)
     End Sub
 
     ' ---------------- data ----------------
@@ -327,12 +308,6 @@ Namespace C1.Win.C1FlexGrid
       Repaint()
       Return True
     End Function
-    ''' <summary>The cell as displayed (Column.Format applied).</summary>
-    Public Function GetDataDisplay(row As Integer, col As Integer) As String
-      If row < 0 OrElse row >= _rows.Count OrElse col < 0 OrElse col >= _cols.Count Then Return ""
-      Return CellText(row, col)
-    End Function
-
     Friend Function CellText(r As Integer, c As Integer) As String
       Dim v = _rows.List(r).GetCell(c)
       If r < _rows.Fixed Then Return If(v Is Nothing, "", Convert.ToString(v, CultureInfo.CurrentCulture))
@@ -385,16 +360,7 @@ Namespace C1.Win.C1FlexGrid
         Case TypeCode.DateTime
           Dim d As Date
           If Date.TryParse(s, ci, DateTimeStyles.None, d) Then Return d
-        Case TypeCode.Boolean
-          Select Case s.ToLowerInvariant()
-            Case "true", "wahr", "1", "ja", "-1" : Return True
-            Case "false", "falsch", "0", "nein" : Return False
-          End Select
-        Case TypeCode.Double, TypeCode.Single
-          Dim d As Double
-          If Double.TryParse(s, NumberStyles.Any, ci, d) Then Return Convert.ChangeType(d, t, ci)
-        Case TypeCode.Decimal, TypeCode.Byte, TypeCode.SByte, TypeCode.Int16, TypeCode.UInt16, TypeCode.Int32,
-             TypeCode.UInt32, TypeCode.Int64, TypeCode.UInt64
+        Case TypeCode.Decimal, TypeCode.Int32
           Dim d As Decimal
           If Decimal.TryParse(s, NumberStyles.Any, ci, d) Then
             If t Is GetType(Decimal) Then Return d
@@ -427,10 +393,6 @@ Namespace C1.Win.C1FlexGrid
       _rows.List(row).SetImage(col, img)
       Repaint()
     End Sub
-    Public Function GetCellImage(row As Integer, col As Integer) As Image
-      If row < 0 OrElse row >= _rows.Count OrElse col < 0 Then Return Nothing
-      Return _rows.List(row).GetImage(col)
-    End Function
 
     Public Function GetCellRange(row As Integer, col As Integer) As CellRange
       Return GetCellRange(row, col, row, col)
@@ -446,7 +408,7 @@ Namespace C1.Win.C1FlexGrid
     Friend Function RangeStyle(rg As CellRange) As CellStyle
       Dim r1 = Math.Max(0, rg.r1), r2 = Math.Min(_rows.Count - 1, rg.r2)
       Dim c1 = Math.Max(0, rg.c1), c2 = Math.Min(_cols.Count - 1, rg.c2)
-      If r1 > r2 OrElse c1 > c2 Then Return New CellStyle(Nothing, "")
+      If r1 > r2 OrElse c1 > c2 Then Return New CellStyle(Nothing)
       Dim first = _rows.List(r1).GetStyle(c1), same = first IsNot Nothing
       For r = r1 To r2
         For c = c1 To c2
@@ -454,7 +416,7 @@ Namespace C1.Win.C1FlexGrid
         Next
       Next
       If same Then Return first
-      Dim st = If(first Is Nothing, New CellStyle(Me, ""), first.Clone())
+      Dim st = If(first Is Nothing, New CellStyle(Me), first.Clone())
       For r = r1 To r2
         For c = c1 To c2
           _rows.List(r).SetStyle(c, st)
@@ -515,9 +477,6 @@ Namespace C1.Win.C1FlexGrid
       End If
       LayoutChanged()
     End Sub
-    Public Sub AddItem(item As String)
-      AddItem(item, _rows.Count)
-    End Sub
 
     ''' <summary>Removes the row; later rows move up.</summary>
     Public Sub RemoveItem(row As Integer)
@@ -528,18 +487,12 @@ Namespace C1.Win.C1FlexGrid
       FixCursorAfterRemove(row)
       LayoutChanged()
     End Sub
-    Public Sub RemoveItem()
-      RemoveItem(_rows.Count - 1)
-    End Sub
 
     ''' <summary>Clears contents, cell styles and images of all cells and resets row heights.</summary>
     Public Sub Clear()
-      Clear(ClearFlags.All)
-    End Sub
-    Public Sub Clear(flags As ClearFlags)
       For Each r In _rows.List
-        r.ClearCells(flags)
-        If (flags And ClearFlags.Style) <> 0 Then r.Height = -1
+        r.ClearCells()
+        r.Height = -1
       Next
       LayoutChanged()
     End Sub
@@ -547,12 +500,8 @@ Namespace C1.Win.C1FlexGrid
     ' ---------------- sort / aggregate / find ----------------
     ''' <summary>Stable typed sort of the scrollable rows (numbers and dates by value, text case-insensitive, empty first).</summary>
     Public Sub Sort(flags As SortFlags, col As Integer)
-      Sort(flags, col, col)
-    End Sub
-    Public Sub Sort(flags As SortFlags, col1 As Integer, col2 As Integer)
       Dim f = _rows.Fixed, n = _rows.Count - f
-      If n < 2 OrElse col1 < 0 OrElse col1 >= _cols.Count Then Return
-      col2 = Math.Min(Math.Max(col1, col2), _cols.Count - 1)
+      If n < 2 OrElse col < 0 OrElse col >= _cols.Count Then Return
       Dim desc = (flags And SortFlags.Descending) <> 0
       Dim cur As GRow = If(_row >= f AndAlso _row < _rows.Count, _rows.List(_row), Nothing)
       ' a onlyCur selection on the cursor row stays on the cursor index; other selections move with their rows
@@ -563,11 +512,7 @@ Namespace C1.Win.C1FlexGrid
         keys(i) = i
       Next
       Array.Sort(keys, Function(a, b)
-                         Dim res = 0
-                         For c = col1 To col2
-                           res = CompareValues(part(a).GetCell(c), part(b).GetCell(c))
-                           If res <> 0 Then Exit For
-                         Next
+                         Dim res = CompareValues(part(a).GetCell(col), part(b).GetCell(col))
                          If desc Then res = -res
                          Return If(res <> 0, res, a.CompareTo(b))
                        End Function)
@@ -597,7 +542,6 @@ Namespace C1.Win.C1FlexGrid
         Return Convert.ToDouble(x).CompareTo(Convert.ToDouble(y))
       End If
       If TypeOf x Is Date AndAlso TypeOf y Is Date Then Return Date.Compare(x, y)
-      If TypeOf x Is Boolean AndAlso TypeOf y Is Boolean Then Return CBool(x).CompareTo(CBool(y))
       If IsNumber(x) <> IsNumber(y) Then Return If(IsNumber(x), -1, 1)
       Return String.Compare(Convert.ToString(x, CultureInfo.CurrentCulture), Convert.ToString(y, CultureInfo.CurrentCulture),
                             StringComparison.CurrentCultureIgnoreCase)
@@ -606,12 +550,11 @@ Namespace C1.Win.C1FlexGrid
     Public Function Aggregate(fn As AggregateEnum, r1 As Integer, c1 As Integer, r2 As Integer, c2 As Integer) As Double
       Return Aggregate(fn, r1, c1, r2, c2, AggregateFlags.None)
     End Function
-    ''' <summary>Sum/Average/Max/Min of the numeric cells (text parsed with the current culture, e.g. "1.234,56 €"); Count = non-empty cells. ExcludeHidden skips hidden rows.</summary>
+    ''' <summary>Sum of the numeric cells (text parsed with the current culture, e.g. "1.234,56 €"); Count = non-empty cells. ExcludeHidden skips hidden rows.</summary>
     Public Function Aggregate(fn As AggregateEnum, r1 As Integer, c1 As Integer, r2 As Integer, c2 As Integer, flags As AggregateFlags) As Double
       Dim ra = Math.Max(0, Math.Min(r1, r2)), rb = Math.Min(_rows.Count - 1, Math.Max(r1, r2))
       Dim ca = Math.Max(0, Math.Min(c1, c2)), cb = Math.Min(_cols.Count - 1, Math.Max(c1, c2))
-      Dim sum, mx, mn, d As Double, n, cnt As Integer
-      mx = Double.MinValue : mn = Double.MaxValue
+      Dim sum, d As Double, cnt As Integer
       For r = ra To rb
         Dim row = _rows.List(r)
         If (flags And AggregateFlags.ExcludeHidden) <> 0 AndAlso Not row.Visible Then Continue For
@@ -619,19 +562,10 @@ Namespace C1.Win.C1FlexGrid
           Dim v = row.GetCell(c)
           If v Is Nothing OrElse (TypeOf v Is String AndAlso CStr(v) = "") Then Continue For
           cnt += 1
-          If TryNumber(v, d) Then
-            sum += d : n += 1
-            mx = Math.Max(mx, d) : mn = Math.Min(mn, d)
-          End If
+          If TryNumber(v, d) Then sum += d
         Next
       Next
-      Select Case fn
-        Case AggregateEnum.Count : Return cnt
-        Case AggregateEnum.Average : Return If(n > 0, sum / n, 0)
-        Case AggregateEnum.Max : Return If(n > 0, mx, 0)
-        Case AggregateEnum.Min : Return If(n > 0, mn, 0)
-        Case Else : Return sum
-      End Select
+      Return If(fn = AggregateEnum.Count, cnt, sum)
     End Function
 
     ''' <summary>First row from rowStart whose displayed text in col equals (fullMatch) or starts with s; with wrap the search goes on from the first scrollable row. -1 if none.</summary>
@@ -706,22 +640,19 @@ Namespace C1.Win.C1FlexGrid
     End Sub
 
     ' ---------------- files ----------------
-    ''' <summary>TextTab/TextComma: one line per scrollable row, fields = columns from Cols.Fixed (all rows/cols with IncludeFixedCells); fields holding the separator, a quote or a line break are quoted CSV-style. Rows.Count becomes fixed + lines, Cols.Count grows to fit. Excel is not read.</summary>
+    ''' <summary>Tab-separated text: one line per scrollable row, fields = columns from Cols.Fixed; fields holding a tab, a quote or a line break are quoted CSV-style. Rows.Count becomes fixed + lines, Cols.Count grows to fit.</summary>
     Public Sub LoadGrid(fileName As String, format As FileFormatEnum, flags As FileFlags, encoding As Encoding)
-      If format = FileFormatEnum.Excel Then Throw New NotSupportedException("LoadGrid: Excel files are not supported")
       Dim text As String
       Using sr As New StreamReader(fileName, If(encoding, System.Text.Encoding.Default), True)
         text = sr.ReadToEnd()
       End Using
-      Dim recs = ParseText(text, If(format = FileFormatEnum.TextComma, ","c, ControlChars.Tab))
-      Dim incl = (flags And FileFlags.IncludeFixedCells) <> 0
-      Dim r0 = If(incl, 0, _rows.Fixed), c0 = If(incl, 0, _cols.Fixed)
+      Dim recs = ParseText(text, ControlChars.Tab)
+      Dim r0 = _rows.Fixed, c0 = _cols.Fixed
       Dim maxF = 0
       For Each rec In recs
         maxF = Math.Max(maxF, rec.Count)
       Next
       If c0 + maxF > _cols.Count Then _cols.Count = c0 + maxF
-      Dim fixedN = _rows.Fixed, old = _row
       _rows.List.RemoveRange(r0, _rows.List.Count - r0)
       For j = 0 To recs.Count - 1
         Dim r As New GRow(Me, r0 + j)
@@ -729,16 +660,14 @@ Namespace C1.Win.C1FlexGrid
         For c = c0 To _cols.Count - 1
           Dim k = c - c0
           Dim v As Object = If(k < recs(j).Count, recs(j)(k), "")
-          r.SetCell(c, If(r0 + j >= fixedN, Coerce(v, _cols.List(c).DataType), v))
+          r.SetCell(c, Coerce(v, _cols.List(c).DataType))
         Next
       Next
-      If _rows.List.Count < fixedN Then SetRowCount(fixedN)
       _topPos = 0
-      _row = If(_rows.Count > fixedN, fixedN, -1) : _rowSel = _row : _anchor = _row
+      _row = If(_rows.Count > r0, r0, -1) : _rowSel = _row : _anchor = _row
       If _row >= 0 Then _rows.List(_row).SetSel(True)
       LayoutChanged()
       OnRowColChange(EventArgs.Empty) ' the record under the cursor is new even if the index is the same
-      OnSelChange(EventArgs.Empty)
     End Sub
 
     Friend Shared Function ParseText(text As String, sep As Char) As List(Of List(Of String))
@@ -836,12 +765,6 @@ Namespace C1.Win.C1FlexGrid
     Public Function PrintGrid(docName As String, flags As PrintGridFlags, header As String, footer As String) As Boolean
       Return PrintParameters.Run(docName, flags, header, footer)
     End Function
-    Public Function PrintGrid(docName As String, flags As PrintGridFlags) As Boolean
-      Return PrintGrid(docName, flags, "", "")
-    End Function
-    Public Function PrintGrid(docName As String) As Boolean
-      Return PrintGrid(docName, PrintGridFlags.None, "", "")
-    End Function
 
     ' ---------------- styles ----------------
     Friend Class RStyle
@@ -872,10 +795,9 @@ Namespace C1.Win.C1FlexGrid
       Dim cs = row.GetStyle(c)
       If cs IsNot Nothing Then cs.ApplyTo(rs)
       If Not forPrint AndAlso Not fixedCell Then
-        Dim hl = HighLight = HighLightEnum.Always OrElse (HighLight = HighLightEnum.WithFocus AndAlso Focused)
         Dim fore = rs.Fore
-        If hl AndAlso row.Selected Then _styles.Highlight.ApplyTo(rs)
-        If r = _row AndAlso c = _col AndAlso hl AndAlso Not _styles.Focus.BackColor.IsEmpty Then
+        If row.Selected Then _styles("Highlight").ApplyTo(rs)
+        If r = _row AndAlso c = _col AndAlso Not _styles.Focus.BackColor.IsEmpty Then
           rs.Fore = fore ' a focus colour without its own text colour keeps the normal text colour
           _styles.Focus.ApplyTo(rs)
         End If
@@ -1111,7 +1033,7 @@ Namespace C1.Win.C1FlexGrid
         Next
       Next
       g.ResetClip()
-      If Focused AndAlso FocusRect <> FocusRectEnum.None AndAlso frc.Width > 2 AndAlso frc.Height > 2 Then
+      If Focused AndAlso frc.Width > 2 AndAlso frc.Height > 2 Then
         ControlPaint.DrawFocusRectangle(g, Rectangle.Inflate(frc, -1, -1))
       End If
       If _vs.Visible AndAlso _hs.Visible Then
@@ -1143,15 +1065,15 @@ Namespace C1.Win.C1FlexGrid
         End Using
       End If
       If (flags And DrawCellFlags.Border) <> 0 AndAlso st.BStyle <> BorderStyleEnum.None Then
-        Dim horiz = st.BDir <> BorderDirEnum.Vertical, vert = st.BDir <> BorderDirEnum.Horizontal
+        Dim vert = st.BDir <> BorderDirEnum.Horizontal
         If st.BStyle = BorderStyleEnum.Raised Then
-          If horiz Then g.DrawLine(SystemPens.ControlLightLight, rc.Left, rc.Top, rc.Right - 1, rc.Top)
+          g.DrawLine(SystemPens.ControlLightLight, rc.Left, rc.Top, rc.Right - 1, rc.Top)
           If vert Then g.DrawLine(SystemPens.ControlLightLight, rc.Left, rc.Top, rc.Left, rc.Bottom - 1)
-          If horiz Then g.DrawLine(SystemPens.ControlDark, rc.Left, rc.Bottom - 1, rc.Right - 1, rc.Bottom - 1)
+          g.DrawLine(SystemPens.ControlDark, rc.Left, rc.Bottom - 1, rc.Right - 1, rc.Bottom - 1)
           If vert Then g.DrawLine(SystemPens.ControlDark, rc.Right - 1, rc.Top, rc.Right - 1, rc.Bottom - 1)
         Else
           Using p As New Pen(If(st.BColor.IsEmpty, Color.FromArgb(208, 212, 218), st.BColor))
-            If horiz Then g.DrawLine(p, rc.Left, rc.Bottom - 1, rc.Right - 1, rc.Bottom - 1)
+            g.DrawLine(p, rc.Left, rc.Bottom - 1, rc.Right - 1, rc.Bottom - 1)
             If vert Then g.DrawLine(p, rc.Right - 1, rc.Top, rc.Right - 1, rc.Bottom - 1)
           End Using
         End If
@@ -1193,10 +1115,6 @@ Namespace C1.Win.C1FlexGrid
     End Sub
 
     ' ---------------- input ----------------
-    Private Function MultiSelect() As Boolean
-      Return SelectionMode = SelectionModeEnum.ListBox
-    End Function
-
     Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
       If CanFocus AndAlso Not Focused Then Focus()
       _downHeaderCol = -1
@@ -1221,8 +1139,8 @@ Namespace C1.Win.C1FlexGrid
 
     Private Sub ClickRow(r As Integer, c As Integer, mods As Keys)
       Dim old = _row
-      Dim ctrl = (mods And Keys.Control) <> 0 AndAlso MultiSelect()
-      Dim shift = (mods And Keys.Shift) <> 0 AndAlso (MultiSelect() OrElse SelectionMode = SelectionModeEnum.RowRange)
+      Dim ctrl = (mods And Keys.Control) <> 0
+      Dim shift = (mods And Keys.Shift) <> 0
       If shift AndAlso _anchor >= _rows.Fixed Then
         SelectRange(_anchor, r, ctrl)
       ElseIf ctrl Then
@@ -1245,8 +1163,7 @@ Namespace C1.Win.C1FlexGrid
       _mouseRow = r : _mouseCol = c
       If _resizeCol >= 0 Then
         _cols.List(_resizeCol).Width = Math.Max(1, _resizeW0 + e.X - _resizeX0)
-      ElseIf _dragSel AndAlso e.Button = MouseButtons.Left AndAlso r >= _rows.Fixed AndAlso r <> _row AndAlso
-             (MultiSelect() OrElse SelectionMode = SelectionModeEnum.RowRange) Then
+      ElseIf _dragSel AndAlso e.Button = MouseButtons.Left AndAlso r >= _rows.Fixed AndAlso r <> _row Then
         Dim old = _row
         SelectRange(_anchor, r, False)
         _row = r : _rowSel = r
@@ -1263,7 +1180,7 @@ Namespace C1.Win.C1FlexGrid
       If _resizeCol >= 0 Then
         Dim c = _resizeCol
         _resizeCol = -1 : Capture = False
-        RaiseEvent AfterResizeColumn(Me, New RowColEventArgs(-1, c))
+        RaiseEvent AfterResizeColumn(Me, New RowColEventArgs(c))
       ElseIf _downHeaderCol >= 0 AndAlso e.Button = MouseButtons.Left AndAlso AllowSorting <> AllowSortingEnum.None Then
         Dim r, c As Integer
         HitTest(e.Location, r, c)
@@ -1272,7 +1189,7 @@ Namespace C1.Win.C1FlexGrid
           _sortCol = c
           Dim fl = If(_sortDesc, SortFlags.Descending, SortFlags.Ascending)
           Sort(fl, c)
-          RaiseEvent AfterSort(Me, New SortColEventArgs(c, fl))
+          RaiseEvent AfterSort(Me, New SortColEventArgs(c))
         End If
       End If
       _downHeaderCol = -1
@@ -1335,7 +1252,7 @@ Namespace C1.Win.C1FlexGrid
       If nav.Count = 0 Then Return
       Dim r0 = nav(Math.Max(0, Math.Min(target, nav.Count - 1)))
       Dim old = _row
-      If e.Shift AndAlso (MultiSelect() OrElse SelectionMode = SelectionModeEnum.RowRange) AndAlso _anchor >= _rows.Fixed Then
+      If e.Shift AndAlso _anchor >= _rows.Fixed Then
         SelectRange(_anchor, r0, False)
       Else
         ClearSel()
@@ -1522,33 +1439,24 @@ Namespace C1.Win.C1FlexGrid
 
   Public Class RowColEventArgs
     Inherits EventArgs
-    Public Sub New()
+    Public Sub New(col As Integer)
+      Me.Col = col
     End Sub
-    Public Sub New(row As Integer, col As Integer)
-      Me.Row = row : Me.Col = col
-    End Sub
-    Public ReadOnly Property Row As Integer
     Public ReadOnly Property Col As Integer
-    Public Property Cancel As Boolean
   End Class
 
   Public Class SortColEventArgs
     Inherits EventArgs
-    Public Sub New()
-    End Sub
-    Public Sub New(col As Integer, order As SortFlags)
-      Me.Col = col : Me.Order = order
+    Public Sub New(col As Integer)
+      Me.Col = col
     End Sub
     Public ReadOnly Property Col As Integer
-    Public ReadOnly Property Order As SortFlags
   End Class
 
   Public Class OwnerDrawCellEventArgs
     Inherits EventArgs
     Private ReadOnly _grid As C1FlexGrid
     Private ReadOnly _st As C1FlexGrid.RStyle
-    Public Sub New()
-    End Sub
     Friend Sub New(grid As C1FlexGrid, g As Graphics, r As Integer, c As Integer, bounds As Rectangle, text As String, st As C1FlexGrid.RStyle)
       _grid = grid : _st = st
       Me.Graphics = g : Me.Row = r : Me.Col = c : Me.Bounds = bounds : Me.Text = If(text, "")
@@ -1564,9 +1472,6 @@ Namespace C1.Win.C1FlexGrid
     Public Sub DrawCell(flags As DrawCellFlags)
       _grid?.DrawParts(Graphics, Row, Col, Bounds, _st, Text, flags)
     End Sub
-    Public Sub DrawCell()
-      DrawCell(DrawCellFlags.All)
-    End Sub
   End Class
 
   Public Structure CellRange
@@ -1578,7 +1483,7 @@ Namespace C1.Win.C1FlexGrid
     ''' <summary>Get-or-create: one style shared by all cells of the range.</summary>
     Public ReadOnly Property StyleNew As CellStyle
       Get
-        If Grid Is Nothing Then Return New CellStyle(Nothing, "")
+        If Grid Is Nothing Then Return New CellStyle(Nothing)
         Return Grid.RangeStyle(Me)
       End Get
     End Property
@@ -1590,8 +1495,6 @@ Namespace C1.Win.C1FlexGrid
     Private ReadOnly _grid As C1FlexGrid
     Private _fixed, _frozen As Integer
     Private _defSize As Integer = 17
-    Public Sub New()
-    End Sub
     Friend Sub New(grid As C1FlexGrid)
       _grid = grid
     End Sub
@@ -1660,9 +1563,6 @@ Namespace C1.Win.C1FlexGrid
     Friend ReadOnly List As New List(Of Column)
     Private ReadOnly _grid As C1FlexGrid
     Private _fixed As Integer
-    Private _defSize As Integer = 75
-    Public Sub New()
-    End Sub
     Friend Sub New(grid As C1FlexGrid)
       _grid = grid
     End Sub
@@ -1698,14 +1598,6 @@ Namespace C1.Win.C1FlexGrid
         _grid?.LayoutChanged()
       End Set
     End Property
-    Public Property DefaultSize As Integer
-      Get
-        Return _defSize
-      End Get
-      Set(value As Integer)
-        _defSize = Math.Max(1, value) : _grid?.LayoutChanged()
-      End Set
-    End Property
     Default Public ReadOnly Property Item(index As Integer) As Column
       Get
         Return List(index)
@@ -1720,9 +1612,6 @@ Namespace C1.Win.C1FlexGrid
     Private _visible As Boolean = True, _selected As Boolean, _height As Integer = -1
     Private _style As CellStyle
     Friend AlignV As TextAlignEnum?
-    Public Sub New()
-      Me.New(Nothing, -1)
-    End Sub
     Friend Sub New(grid As C1FlexGrid, index As Integer)
       _grid = grid : Idx = index
     End Sub
@@ -1761,9 +1650,8 @@ Namespace C1.Win.C1FlexGrid
       If _styles IsNot Nothing AndAlso _styles.Length > n Then ReDim Preserve _styles(n - 1)
       If _images IsNot Nothing AndAlso _images.Length > n Then ReDim Preserve _images(n - 1)
     End Sub
-    Friend Sub ClearCells(flags As ClearFlags)
-      If (flags And ClearFlags.Content) <> 0 Then _data = Nothing : _images = Nothing
-      If (flags And ClearFlags.Style) <> 0 Then _styles = Nothing
+    Friend Sub ClearCells()
+      _data = Nothing : _images = Nothing : _styles = Nothing
     End Sub
     Friend Sub SetSel(v As Boolean)
       _selected = v
@@ -1837,17 +1725,9 @@ Namespace C1.Win.C1FlexGrid
     Private _format As String = ""
     Friend AlignV, AlignFixedV As TextAlignEnum?
     Friend StyleV As CellStyle
-    Public Sub New()
-      Me.New(Nothing, -1)
-    End Sub
     Friend Sub New(grid As C1FlexGrid, index As Integer)
       _grid = grid : Idx = index
     End Sub
-    Public ReadOnly Property Index As Integer
-      Get
-        Return Idx
-      End Get
-    End Property
     ''' <summary>The text of the column's cell in row 0 (kept apart when there is no fixed row).</summary>
     Public Property Caption As String
       Get
@@ -1867,7 +1747,7 @@ Namespace C1.Win.C1FlexGrid
         _visible = value : _grid?.LayoutChanged()
       End Set
     End Property
-    ''' <summary>Width in pixels (at least 1); -1 = Cols.DefaultSize.</summary>
+    ''' <summary>Width in pixels (at least 1); -1 = 75.</summary>
     Public Property Width As Integer
       Get
         Return _width
@@ -1878,7 +1758,7 @@ Namespace C1.Win.C1FlexGrid
     End Property
     Public Property WidthDisplay As Integer
       Get
-        Return If(_width >= 0, _width, If(_grid Is Nothing, 75, _grid.Cols.DefaultSize))
+        Return If(_width >= 0, _width, 75)
       End Get
       Set(value As Integer)
         Width = value
@@ -1936,7 +1816,7 @@ Namespace C1.Win.C1FlexGrid
     ''' <summary>The column's own style, created on first use.</summary>
     Public ReadOnly Property StyleNew As CellStyle
       Get
-        If StyleV Is Nothing Then StyleV = New CellStyle(_grid, "")
+        If StyleV Is Nothing Then StyleV = New CellStyle(_grid)
         Return StyleV
       End Get
     End Property
@@ -1945,35 +1825,24 @@ Namespace C1.Win.C1FlexGrid
   ''' <summary>A style; properties left unset fall through to the next style of the cascade.</summary>
   Public Class CellStyle
     Friend ReadOnly Grid As C1FlexGrid
-    Private ReadOnly _name As String
     Private _font As Font
     Private _fore As Color = Color.Empty, _back As Color = Color.Empty
     Private _wrap As Boolean?
-    Private _align As TextAlignEnum?
     Private ReadOnly _border As CellBorder
-    Public Sub New()
-      Me.New(Nothing, "")
-    End Sub
-    Friend Sub New(grid As C1FlexGrid, name As String)
-      Me.Grid = grid : _name = name : _border = New CellBorder(Me)
+    Friend Sub New(grid As C1FlexGrid)
+      Me.Grid = grid : _border = New CellBorder(Me)
     End Sub
     Friend Function Clone() As CellStyle
-      Dim s As New CellStyle(Grid, "")
-      s._font = _font : s._fore = _fore : s._back = _back : s._wrap = _wrap : s._align = _align
+      Dim s As New CellStyle(Grid)
+      s._font = _font : s._fore = _fore : s._back = _back : s._wrap = _wrap
       _border.CopyTo(s._border)
       Return s
     End Function
     Friend Sub Changed()
       If Grid IsNot Nothing Then Grid.Repaint()
     End Sub
-    Public ReadOnly Property Name As String
-      Get
-        Return _name
-      End Get
-    End Property
     Public Property Font As Font
       Get
-        If _font Is Nothing AndAlso Grid IsNot Nothing AndAlso _name = "Normal" Then Return Grid.Font
         Return _font
       End Get
       Set(value As Font)
@@ -2005,14 +1874,6 @@ Namespace C1.Win.C1FlexGrid
         _back = value : Changed()
       End Set
     End Property
-    Public Property TextAlign As TextAlignEnum
-      Get
-        Return _align.GetValueOrDefault(TextAlignEnum.LeftCenter)
-      End Get
-      Set(value As TextAlignEnum)
-        _align = value : Changed()
-      End Set
-    End Property
     Public ReadOnly Property Border As CellBorder
       Get
         Return _border
@@ -2023,7 +1884,6 @@ Namespace C1.Win.C1FlexGrid
       If Not _fore.IsEmpty AndAlso _fore.A > 0 Then rs.Fore = _fore
       If Not _back.IsEmpty AndAlso _back.A > 0 Then rs.Back = _back
       If _wrap.HasValue Then rs.Wrap = _wrap.Value
-      If _align.HasValue Then rs.Align = _align
       _border.ApplyTo(rs)
     End Sub
   End Class
@@ -2032,8 +1892,6 @@ Namespace C1.Win.C1FlexGrid
     Private ReadOnly _owner As CellStyle
     Private _style As BorderStyleEnum, _dir As BorderDirEnum = BorderDirEnum.Both, _color As Color = Color.Empty
     Private _set As Boolean
-    Public Sub New()
-    End Sub
     Friend Sub New(owner As CellStyle)
       _owner = owner
     End Sub
@@ -2075,8 +1933,6 @@ Namespace C1.Win.C1FlexGrid
   Public Class CellStyleCollection
     Private ReadOnly _grid As C1FlexGrid
     Private ReadOnly _map As New Dictionary(Of String, CellStyle)(StringComparer.OrdinalIgnoreCase)
-    Public Sub New()
-    End Sub
     Friend Sub New(grid As C1FlexGrid)
       _grid = grid
       Add("Normal").Border.Style = BorderStyleEnum.Flat
@@ -2116,15 +1972,10 @@ Namespace C1.Win.C1FlexGrid
         Return _map("Focus")
       End Get
     End Property
-    Public ReadOnly Property Highlight As CellStyle
-      Get
-        Return _map("Highlight")
-      End Get
-    End Property
     ''' <summary>Adds an empty style, or returns the existing one of that name.</summary>
     Public Function Add(name As String) As CellStyle
       Dim s = Item(name)
-      If s Is Nothing Then s = New CellStyle(_grid, If(name, "")) : _map(If(name, "")) = s
+      If s Is Nothing Then s = New CellStyle(_grid) : _map(If(name, "")) = s
       Return s
     End Function
   End Class
@@ -2144,8 +1995,6 @@ Namespace C1.Win.C1FlexGrid
     Private _scale As Single
     Private _page As Integer
 
-    Public Sub New()
-    End Sub
     Friend Sub New(grid As C1FlexGrid)
       _grid = grid
       AddHandler _doc.BeginPrint, Sub(s, e)
@@ -2166,7 +2015,7 @@ Namespace C1.Win.C1FlexGrid
     End Property
     Public Property HeaderFont As Font = New Font("Arial", 10.0!)
     Public Property FooterFont As Font = New Font("Arial", 8.0!)
-    Public Property Header As String
+    Friend Property Header As String
       Get
         Return _header
       End Get
@@ -2174,18 +2023,13 @@ Namespace C1.Win.C1FlexGrid
         _header = If(value, "")
       End Set
     End Property
-    Public Property Footer As String
+    Friend Property Footer As String
       Get
         Return _footer
       End Get
       Set(value As String)
         _footer = If(value, "")
       End Set
-    End Property
-    Public ReadOnly Property PageCount As Integer
-      Get
-        Return If(_pages Is Nothing, 0, _pages.Count)
-      End Get
     End Property
 
     Friend Function Run(docName As String, flags As PrintGridFlags, header As String, footer As String) As Boolean
@@ -2349,12 +2193,9 @@ Namespace C1.Win.C1FlexGrid
     None
     SingleColumn
   End Enum
-  ''' <summary>ListBox: Ctrl toggles and Shift extends the row selection; RowRange: Shift only; others: one row.</summary>
+  ''' <summary>ListBox: Ctrl toggles and Shift extends the row selection.</summary>
   Public Enum SelectionModeEnum
     ListBox
-    [Default]
-    Row
-    RowRange
   End Enum
   Public Enum TextAlignEnum
     LeftTop
@@ -2368,19 +2209,15 @@ Namespace C1.Win.C1FlexGrid
   End Enum
   Public Enum FocusRectEnum
     Light
-    None
   End Enum
   Public Enum HighLightEnum
     Always
-    Never
-    WithFocus
   End Enum
   Public Enum KeyActionEnum
     MoveDown
     MoveAcross
   End Enum
   <Flags> Public Enum SortFlags
-    None = 0
     Ascending = 1
     Descending = 2
   End Enum
@@ -2397,7 +2234,6 @@ Namespace C1.Win.C1FlexGrid
     OpenXml = 64
   End Enum
   <Flags> Public Enum PrintGridFlags
-    None = 0
     FitToPageWidth = 2
     FitToPage = 4
     ShowPreviewDialog = 8
@@ -2412,24 +2248,15 @@ Namespace C1.Win.C1FlexGrid
   End Enum
   Public Enum BorderDirEnum
     Horizontal
-    Vertical
     Both
   End Enum
   Public Enum AggregateEnum
     Sum
     Count
-    Average
-    Max
-    Min
   End Enum
   <Flags> Public Enum AggregateFlags
     None = 0
     ExcludeHidden = 2
-  End Enum
-  <Flags> Public Enum ClearFlags
-    Content = 1
-    Style = 2
-    All = 3
   End Enum
   Public Enum DrawModeEnum
     Normal

@@ -1,7 +1,7 @@
 ' Stand-in for the Windows Script Host object "WScript.Shell" (COM), which the program creates
 ' late bound with CreateObject("WScript.Shell") to put a link to itself on the desktop
 ' (frmHausrat, menu "Verknüpfung auf dem Desktop einrichten"). Only the members the program calls:
-' SpecialFolders("Desktop") and CreateShortcut(path), whose link object has TargetPath, Arguments,
+' SpecialFolders("Desktop") and CreateShortcut(path), whose link object has TargetPath,
 ' WorkingDirectory, Description and Save. Instead of a Windows .lnk file, Save writes a
 ' freedesktop .desktop file beside it that starts the program under mono.
 Imports System.IO
@@ -28,37 +28,27 @@ Namespace IWshRuntimeLibrary
   End Class
 
   Public Class WshShortcut
-    Private ReadOnly m_Pfad As String
+    ' The .lnk name with the extension .desktop.
+    Private ReadOnly m_Datei As String
 
     Public Property TargetPath As String = ""
-    Public Property Arguments As String = ""
     Public Property WorkingDirectory As String = ""
     Public Property Description As String = ""
 
     Friend Sub New(ByVal pathLink As String)
-      m_Pfad = pathLink
+      m_Datei = Path.ChangeExtension(pathLink, ".desktop")
     End Sub
 
-    ' The .lnk name with the extension .desktop.
-    Public ReadOnly Property FullName As String
-      Get
-        Return Path.ChangeExtension(m_Pfad, ".desktop")
-      End Get
-    End Property
-
     Public Sub Save()
-      Dim name As String = Path.GetFileNameWithoutExtension(m_Pfad)
-      Dim befehl As String = "mono """ & TargetPath & """"
-      If Arguments <> "" Then befehl &= " " & Arguments
       Dim text As String = "[Desktop Entry]" & vbLf &
                            "Type=Application" & vbLf &
-                           "Name=" & name & vbLf &
+                           "Name=" & Path.GetFileNameWithoutExtension(m_Datei) & vbLf &
                            "Comment=" & Description & vbLf &
-                           "Exec=" & befehl & vbLf &
+                           "Exec=mono """ & TargetPath & """" & vbLf &
                            "Path=" & WorkingDirectory & vbLf &
                            "Terminal=false" & vbLf
-      Directory.CreateDirectory(Path.GetDirectoryName(FullName))
-      File.WriteAllText(FullName, text)
+      Directory.CreateDirectory(Path.GetDirectoryName(m_Datei))
+      File.WriteAllText(m_Datei, text)
     End Sub
   End Class
 
