@@ -63,7 +63,6 @@ Public Module Globale_Variablen
     Public fManuell As Boolean
     Public fontSi As Integer = 9
     Public fName As String = "Arial"
-    Public fBold As Integer
     Public optFelderSchW As String = ""
     Public optWaehrungOn As Integer
     Public optWaehrung As String = ""

@@ -359,7 +359,7 @@ Partial Public Class frmHausrat
         End If
     End Sub
 
-    Private Sub mnuDokOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuDokOpen.Click
+    Private Sub mnuDokOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuDokOpen.Click, tlbDokZeigen.Click
         If FullPfadDok <> "" Then        ' gibt es ein Dokument
             If My.Computer.FileSystem.FileExists(FullPfadDok) Then          ' vorhanden 
                 If FullPfadDok <> "" Then

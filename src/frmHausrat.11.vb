@@ -125,7 +125,7 @@ Partial Public Class frmHausrat
         NameLabel = False
         frmUmbenennen.Close()
     End Sub
-    Private Sub tlbGebTag_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbGebTag.Click
+    Private Sub tlbGebTag_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbGebTag.Click, btnListeGar.Click
         ' The flag is set before the non-modal warranty form opens, so it is already in place when
         ' that form starts.
         NoRowColChange = True

@@ -292,7 +292,7 @@ Partial Public Class frmHausrat
     ''' txtMwSt: net = gross / (1 + rate/100), VAT = gross - net. For example 119,00 at 19 gives
     ''' 100,00 and 19,00.
     ''' </summary>
-    Friend Sub btnNettoMwSt_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Friend Sub btnNettoMwSt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnNettoMwSt.Click
         Dim netto As Double
         If List1.Row <= 0 Then Exit Sub
         If IsNumeric(txtMwSt.Text) Then mwst = CInt(txtMwSt.Text)
@@ -507,7 +507,7 @@ Partial Public Class frmHausrat
     ''' Copies the current record (columns Beschreibung to Anmerkung) into a new one without
     ''' picture and documents. The demo limit of NewDVW applies.
     ''' </summary>
-    Friend Sub mnuDatCopy_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Friend Sub mnuDatCopy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuDatCopy.Click
         Dim alt As Integer = List1.Row
         Dim neu As Integer
         Dim cmdT As String

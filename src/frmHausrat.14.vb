@@ -48,10 +48,6 @@ Partial Public Class frmHausrat
         Me.Opacity = 1
     End Sub
 
-    Private Sub mnuInfox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInfox.Click, mnuHsrInfo.Click
-        mnuInfo_Click(Nothing, Nothing)
-    End Sub
-
     Private Sub mnuHilfeSchaetzWert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHilfeSchaetzWert.Click, mnuHelpSchW.Click, btnHilfeSchW.Click
         Me.Opacity = 0.75
         frmHilfeSchaetzwert.ShowDialog()
@@ -111,44 +107,14 @@ Partial Public Class frmHausrat
     End Function
 #End Region
 
-#Region "Datensatz"
-    Private Sub mnuNeuAdr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNeuAdr.Click, tlbNewDs.Click
-        imgNew_MouseClick(Nothing, Nothing)
-    End Sub
-
-    Private Sub mnuAdrDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAdrDelete.Click
-        Loeschen()
-    End Sub
-
-    Private Sub mnuDatCopyMenue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDatCopy.Click
-        mnuDatCopy_Click(Nothing, Nothing)
-    End Sub
-
-    Private Sub btnNettoMwStKnopf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNettoMwSt.Click
-        btnNettoMwSt_Click(Nothing, Nothing)
-    End Sub
-#End Region
-
 #Region "Garantie"
-    Private Sub btnListeGar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListeGar.Click
-        tlbGebTag_Click(Nothing, Nothing)
-    End Sub
-
     Private Sub btnRechnGar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRechnGar.Click
         GarEndeBerechnen()
         GarLaufzeitBerechnen()
     End Sub
 #End Region
 
-#Region "Dokument / Fotos / Farben"
-    Private Sub tlbDokZeigen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbDokZeigen.Click
-        mnuDokOpen_Click(Nothing, Nothing)
-    End Sub
-
-    Private Sub mnuFotosTab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFotosTab.Click
-        tlbThumbnail_Click(Nothing, Nothing)
-    End Sub
-
+#Region "Farben"
     Private Sub tlbGolRed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbGolRed.Click
         Me.List1.Styles.Alternate.BackColor = Color.PaleGoldenrod
         TabColor = "GolRed"
@@ -162,11 +128,7 @@ Partial Public Class frmHausrat
     End Sub
 #End Region
 
-#Region "Drucken / Import / Neue Datenbank / Beenden"
-    Private Sub mnuSeiteDrucken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSeiteDrucken.Click
-        _Toolbar1_Button13_Click(Nothing, Nothing)
-    End Sub
-
+#Region "Import / Neue Datenbank / Beenden"
     Private Sub mnuImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuImport.Click
         ' The import copies inventory files into the data folder, possibly over the open one, so
         ' the list is saved before and read again after.

@@ -68,7 +68,7 @@ Partial Public Class frmHausrat
         Next
     End Sub
 
-    Private Sub imgNew_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles imgNew.MouseClick
+    Private Sub imgNew_MouseClick(ByVal sender As Object, ByVal e As EventArgs) Handles imgNew.MouseClick, mnuNeuAdr.Click, tlbNewDs.Click
         If db = "dvw" Then
             NewDVW()
         Else

@@ -63,7 +63,7 @@ Partial Public Class frmHausrat
         mnuDatCopy_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub mnuInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInfo.Click
+    Private Sub mnuInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInfo.Click, mnuInfox.Click, mnuHsrInfo.Click
         Me.Opacity = 0.75
         frmInfo.ShowDialog()
         Me.Opacity = 1
@@ -122,7 +122,7 @@ Partial Public Class frmHausrat
 
     End Sub
 
-    Private Sub _Toolbar1_Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Toolbar1_Button4.Click
+    Private Sub _Toolbar1_Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Toolbar1_Button4.Click, mnuAdrDelete.Click
         Loeschen()
     End Sub
 
@@ -371,7 +371,7 @@ Partial Public Class frmHausrat
         mnuDruckKartei_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub _Toolbar1_Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbListeDrucken.Click
+    Private Sub _Toolbar1_Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbListeDrucken.Click, mnuSeiteDrucken.Click
         Savelist1()
         frmDruckSeite.Show()
     End Sub

@@ -450,7 +450,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button
 #End Region
 
 #Region "Thumbnail ansicht"
-    Private Sub tlbThumbnail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbThumbnail.Click
+    Private Sub tlbThumbnail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbThumbnail.Click, mnuFotosTab.Click
         If Me.List1.Cols(Foto).Visible = False Then
             Me.List1.Cols(Foto).Visible = True
             ResizePicture()

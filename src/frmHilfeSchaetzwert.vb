@@ -41,7 +41,4 @@ Public Class frmHilfeSchaetzwert
             "Einkaufspreis = Stück x Preis je Stück und die Differenz neu."
     End Sub
 
-    Private Sub btnSchliessen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSchliessen.Click
-        Me.Close()
-    End Sub
 End Class
