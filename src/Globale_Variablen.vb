@@ -173,7 +173,7 @@ Public Module Globale_Variablen
         End If
     End Sub
 
-    ' Die Meldung der Demo-Version, wenn ein Datenbestand 5 Datensätze erreicht hat (wie in NewDVW).
+    ' Die Meldung der Demo-Version, wenn ein Datenbestand 5 Datensätze erreicht hat (NewDVW, Kopieren, Importe).
     Public Sub DemoGrenzeMelden()
         MessageBox.Show("In der DEMO - Version können maximal 5 Datensätze angelegt werden!" & vbCrLf & _
                         "In der Vollversion ist die Anzahl der Datensätze unbeschränkt", _

@@ -373,12 +373,7 @@ Partial Public Class frmHausrat
 		' Rows.Count includes the header row, so a count of 6 means five stored entries. That is
 		' the demo limit, and it is reached before any row is added.
 		If List1.Rows.Count > 5 Then
-			MessageBox.Show("In der DEMO - Version können maximal 5 Datensätze angelegt werden!" & vbCrLf & _
-							"In der Vollversion ist die Anzahl der Datensätze unbeschränkt", _
-							"Einschränkung DEMO - Version", MessageBoxButtons.OK, _
-							MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, _
-							MessageBoxOptions.DefaultDesktopOnly, False)
-			frmInfo.ShowDialog()
+			DemoGrenzeMelden()
 			Exit Sub
 		End If
 		ErmittleInvNr()
