@@ -145,6 +145,7 @@ Partial Public Class frmHausrat
         Dim intRow As Integer
         If SuSp = 0 Then SuSp = Beschreibung
         For Each rowx As Row In List1.Rows
+            If rowx.Index < List1.Rows.Fixed Then Continue For ' Überschriftzeile
             Dim str As String = List1.GetData(rowx.Index, SuSp)
             r = InStr(1, str, txtFind.Text, CompareMethod.Text)
             If r > 0 Then

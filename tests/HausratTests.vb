@@ -205,7 +205,7 @@ Public Class HausratTests
     Public Sub SilbensucheWaehltZeile()
         Dim haupt = Starte(NeueZeile("Lampe", "Licht", "Flur"), NeueZeile("Sofa", "Möbel", "Wohnzimmer"))
         haupt.chkSilb.Checked = True
-        haupt.txtFind.Text = "of"
+        haupt.txtFind.Text = "s"              'steht auch in der Überschrift "Beschreibung"
         Assert.Equal("Sofa", haupt.txtBeschreibung.Text)
         haupt.Hide()
     End Sub
