@@ -205,9 +205,10 @@ Partial Public Class frmHausrat
             ' Falls back to the drive root when the remembered folder no longer exists.
             Me.OpenFileDialog1.InitialDirectory = "C:\"
         End If
+        newDok = ""
         If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
         ' Opening a reader throws if the chosen file cannot be opened for reading. In that case
-        ' newDok and the last folder are not updated.
+        ' newDok stays empty and the last folder is not updated.
         Dim sr As New System.IO.StreamReader(OpenFileDialog1.FileName)
         newDok = OpenFileDialog1.FileName
         ' Treating the file path as a directory makes Parent the folder that holds the file, e.g.

@@ -210,6 +210,27 @@ Public Class HausratTests
         haupt.Hide()
     End Sub
 
+    ' Abbrechen im Dateidialog hängt kein Dokument an, auch nicht das zuletzt gewählte.
+    <Fact>
+    Public Sub DokumentHolenAbbrechen()
+        Dim haupt = Starte(NeueZeile("Lampe", "Licht", "Flur"), NeueZeile("Sofa", "Möbel", "Wohnzimmer"))
+        Dim dok = Path.Combine(DatenOrdner(), "rechnung.pdf")
+        File.WriteAllText(dok, "%PDF")
+        Antworten(Dateiwahl(dok))
+        Antworten(MeldungMit(DialogResult.No))
+        haupt.mnuDokHolen.PerformClick()
+        Assert.StartsWith("Lampe_dokument", haupt.List1.GetData(1, PfadDok1))
+        haupt.List1.Row = 2
+        Antworten(Function(f)
+                      If f.GetType().Name <> "DialogForm" Then Return False
+                      f.DialogResult = DialogResult.Cancel
+                      Return True
+                  End Function)
+        haupt.mnuDokHolen.PerformClick()
+        Assert.Equal("", haupt.List1.GetData(2, PfadDok1))
+        haupt.Hide()
+    End Sub
+
     ' Eine Suche ohne Treffer nach einer mit Treffer zeigt wieder alle Datensätze.
     <Fact>
     Public Sub DatenFilternOhneTrefferZeigtAlle()
