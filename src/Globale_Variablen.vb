@@ -192,6 +192,7 @@ Public Module Globale_Variablen
             dlg.Title = "Öffnen mit - Programm auswählen"
             dlg.Filter = "Programme|*.exe;*.*"
             If dlg.ShowDialog() <> DialogResult.OK Then Exit Sub
+            If Environment.OSVersion.Platform = PlatformID.Unix Then pfad = pfad.Replace("\", "/")
             Process.Start(dlg.FileName, """" & pfad & """")
         End Using
     End Sub
