@@ -275,6 +275,7 @@ Partial Public Class frmHausrat
     End Sub
 
     Private Sub mnuAlleDoks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAlleDoks.Click
+        Savelist1()
         Dim nfrm As New Hausratverwaltung.frmAlleDokumente()
         nfrm.ShowDialog()
         nfrm.Close()

@@ -529,7 +529,7 @@ Partial Public Class frmHausrat
     End Sub
 
     Private Sub mnuDoksOrdnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDoksOrdnen.Click
-
+        Savelist1()
         Dim frmX As frmDoksImport
         frmX = New frmDoksImport
         frmX.ShowDialog()

@@ -151,12 +151,11 @@ Public Class AnsichtenTests
         TestUmgebung.Antworten(dokForm(Sub(d) d.btnDok1.PerformClick()))
         haupt.mnuDoksOrdnen.PerformClick()
         Assert.True("rechnung.pdf" = TestUmgebung.LeseInventar("Haus.ivw")(0)(PfadDok1), String.Join(vbLf, Meldungen))
-        Dim vorher = File.GetLastWriteTimeUtc(DatenOrdner() & "Haus.ivw")
-        Threading.Thread.Sleep(1100)
+        Dim vorher = File.ReadAllText(DatenOrdner() & "Haus.ivw")
         TestUmgebung.Antworten(TestUmgebung.MeldungMit(DialogResult.No))
         TestUmgebung.Antworten(dokForm(Sub(d) d.btnDelDok1.PerformClick()))
         haupt.mnuDoksOrdnen.PerformClick()
-        Assert.Equal(vorher, File.GetLastWriteTimeUtc(DatenOrdner() & "Haus.ivw"))
+        Assert.Equal(vorher, File.ReadAllText(DatenOrdner() & "Haus.ivw"))
         haupt.Hide()
     End Sub
 
