@@ -84,6 +84,7 @@ Partial Public Class frmHausrat
             feld.Text = edListe
             List1.SetData(List1.Row, spalte, edListe)
             Savelist1()
+            cboGruppen_Read()
         End If
         frmX.Close()
     End Sub

@@ -367,6 +367,7 @@ Partial Public Class frmHausrat
             txtKaufdatum.Text = ""
         End If
         List1.SetData(List1.Row, Kaufdatum, txtKaufdatum.Text)
+        ListeJahr()
     End Sub
 
     Private Sub txtMwSt_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtMwSt.KeyDown

@@ -442,6 +442,7 @@ Partial Public Class frmHausrat
 				newDs = True
 				FelderSpeichern()
 				Savelist1()
+				cboGruppen_Read()
 			End If
 			' Sorting moves the new row, so Zeile is looked up again by its Kennung instead of
 			' being reused.

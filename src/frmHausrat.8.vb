@@ -530,6 +530,7 @@ Partial Public Class frmHausrat
             txtKaufdatum.Text = AuswGebTag
             txtKaufdatum.Text = FormatDateTime(txtKaufdatum.Text, DateFormat.ShortDate)
             List1.SetData(List1.Row, Kaufdatum, txtKaufdatum.Text)
+            ListeJahr()
         End If
     End Sub
 

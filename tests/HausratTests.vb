@@ -231,6 +231,34 @@ Public Class HausratTests
         haupt.Hide()
     End Sub
 
+    ' Neue Kategorien, Räume und Kaufjahre stehen gleich in den Filterlisten.
+    <Fact>
+    Public Sub NeueWerteInDenFilterlisten()
+        Dim haupt = Starte(NeueZeile("Lampe", "Licht", "Flur"))
+        Antworten(Function(f)
+                      Dim neu = TryCast(f, frmNeu)
+                      If neu Is Nothing Then Return False
+                      neu.txtBeschreibung.Text = "Bett" : neu.cboKategorie.Text = "Möbel" : neu.cboRaum.Text = "Schlafzimmer"
+                      neu.BeginInvoke(New MethodInvoker(AddressOf neu.OK_Button.PerformClick))
+                      Return True
+                  End Function)
+        Klick(haupt.imgNew)
+        Assert.Equal({"Alle anzeigen", "Licht", "Möbel"}, haupt.cboKategorie.Items.Cast(Of String))
+        Assert.Equal({"Alle anzeigen", "Flur", "Schlafzimmer"}, haupt.cboRaum.Items.Cast(Of String))
+        Antworten(Function(f)
+                      Dim ed = TryCast(f, frmEditListe)
+                      If ed Is Nothing Then Return False
+                      ed.TextBox1.Text = "Keller"
+                      ed.BeginInvoke(New MethodInvoker(AddressOf ed.OK_Button.PerformClick))
+                      Return True
+                  End Function)
+        haupt.btnRaum.PerformClick()
+        Assert.Equal({"Alle anzeigen", "Flur", "Keller"}, haupt.cboRaum.Items.Cast(Of String))
+        Tippe(haupt.txtKaufdatum, "3.4.2021")
+        Assert.Equal({"2021"}, haupt.cboYear.Items.Cast(Of String))
+        haupt.Hide()
+    End Sub
+
     ' Eine Suche ohne Treffer nach einer mit Treffer zeigt wieder alle Datensätze.
     <Fact>
     Public Sub DatenFilternOhneTrefferZeigtAlle()
