@@ -525,6 +525,7 @@ Partial Public Class frmHausrat
         List1.Redraw = False
         For i = 1 To List1.Rows.Count - 1
             List1.SetData(i, Schaetzwert, Format(0, "Standard"))
+            List1.SetData(i, Differenz, Format(ZellWert(i, EinkPreis) - ZellWert(i, Schaetzwert), "Standard"))
         Next
         List1.Redraw = True
         SummenErmitteln()
