@@ -48,7 +48,7 @@ Partial Public Class frmTabelle
             If cboYear.Items.Count = 0 Then Exit Sub
             With grdTabelle
 
-                If cboYear.SelectedItem <> cboYear.Text Then
+                If cboYear.SelectedIndex <> -1 Then
                     datYear = Nothing
                     intFDatum = cboYear.SelectedItem
                     vFound = False

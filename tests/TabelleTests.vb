@@ -89,6 +89,20 @@ Public Class TabelleTests
     End Sub
 
     <Fact>
+    Public Sub Filter_Jahr_zeigt_seine_Zeilen_und_Summe()
+        Dim haupt = Starten()
+        Dim gefiltert As List(Of String) = Nothing
+        Dim summe = ""
+        InTabelle(haupt, Sub(t)
+                             Waehle(t.cboYear, "2020")
+                             gefiltert = Sichtbar(t)
+                             summe = t.lblSumme.Text
+                         End Sub)
+        Assert.Equal({"Fernseher", "Tisch"}, gefiltert)
+        Assert.Equal(Format(350D, "Standard"), summe)
+    End Sub
+
+    <Fact>
     Public Sub Zwischensummen_nach_Sortierung_nach_Kategorie()
         Dim haupt = Starten()
         Dim zeilen As New List(Of String)
