@@ -145,6 +145,7 @@ Partial Public Class frmHausrat
         Dim intRow As Integer
         If SuSp = 0 Then SuSp = Beschreibung
         For Each rowx As Row In List1.Rows
+            If rowx.Index < List1.Rows.Fixed Then Continue For ' Überschriftzeile
             Dim str As String = List1.GetData(rowx.Index, SuSp)
             r = InStr(1, str, txtFind.Text, CompareMethod.Text)
             If r > 0 Then
@@ -528,7 +529,7 @@ Partial Public Class frmHausrat
     End Sub
 
     Private Sub mnuDoksOrdnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDoksOrdnen.Click
-
+        Savelist1()
         Dim frmX As frmDoksImport
         frmX = New frmDoksImport
         frmX.ShowDialog()

@@ -205,8 +205,57 @@ Public Class HausratTests
     Public Sub SilbensucheWaehltZeile()
         Dim haupt = Starte(NeueZeile("Lampe", "Licht", "Flur"), NeueZeile("Sofa", "Möbel", "Wohnzimmer"))
         haupt.chkSilb.Checked = True
-        haupt.txtFind.Text = "of"
+        haupt.txtFind.Text = "s"              'steht auch in der Überschrift "Beschreibung"
         Assert.Equal("Sofa", haupt.txtBeschreibung.Text)
+        haupt.Hide()
+    End Sub
+
+    ' Abbrechen im Dateidialog hängt kein Dokument an, auch nicht das zuletzt gewählte.
+    <Fact>
+    Public Sub DokumentHolenAbbrechen()
+        Dim haupt = Starte(NeueZeile("Lampe", "Licht", "Flur"), NeueZeile("Sofa", "Möbel", "Wohnzimmer"))
+        Dim dok = Path.Combine(DatenOrdner(), "rechnung.pdf")
+        File.WriteAllText(dok, "%PDF")
+        Antworten(Dateiwahl(dok))
+        Antworten(MeldungMit(DialogResult.No))
+        haupt.mnuDokHolen.PerformClick()
+        Assert.StartsWith("Lampe_dokument", haupt.List1.GetData(1, PfadDok1))
+        haupt.List1.Row = 2
+        Antworten(Function(f)
+                      If f.GetType().Name <> "DialogForm" Then Return False
+                      f.DialogResult = DialogResult.Cancel
+                      Return True
+                  End Function)
+        haupt.mnuDokHolen.PerformClick()
+        Assert.Equal("", haupt.List1.GetData(2, PfadDok1))
+        haupt.Hide()
+    End Sub
+
+    ' Neue Kategorien, Räume und Kaufjahre stehen gleich in den Filterlisten.
+    <Fact>
+    Public Sub NeueWerteInDenFilterlisten()
+        Dim haupt = Starte(NeueZeile("Lampe", "Licht", "Flur"))
+        Antworten(Function(f)
+                      Dim neu = TryCast(f, frmNeu)
+                      If neu Is Nothing Then Return False
+                      neu.txtBeschreibung.Text = "Bett" : neu.cboKategorie.Text = "Möbel" : neu.cboRaum.Text = "Schlafzimmer"
+                      neu.BeginInvoke(New MethodInvoker(AddressOf neu.OK_Button.PerformClick))
+                      Return True
+                  End Function)
+        Klick(haupt.imgNew)
+        Assert.Equal({"Alle anzeigen", "Licht", "Möbel"}, haupt.cboKategorie.Items.Cast(Of String))
+        Assert.Equal({"Alle anzeigen", "Flur", "Schlafzimmer"}, haupt.cboRaum.Items.Cast(Of String))
+        Antworten(Function(f)
+                      Dim ed = TryCast(f, frmEditListe)
+                      If ed Is Nothing Then Return False
+                      ed.TextBox1.Text = "Keller"
+                      ed.BeginInvoke(New MethodInvoker(AddressOf ed.OK_Button.PerformClick))
+                      Return True
+                  End Function)
+        haupt.btnRaum.PerformClick()
+        Assert.Equal({"Alle anzeigen", "Flur", "Keller"}, haupt.cboRaum.Items.Cast(Of String))
+        Tippe(haupt.txtKaufdatum, "3.4.2021")
+        Assert.Equal({"2021"}, haupt.cboYear.Items.Cast(Of String))
         haupt.Hide()
     End Sub
 
