@@ -372,6 +372,7 @@ Public Class HausratMenueTests
         Assert.Equal("70,00", haupt.lblSumGes.Text)
         haupt.mnuAlleSchtzwReset2.PerformClick()
         Assert.Equal("0,00", haupt.List1.GetData(2, Schaetzwert))
+        Assert.Equal("10,00", haupt.List1.GetData(2, Differenz))
         Assert.Equal("0,00", haupt.lblSumSchWert.Text)
         haupt.Hide()
     End Sub
