@@ -82,7 +82,7 @@ Public Class clsPrintForm
         'Vorschaudialog
         If AsPreview Then
             ' The preview renders the page through Doc_PrintPage.
-            PrnPreview.ShowDialog() 'ruft Event Doc_PrintPage auf
+            Vorschau(PrnPreview) 'ruft Event Doc_PrintPage auf
         Else
             ' Prints straight away with no printer dialog.
             Doc.Print()             'druckt ohne Dialog, danach Event Doc_PrintPage

@@ -721,7 +721,7 @@ Public Class frmDiagramme
 
     Private Sub DruckvorschauToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DruckvorschauToolStripMenuItem.Click
         PrintPreviewDialog1.Document.DefaultPageSettings.Landscape = True
-        PrintPreviewDialog1.ShowDialog()
+        Vorschau(PrintPreviewDialog1)
     End Sub
 
     ''' <summary>

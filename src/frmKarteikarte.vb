@@ -20,7 +20,7 @@ Public Class frmKarteikarte
 
     Private Sub btnDrucken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDrucken.Click
         dlgDrucker.Document = docKarte
-        If dlgDrucker.ShowDialog() = System.Windows.Forms.DialogResult.OK Then docKarte.Print()
+        If dlgDrucker.ShowDialog() = System.Windows.Forms.DialogResult.OK Then Drucke(docKarte)
     End Sub
 
     Private Sub btnSchliessen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSchliessen.Click

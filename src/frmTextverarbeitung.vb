@@ -47,7 +47,7 @@ Public Class frmTextverarbeitung
 
     Private Sub mnuDrucken_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuDrucken.Click
         druckPos = 0
-        PrintPreviewDialog1.ShowDialog()
+        Vorschau(PrintPreviewDialog1)
     End Sub
 
     ' Druckt den Text seitenweise mit der Schrift des Textfelds.

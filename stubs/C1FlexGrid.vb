@@ -2200,7 +2200,8 @@ Namespace C1.Win.C1FlexGrid
         End If
         If (flags And PrintGridFlags.ShowPreviewDialog) <> 0 Then
           PrintPreviewDialog.Document = _doc
-          PrintPreviewDialog.ShowDialog()
+          ' the preview's print button prints the way a call without preview would
+          Vorschau(PrintPreviewDialog, Sub() Run(docName, flags And Not (PrintGridFlags.ShowPreviewDialog Or PrintGridFlags.ShowPageSetupDialog), header, footer))
           Return True
         End If
         If (flags And PrintGridFlags.ShowPrintDialog) <> 0 Then
@@ -2209,7 +2210,7 @@ Namespace C1.Win.C1FlexGrid
             If d.ShowDialog() <> DialogResult.OK Then Return False
           End Using
         End If
-        _doc.Print()
+        Drucke(_doc)
         Return True
       Catch ex As Exception
         MessageBox.Show(ex.Message, _doc.DocumentName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
