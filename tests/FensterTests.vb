@@ -79,6 +79,65 @@ Public Class FensterTests
         haupt.Hide()
     End Sub
 
+    ' Die Aufträge, die CUPS abgeschlossen hat; NeuerAuftrag wartet bis zu 30 s auf einen weiteren.
+    Private Shared Function Auftraege() As String
+        Return Process.Start(New ProcessStartInfo("lpstat", "-W completed -o") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+    End Function
+    Private Shared Function NeuerAuftrag(vorher As String) As Boolean
+        For i As Integer = 1 To 60
+            If Auftraege() <> vorher Then Return True
+            Threading.Thread.Sleep(500)
+        Next
+        Return False
+    End Function
+
+    ' Karteikarte, "Drucken...": nach OK im Druckdialog erhält der Drucker die Karte, obwohl die
+    ' Vorschau im Fenster sie schon gezeichnet hat.
+    <Fact>
+    Public Sub KarteikarteDrucktNachDemDruckdialog()
+        Dim haupt = Hauptfenster()
+        Dim vorher = Auftraege()
+        Antworten(Function(f)
+                      Dim karte = TryCast(f, frmKarteikarte)
+                      If karte Is Nothing Then Return False
+                      karte.BeginInvoke(New Action(Sub()
+                                                       Warten()
+                                                       karte.btnDrucken.PerformClick()
+                                                       karte.Close()
+                                                   End Sub))
+                      Return True
+                  End Function)
+        Antworten(Function(f)
+                      Dim ok = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "OK")
+                      If ok Is Nothing OrElse TypeOf f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(f) IsNot PrintDialog Then Return False
+                      ok.PerformClick()
+                      Return True
+                  End Function)
+        haupt.mnuDruckKartei.PerformClick()
+        Assert.True(NeuerAuftrag(vorher))
+        haupt.Hide()
+    End Sub
+
+    ' "Drucken Liste Beschreibung und Raum": der Druckknopf der Vorschau druckt die Liste.
+    <Fact>
+    Public Sub VorschauDrucktUeberIhrenDruckknopf()
+        Dim haupt = Hauptfenster()
+        Dim vorher = Auftraege()
+        Antworten(Function(f)
+                      If TypeOf f IsNot PrintPreviewDialog Then Return False
+                      Dim leiste = CType(f.Controls(0), ToolBar)
+                      f.BeginInvoke(New Action(Sub()
+                                                   Warten()
+                                                   GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(leiste, {New ToolBarButtonClickEventArgs(leiste.Buttons(0))})
+                                                   f.Close()
+                                               End Sub))
+                      Return True
+                  End Function)
+        haupt.mnuListeDrucken.PerformClick()
+        Assert.True(NeuerAuftrag(vorher))
+        haupt.Hide()
+    End Sub
+
     ' "Drucken mit Auswahl Zeilen + Spalten": gedruckt werden die gewählten Spalten der angezeigten
     ' oder der markierten Zeilen. (Die Antworten klicken über BeginInvoke: ein Dialog, den eine
     ' Antwort selbst öffnet, bekäme unter Mono keine Antwort mehr.)
