@@ -216,6 +216,8 @@ Public Class HausratTests
         Dim haupt = Starte(NeueZeile("Lampe", "Licht", "Flur"), NeueZeile("Sofa", "Möbel", "Wohnzimmer"))
         Dim dok = Path.Combine(DatenOrdner(), "rechnung.pdf")
         File.WriteAllText(dok, "%PDF")
+        ' Der Dialog öffnet im kleinen Datenordner (nicht im zuletzt benutzten, z. B. /tmp).
+        LastPfad = DatenOrdner()
         Antworten(Dateiwahl(dok))
         Antworten(MeldungMit(DialogResult.No))
         haupt.mnuDokHolen.PerformClick()
