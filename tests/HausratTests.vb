@@ -35,11 +35,8 @@ Public Class HausratTests
         Return StarteHauptfenster("Haus.ivw")
     End Function
 
-    <Fact>
-    Public Sub NeuerDatensatzUndDemoGrenze()
-        Dim vierte = NeueZeile("A4", "K", "R")
-        vierte(InventarNr) = "4"
-        Dim haupt = Starte(NeueZeile("A1", "K", "R"), NeueZeile("A2", "K", "R"), NeueZeile("A3", "K", "R"), vierte)
+    ' Neuer Datensatz über imgNew: frmNeu mit Bett, Möbel, Schlafzimmer und OK.
+    Private Shared Sub NeuesBett(haupt As frmHausrat)
         Antworten(Function(f)
                       Dim neu = TryCast(f, frmNeu)
                       If neu Is Nothing Then Return False
@@ -48,6 +45,14 @@ Public Class HausratTests
                       Return True
                   End Function)
         Klick(haupt.imgNew)
+    End Sub
+
+    <Fact>
+    Public Sub NeuerDatensatzUndDemoGrenze()
+        Dim vierte = NeueZeile("A4", "K", "R")
+        vierte(InventarNr) = "4"
+        Dim haupt = Starte(NeueZeile("A1", "K", "R"), NeueZeile("A2", "K", "R"), NeueZeile("A3", "K", "R"), vierte)
+        NeuesBett(haupt)
         Assert.Equal("Bett", haupt.txtBeschreibung.Text)
         Assert.Equal("5", haupt.txtInventarNr.Text)
         Assert.Contains(LeseInventar("Haus.ivw"), Function(z) z(Beschreibung) = "Bett" AndAlso z(InventarNr) = "5")
@@ -237,14 +242,7 @@ Public Class HausratTests
     <Fact>
     Public Sub NeueWerteInDenFilterlisten()
         Dim haupt = Starte(NeueZeile("Lampe", "Licht", "Flur"))
-        Antworten(Function(f)
-                      Dim neu = TryCast(f, frmNeu)
-                      If neu Is Nothing Then Return False
-                      neu.txtBeschreibung.Text = "Bett" : neu.cboKategorie.Text = "Möbel" : neu.cboRaum.Text = "Schlafzimmer"
-                      neu.BeginInvoke(New MethodInvoker(AddressOf neu.OK_Button.PerformClick))
-                      Return True
-                  End Function)
-        Klick(haupt.imgNew)
+        NeuesBett(haupt)
         Assert.Equal({"Alle anzeigen", "Licht", "Möbel"}, haupt.cboKategorie.Items.Cast(Of String))
         Assert.Equal({"Alle anzeigen", "Flur", "Schlafzimmer"}, haupt.cboRaum.Items.Cast(Of String))
         Antworten(Function(f)
