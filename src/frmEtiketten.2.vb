@@ -184,7 +184,7 @@ Partial Public Class frmEtiketten
     Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         If PrintDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         tabDrucken.PrintParameters.PrintDocument.PrinterSettings = PrintDialog1.PrinterSettings
-        tabDrucken.PrintGrid("Etiketten", PrintGridFlags.FitToPageWidth Or PrintGridFlags.ShowPreviewDialog, "", "")
+        tabDrucken.PrintGrid("Etiketten", PrintGridFlags.FitToPage Or PrintGridFlags.ShowPreviewDialog, "", "")
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click

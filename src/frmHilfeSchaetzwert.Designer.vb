@@ -27,6 +27,7 @@ Partial Class frmHilfeSchaetzwert
         'frmHilfeSchaetzwert
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.ClientSize = New System.Drawing.Size(584, 461)
         Me.Name = "frmHilfeSchaetzwert"
         Me.Text = "Hilfe zu den Zusatz-Feldern [Schätzwert, Netto, MwSt, Währung]"
         Me.ResumeLayout(False)

@@ -50,14 +50,49 @@ Public Class frmTextverarbeitung
         Vorschau(PrintPreviewDialog1)
     End Sub
 
-    ' Druckt den Text seitenweise mit der Schrift des Textfelds.
+    ' Druckt den Text Absatz für Absatz, wie das Textfeld ihn zeigt: in seiner Schrift und Ausrichtung,
+    ' Text nach einem Tabulator dort, wo das Textfeld ihn zeigt, eine leere Zeile in der Höhe ihrer
+    ' Schrift. Die Seite wechselt zwischen zwei Zeilen, auch innerhalb eines langen Absatzes.
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim zeichen, zeilen As Integer
-        Dim rest As String = rtbText.Text.Substring(druckPos)
-        e.Graphics.MeasureString(rest, rtbText.Font, New SizeF(e.MarginBounds.Width, e.MarginBounds.Height), StringFormat.GenericTypographic, zeichen, zeilen)
-        e.Graphics.DrawString(rest.Substring(0, zeichen), rtbText.Font, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
-        druckPos += zeichen
-        e.HasMorePages = druckPos < rtbText.Text.Length And zeichen > 0
+        Dim text As String = rtbText.Text
+        Dim auswahl As Integer = rtbText.SelectionStart, auswahlLaenge As Integer = rtbText.SelectionLength
+        Dim rand As Rectangle = e.MarginBounds
+        Dim y As Single = rand.Top
+        Dim punkt As Single = 100.0F / rtbText.CreateGraphics().DpiX ' ein Bildpunkt des Textfelds in 1/100 Zoll
+        Do While druckPos < text.Length
+            Dim ende As Integer = text.IndexOf(vbLf, druckPos)
+            If ende < 0 Then ende = text.Length
+            Dim zeile As String = text.Substring(druckPos, ende - druckPos)
+            rtbText.Select(druckPos, Math.Max(zeile.Length, 1))
+            Dim schrift As Font = If(rtbText.SelectionFont, rtbText.Font)
+            Dim format As New StringFormat(StringFormat.GenericTypographic)
+            If rtbText.SelectionAlignment = HorizontalAlignment.Center Then format.Alignment = StringAlignment.Center
+            If rtbText.SelectionAlignment = HorizontalAlignment.Right Then format.Alignment = StringAlignment.Far
+            Dim tabZeile As Boolean = zeile.Contains(vbTab) And format.Alignment = StringAlignment.Near
+            Dim hoehe As Single = schrift.GetHeight(e.Graphics)
+            Dim zeichen As Integer = zeile.Length, zeilen As Integer
+            If zeile <> "" And Not tabZeile Then
+                hoehe = Math.Max(hoehe, e.Graphics.MeasureString(zeile, schrift, New SizeF(rand.Width, rand.Bottom - y), format, zeichen, zeilen).Height)
+                If zeichen = 0 Then zeichen = zeile.Length
+            End If
+            If y + hoehe > rand.Bottom And y > rand.Top Then Exit Do
+            If tabZeile Then
+                Dim links As Integer = rtbText.GetPositionFromCharIndex(druckPos).X, stueck As Integer = 0
+                For Each teil As String In zeile.Split(CChar(vbTab))
+                    Dim x As Single = rand.Left + (rtbText.GetPositionFromCharIndex(druckPos + stueck).X - links) * punkt
+                    If teil <> "" Then e.Graphics.DrawString(teil, schrift, Brushes.Black, x, y, format)
+                    stueck += teil.Length + 1
+                Next
+            Else
+                e.Graphics.DrawString(zeile.Substring(0, zeichen), schrift, Brushes.Black, New RectangleF(rand.Left, y, rand.Width, hoehe), format)
+            End If
+            y += hoehe
+            druckPos += zeichen
+            If zeichen < zeile.Length Then Exit Do
+            druckPos += 1
+        Loop
+        rtbText.Select(auswahl, auswahlLaenge)
+        e.HasMorePages = druckPos < text.Length
         If Not e.HasMorePages Then druckPos = 0
     End Sub
 

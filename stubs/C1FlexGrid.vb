@@ -1107,10 +1107,15 @@ Namespace C1.Win.C1FlexGrid
           Case Else : sf.Alignment = StringAlignment.Near : sf.LineAlignment = StringAlignment.Center
         End Select
         If Not st.Wrap Then sf.FormatFlags = StringFormatFlags.NoWrap
+        ' NoClip: libgdiplus cuts the dots of Ä/Ö/Ü off above the layout rectangle; the clip below keeps the text in its cell
+        sf.FormatFlags = sf.FormatFlags Or StringFormatFlags.NoClip
         sf.Trimming = StringTrimming.None
         If sf.LineAlignment <> StringAlignment.Near AndAlso (st.Wrap OrElse text.IndexOf(ControlChars.Lf) >= 0) AndAlso
            g.MeasureString(text, st.Font, inner.Width, sf).Height > inner.Height Then sf.LineAlignment = StringAlignment.Near
+        Dim state = g.Save()
+        g.IntersectClip(New Rectangle(inner.X, rc.Top - rc.Height \ 2, inner.Width, rc.Height + rc.Height \ 2))
         g.DrawString(text, st.Font, b, New RectangleF(inner.X, inner.Y, inner.Width, inner.Height), sf)
+        g.Restore(state)
       End Using
     End Sub
 
@@ -2076,6 +2081,7 @@ Namespace C1.Win.C1FlexGrid
       For k = 0 To Math.Min(parts.Length, 3) - 1
         Using sf As New StringFormat()
           sf.Alignment = If(k = 0, StringAlignment.Near, If(k = 1, StringAlignment.Center, StringAlignment.Far))
+          sf.FormatFlags = StringFormatFlags.NoClip
           g.DrawString(parts(k), f, Brushes.Black, rc, sf)
         End Using
       Next
@@ -2103,6 +2109,10 @@ Namespace C1.Win.C1FlexGrid
       End If
       Dim fit = 1.0F
       If (_flags And (PrintGridFlags.FitToPageWidth Or PrintGridFlags.FitToPage)) <> 0 AndAlso total > availW Then fit = CSng(availW / total)
+      If (_flags And PrintGridFlags.FitToPage) <> 0 Then ' the whole grid on one page: its height fits too
+        Dim totalH = _fixedRows.Concat(_flowRows).Sum(Function(r) _grid.Rows(r).HeightDisplay)
+        If totalH * k0 * fit > tableH Then fit = CSng(tableH / (totalH * k0))
+      End If
       _scale = k0 * fit
       Dim wpx = CInt(availW / fit), hpx = CInt(tableH / _scale)
       ' column pages (fixed columns repeat)

@@ -1,3 +1,4 @@
+Imports System.Drawing.Printing
 Imports System.Text
 
 ' Die Briefbox (frmBrief), geöffnet über "Brief Schreiben" im Menü Extras des Hauptfensters.
@@ -146,6 +147,46 @@ Public Class BriefTests
         Assert.Contains("50667 Köln", text)
         Assert.Contains("Kündigung", text)
         Assert.Contains("Sehr geehrter Herr Bauer,", text)
+        haupt.Hide()
+    End Sub
+
+    ' Der Brief, in der Textverarbeitung gedruckt: der Absender im Briefkopf rechts und größer als
+    ' im Text, jede beschriebene Zeile auf dem Papier, die leeren Zeilen vor dem Datum in voller Höhe.
+    <Fact>
+    Public Sub BriefWirdMitSeinemLayoutGedruckt()
+        Dim haupt = Start()
+        Dim zeilen As String() = Nothing
+        Dim bilder As PreviewPageInfo() = Nothing
+        InBriefbox(haupt, Sub(b)
+                              b.List1.Row = 2
+                              b.txtAbsVorname.Text = "Max" : b.txtAbsNachname.Text = "Muster"
+                              b.txtAbsStrasse.Text = "Hauptstr. 5" : b.txtAbsPLZ.Text = "10115" : b.txtAbsOrt.Text = "Berlin"
+                              b.txtBetreff.Text = "Kündigung"
+                              Antworten(Function(f)
+                                            Dim t = TryCast(f, frmTextverarbeitung)
+                                            If t Is Nothing Then Return False
+                                            zeilen = t.rtbText.Lines.Where(Function(z) z.Trim() <> "").ToArray()
+                                            t.BeginInvoke(New Action(Sub()
+                                                                         t.mnuDrucken.PerformClick()
+                                                                         t.Close()
+                                                                     End Sub))
+                                            Return True
+                                        End Function)
+                              Antworten(Function(f)
+                                            If TypeOf f IsNot PrintPreviewDialog Then Return False
+                                            bilder = FensterTests.Seiten(CType(f, PrintPreviewDialog))
+                                            Return True
+                                        End Function)
+                              b.mnuBriefSchreiben.PerformClick()
+                          End Sub)
+        Assert.Equal(1, bilder.Length)
+        Dim baender = FensterTests.Textzeilen(bilder(0).Image)
+        Assert.Equal(zeilen.Length, baender.Count)
+        Assert.True(baender(0).Left > bilder(0).Image.Width \ 2)
+        Assert.True(baender(0).Height > baender.Last().Height)
+        Dim datum = Array.FindIndex(zeilen, Function(z) z.Contains(", den "))
+        Dim abstand = baender(datum - 1).Top - baender(datum - 2).Top
+        Assert.True(baender(datum).Top - baender(datum - 1).Top >= 3 * abstand - 2)
         haupt.Hide()
     End Sub
 

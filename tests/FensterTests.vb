@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 Public Class FensterTests
 
     ' Rendert die Seiten einer Druckvorschau über einen PreviewPrintController und schließt sie.
-    Private Shared Function Seiten(vorschau As PrintPreviewDialog) As PreviewPageInfo()
+    Friend Shared Function Seiten(vorschau As PrintPreviewDialog) As PreviewPageInfo()
         Dim pc As New PreviewPrintController
         vorschau.Document.PrintController = pc
         vorschau.Document.Print()
@@ -22,6 +22,48 @@ Public Class FensterTests
         End Using
         Return False
     End Function
+
+    ' Die Textzeilen einer Seite: je Streifen aufeinanderfolgender Bildpunktzeilen mit dunklen
+    ' Punkten das Rechteck um diese Punkte, von oben nach unten.
+    Friend Shared Function Textzeilen(seite As Image) As List(Of Rectangle)
+        Dim zeilen As New List(Of Rectangle)
+        Using bmp As New Bitmap(seite)
+            Dim daten = bmp.LockBits(New Rectangle(0, 0, bmp.Width, bmp.Height), Imaging.ImageLockMode.ReadOnly, Imaging.PixelFormat.Format32bppArgb)
+            Dim px((daten.Stride \ 4) * bmp.Height - 1) As Integer
+            Runtime.InteropServices.Marshal.Copy(daten.Scan0, px, 0, px.Length)
+            bmp.UnlockBits(daten)
+            Dim streifen As Rectangle = Rectangle.Empty
+            For y As Integer = 0 To bmp.Height - 1
+                Dim links As Integer = -1, rechts As Integer = -1
+                For x As Integer = 0 To bmp.Width - 1
+                    Dim c = Color.FromArgb(px(y * daten.Stride \ 4 + x))
+                    If c.A > 128 AndAlso c.GetBrightness() < 0.5 Then
+                        If links < 0 Then links = x
+                        rechts = x
+                    End If
+                Next
+                If links >= 0 And streifen.IsEmpty Then
+                    streifen = New Rectangle(links, y, rechts - links + 1, 1)
+                ElseIf links >= 0 Then
+                    streifen = Rectangle.Union(streifen, New Rectangle(links, y, rechts - links + 1, 1))
+                ElseIf Not streifen.IsEmpty Then
+                    zeilen.Add(streifen) : streifen = Rectangle.Empty
+                End If
+            Next
+            If Not streifen.IsEmpty Then zeilen.Add(streifen)
+        End Using
+        Return zeilen
+    End Function
+
+    ' Antwortet auf den nächsten Druckdialog mit OK.
+    Private Shared Sub DruckdialogOK()
+        Antworten(Function(f)
+                      Dim ok = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "OK")
+                      If ok Is Nothing OrElse TypeOf f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(f) IsNot PrintDialog Then Return False
+                      ok.PerformClick()
+                      Return True
+                  End Function)
+    End Sub
 
     Private Shared Function Hauptfenster() As frmHausrat
         Leeren()
@@ -107,12 +149,7 @@ Public Class FensterTests
                                                    End Sub))
                       Return True
                   End Function)
-        Antworten(Function(f)
-                      Dim ok = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "OK")
-                      If ok Is Nothing OrElse TypeOf f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(f) IsNot PrintDialog Then Return False
-                      ok.PerformClick()
-                      Return True
-                  End Function)
+        DruckdialogOK()
         haupt.mnuDruckKartei.PerformClick()
         Assert.True(NeuerAuftrag(vorher))
         haupt.Hide()
@@ -135,6 +172,57 @@ Public Class FensterTests
                   End Function)
         haupt.mnuListeDrucken.PerformClick()
         Assert.True(NeuerAuftrag(vorher))
+        haupt.Hide()
+    End Sub
+
+    ' Die Liste druckt große Umlaute mit ihren Punkten: dieselbe Liste mit "Ö"/"Ü" statt "O"/"U"
+    ' hat mehr dunkle Bildpunkte.
+    <Fact>
+    Public Sub ListeDrucktUmlautPunkte()
+        Dim haupt = Hauptfenster()
+        Dim punkte As New List(Of Integer)
+        For Each wort In {"ÖÖÖÖÖÖ", "OOOOOO"}
+            haupt.List1.SetData(1, Beschreibung, wort)
+            haupt.List1.SetData(1, Raum, wort.Replace("Ö", "Ü").Replace("O", "U"))
+            Antworten(Function(f)
+                          If TypeOf f IsNot PrintPreviewDialog Then Return False
+                          punkte.Add(Textzeilen(Seiten(CType(f, PrintPreviewDialog))(0).Image).Sum(Function(z) z.Height))
+                          Return True
+                      End Function)
+            haupt.mnuListeDrucken.PerformClick()
+        Next
+        Assert.True(punkte(0) > punkte(1), String.Join(" ", punkte))
+        haupt.Hide()
+    End Sub
+
+    ' Drucken › Etiketten drucken: ein Bogen mit allen 24 Etiketten ist eine Seite.
+    <Fact>
+    Public Sub EtikettenbogenIstEineSeite()
+        Dim haupt = Hauptfenster()
+        Dim bilder As PreviewPageInfo() = Nothing
+        Antworten(Function(f)
+                      Dim et = TryCast(f, frmEtiketten)
+                      If et Is Nothing Then Return False
+                      et.chkMFAw.Checked = True
+                      et.List1.Rows(1).Selected = True
+                      et.List1.Rows(2).Selected = True
+                      For i As Integer = 1 To 12
+                          et.Button3.PerformClick()
+                      Next
+                      et.BeginInvoke(New Action(Sub()
+                                                    et.btnPrint.PerformClick()
+                                                    et.Close()
+                                                End Sub))
+                      Return True
+                  End Function)
+        DruckdialogOK()
+        Antworten(Function(f)
+                      If TypeOf f IsNot PrintPreviewDialog Then Return False
+                      bilder = Seiten(CType(f, PrintPreviewDialog))
+                      Return True
+                  End Function)
+        haupt.mnuEtiketten.PerformClick()
+        Assert.Equal(1, bilder.Length)
         haupt.Hide()
     End Sub
 

@@ -96,6 +96,19 @@ Public Class HausratMenueTests
         haupt.Hide()
     End Sub
 
+    ' Die Hilfe zu den Zusatz-Feldern öffnet so groß wie die anderen Hilfefenster.
+    <Fact>
+    Public Sub HilfeSchaetzwertSoGrossWieDieAnderenHilfen()
+        Dim haupt = Starte()
+        Dim groessen As New List(Of Size)
+        For Each knopf As ToolStripItem In {haupt.mnuHilfeListe, haupt.mnuHilfeSchaetzWert}
+            Antwort(Of frmHilfeBasis)(Sub(f) groessen.Add(f.Size))
+            knopf.PerformClick()
+        Next
+        Assert.Equal(groessen(0), groessen(1))
+        haupt.Hide()
+    End Sub
+
     <Fact>
     Public Sub InfoVersicherungOeffnetDenVersicherungsreiter()
         Dim haupt = Starte()

@@ -67,4 +67,21 @@ Public Class TextverarbeitungTests
         Assert.Equal("Garantie für Waschmaschine bis 2028", File.ReadAllText(ziel, System.Text.Encoding.Default))
     End Sub
 
+    ' Ein Text von 77 Zeilen wird auf zwei Seiten gedruckt, ohne eine Zeile zu verlieren.
+    <Fact>
+    Public Sub LangerTextAufZweiSeiten()
+        Dim bilder As Drawing.Printing.PreviewPageInfo() = Nothing
+        MitTextverarbeitung(Sub(tv)
+                                tv.rtbText.Text = String.Join(vbLf, Enumerable.Range(1, 77).Select(Function(i) "Zeile " & i))
+                                TestUmgebung.Antworten(Function(f)
+                                                           If TypeOf f IsNot PrintPreviewDialog Then Return False
+                                                           bilder = FensterTests.Seiten(CType(f, PrintPreviewDialog))
+                                                           Return True
+                                                       End Function)
+                                tv.mnuDrucken.PerformClick()
+                            End Sub)
+        Assert.Equal(2, bilder.Length)
+        Assert.Equal(77, bilder.Sum(Function(b) FensterTests.Textzeilen(b.Image).Count))
+    End Sub
+
 End Class
