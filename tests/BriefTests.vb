@@ -172,11 +172,7 @@ Public Class BriefTests
                                                                      End Sub))
                                             Return True
                                         End Function)
-                              Antworten(Function(f)
-                                            If TypeOf f IsNot PrintPreviewDialog Then Return False
-                                            bilder = FensterTests.Seiten(CType(f, PrintPreviewDialog))
-                                            Return True
-                                        End Function)
+                              FensterTests.VorschauSeiten(Sub(s) bilder = s)
                               b.mnuBriefSchreiben.PerformClick()
                           End Sub)
         Assert.Equal(1, bilder.Length)

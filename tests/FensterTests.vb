@@ -55,6 +55,15 @@ Public Class FensterTests
         Return zeilen
     End Function
 
+    ' Antwortet auf die nächste Druckvorschau: gibt ihre Seiten an nimm und schließt sie.
+    Friend Shared Sub VorschauSeiten(nimm As Action(Of PreviewPageInfo()))
+        Antworten(Function(f)
+                      If TypeOf f IsNot PrintPreviewDialog Then Return False
+                      nimm(Seiten(CType(f, PrintPreviewDialog)))
+                      Return True
+                  End Function)
+    End Sub
+
     ' Antwortet auf den nächsten Druckdialog mit OK.
     Private Shared Sub DruckdialogOK()
         Antworten(Function(f)
@@ -184,11 +193,7 @@ Public Class FensterTests
         For Each wort In {"ÖÖÖÖÖÖ", "OOOOOO"}
             haupt.List1.SetData(1, Beschreibung, wort)
             haupt.List1.SetData(1, Raum, wort.Replace("Ö", "Ü").Replace("O", "U"))
-            Antworten(Function(f)
-                          If TypeOf f IsNot PrintPreviewDialog Then Return False
-                          punkte.Add(Textzeilen(Seiten(CType(f, PrintPreviewDialog))(0).Image).Sum(Function(z) z.Height))
-                          Return True
-                      End Function)
+            VorschauSeiten(Sub(s) punkte.Add(Textzeilen(s(0).Image).Sum(Function(z) z.Height)))
             haupt.mnuListeDrucken.PerformClick()
         Next
         Assert.True(punkte(0) > punkte(1), String.Join(" ", punkte))
@@ -216,11 +221,7 @@ Public Class FensterTests
                       Return True
                   End Function)
         DruckdialogOK()
-        Antworten(Function(f)
-                      If TypeOf f IsNot PrintPreviewDialog Then Return False
-                      bilder = Seiten(CType(f, PrintPreviewDialog))
-                      Return True
-                  End Function)
+        VorschauSeiten(Sub(s) bilder = s)
         haupt.mnuEtiketten.PerformClick()
         Assert.Equal(1, bilder.Length)
         haupt.Hide()

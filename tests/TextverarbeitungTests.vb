@@ -73,11 +73,7 @@ Public Class TextverarbeitungTests
         Dim bilder As Drawing.Printing.PreviewPageInfo() = Nothing
         MitTextverarbeitung(Sub(tv)
                                 tv.rtbText.Text = String.Join(vbLf, Enumerable.Range(1, 77).Select(Function(i) "Zeile " & i))
-                                TestUmgebung.Antworten(Function(f)
-                                                           If TypeOf f IsNot PrintPreviewDialog Then Return False
-                                                           bilder = FensterTests.Seiten(CType(f, PrintPreviewDialog))
-                                                           Return True
-                                                       End Function)
+                                FensterTests.VorschauSeiten(Sub(s) bilder = s)
                                 tv.mnuDrucken.PerformClick()
                             End Sub)
         Assert.Equal(2, bilder.Length)
