@@ -58,7 +58,10 @@ Public Class frmTextverarbeitung
         Dim auswahl As Integer = rtbText.SelectionStart, auswahlLaenge As Integer = rtbText.SelectionLength
         Dim rand As Rectangle = e.MarginBounds
         Dim y As Single = rand.Top
-        Dim punkt As Single = 100.0F / rtbText.CreateGraphics().DpiX ' ein Bildpunkt des Textfelds in 1/100 Zoll
+        Dim punkt As Single ' ein Bildpunkt des Textfelds in 1/100 Zoll
+        Using g As Graphics = rtbText.CreateGraphics()
+            punkt = 100.0F / g.DpiX
+        End Using
         Do While druckPos < text.Length
             Dim ende As Integer = text.IndexOf(vbLf, druckPos)
             If ende < 0 Then ende = text.Length
