@@ -13,14 +13,7 @@ Public Class FensterTests
 
     ' True, wenn auf der Seite unterhalb von ab etwas gezeichnet ist (ein dunkler Bildpunkt).
     Private Shared Function Beschrieben(seite As Image, Optional ab As Integer = 0) As Boolean
-        Using bmp As New Bitmap(seite)
-            For x As Integer = 0 To bmp.Width - 1 Step 3
-                For y As Integer = ab To bmp.Height - 1 Step 3
-                    If bmp.GetPixel(x, y).GetBrightness() < 0.5 Then Return True
-                Next
-            Next
-        End Using
-        Return False
+        Return Textzeilen(seite).Any(Function(z) z.Bottom > ab)
     End Function
 
     ' Die Textzeilen einer Seite: je Streifen aufeinanderfolgender Bildpunktzeilen mit dunklen
@@ -95,11 +88,7 @@ Public Class FensterTests
         Assert.True(seite.Visible)
 
         Dim bilder As PreviewPageInfo() = Nothing
-        Antworten(Function(f)
-                      If TypeOf f IsNot PrintPreviewDialog Then Return False
-                      bilder = Seiten(CType(f, PrintPreviewDialog))
-                      Return True
-                  End Function)
+        VorschauSeiten(Sub(s) bilder = s)
         seite.btnDrucken.PerformClick()
         Assert.Equal(1, bilder.Length)
         Assert.True(Beschrieben(bilder(0).Image, 150))
