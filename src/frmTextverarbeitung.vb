@@ -65,7 +65,7 @@ Public Class frmTextverarbeitung
         Do While druckPos < text.Length
             Dim ende As Integer = text.IndexOf(vbLf, druckPos)
             If ende < 0 Then ende = text.Length
-            Dim zeile As String = text.Substring(druckPos, ende - druckPos)
+            Dim zeile As String = text.Substring(druckPos, ende - druckPos).TrimEnd(ControlChars.Cr)
             rtbText.Select(druckPos, Math.Max(zeile.Length, 1))
             Dim schrift As Font = If(rtbText.SelectionFont, rtbText.Font)
             Dim format As New StringFormat(StringFormat.GenericTypographic)
@@ -92,7 +92,7 @@ Public Class frmTextverarbeitung
             y += hoehe
             druckPos += zeichen
             If zeichen < zeile.Length Then Exit Do
-            druckPos += 1
+            druckPos = ende + 1
         Loop
         rtbText.Select(auswahl, auswahlLaenge)
         e.HasMorePages = druckPos < text.Length

@@ -1113,7 +1113,7 @@ Namespace C1.Win.C1FlexGrid
         If sf.LineAlignment <> StringAlignment.Near AndAlso (st.Wrap OrElse text.IndexOf(ControlChars.Lf) >= 0) AndAlso
            g.MeasureString(text, st.Font, inner.Width, sf).Height > inner.Height Then sf.LineAlignment = StringAlignment.Near
         Dim state = g.Save()
-        g.IntersectClip(New Rectangle(inner.X, rc.Top - rc.Height \ 2, inner.Width, rc.Height + rc.Height \ 2))
+        g.IntersectClip(New Rectangle(inner.X, rc.Top - rc.Height \ 2, inner.Width, inner.Bottom - rc.Top + rc.Height \ 2))
         g.DrawString(text, st.Font, b, New RectangleF(inner.X, inner.Y, inner.Width, inner.Height), sf)
         g.Restore(state)
       End Using
@@ -2109,9 +2109,13 @@ Namespace C1.Win.C1FlexGrid
       End If
       Dim fit = 1.0F
       If (_flags And (PrintGridFlags.FitToPageWidth Or PrintGridFlags.FitToPage)) <> 0 AndAlso total > availW Then fit = CSng(availW / total)
-      If (_flags And PrintGridFlags.FitToPage) <> 0 Then ' the whole grid on one page: its height fits too
-        Dim totalH = _fixedRows.Concat(_flowRows).Sum(Function(r) _grid.Rows(r).HeightDisplay)
-        If totalH * k0 * fit > tableH Then fit = CSng(tableH / (totalH * k0))
+      _heights = RowHeights(g, k0 * fit)
+      If (_flags And PrintGridFlags.FitToPage) <> 0 Then ' the whole grid on one page, at its heights on paper
+        Dim totalH = _heights.Values.Sum()
+        If totalH * k0 * fit > tableH Then
+          fit = CSng(tableH / (totalH * k0))
+          If (_flags And PrintGridFlags.ExtendLastCol) <> 0 AndAlso last >= 0 Then _widths(last) += CInt(availW / fit) - total : _heights = RowHeights(g, k0 * fit)
+        End If
       End If
       _scale = k0 * fit
       Dim wpx = CInt(availW / fit), hpx = CInt(tableH / _scale)
@@ -2129,21 +2133,9 @@ Namespace C1.Win.C1FlexGrid
         cur.Add(c) : curW += _widths(c)
       Next
       _colPages.Add(cur)
-      ' row heights: wrapped text may need more room on paper
-      _heights = New Dictionary(Of Integer, Integer)
-      Dim st = g.Save()
-      g.ScaleTransform(_scale, _scale)
-      For Each r In _fixedRows.Concat(_flowRows)
-        Dim h = _grid.Rows(r).HeightDisplay
-        For Each c In _widths.Keys
-          Dim rs = _grid.Resolve(r, c, True)
-          If Not rs.Wrap Then Continue For
-          Dim t = _grid.CellText(r, c)
-          If t <> "" Then h = Math.Max(h, CInt(Math.Ceiling(g.MeasureString(t, rs.Font, Math.Max(1, _widths(c) - 5)).Height)) + 4)
-        Next
-        _heights(r) = Math.Min(h, Math.Max(1, hpx))
+      For Each r In _heights.Keys.ToList()
+        _heights(r) = Math.Min(_heights(r), Math.Max(1, hpx))
       Next
-      g.Restore(st)
       Dim fixH = 0
       For Each r In _fixedRows
         fixH += _heights(r)
@@ -2164,6 +2156,25 @@ Namespace C1.Win.C1FlexGrid
         Next
       Next
     End Sub
+
+    ' row heights: wrapped text may need more room on paper
+    Private Function RowHeights(g As Graphics, scale As Single) As Dictionary(Of Integer, Integer)
+      Dim heights As New Dictionary(Of Integer, Integer)
+      Dim st = g.Save()
+      g.ScaleTransform(scale, scale)
+      For Each r In _fixedRows.Concat(_flowRows)
+        Dim h = _grid.Rows(r).HeightDisplay
+        For Each c In _widths.Keys
+          Dim rs = _grid.Resolve(r, c, True)
+          If Not rs.Wrap Then Continue For
+          Dim t = _grid.CellText(r, c)
+          If t <> "" Then h = Math.Max(h, CInt(Math.Ceiling(g.MeasureString(t, rs.Font, Math.Max(1, _widths(c) - 5)).Height)) + 4)
+        Next
+        heights(r) = h
+      Next
+      g.Restore(st)
+      Return heights
+    End Function
 
     Private Sub PrintPage(sender As Object, e As PrintPageEventArgs)
       Dim g = e.Graphics, mb = e.MarginBounds

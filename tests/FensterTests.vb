@@ -57,11 +57,12 @@ Public Class FensterTests
                   End Function)
     End Sub
 
-    ' Antwortet auf den nächsten Druckdialog mit OK.
+    ' Antwortet auf den nächsten Druck- oder Seitendialog mit OK.
     Private Shared Sub DruckdialogOK()
         Antworten(Function(f)
                       Dim ok = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "OK")
-                      If ok Is Nothing OrElse TypeOf f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(f) IsNot PrintDialog Then Return False
+                      Dim dialog = f.GetType().GetField("owner", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(f)
+                      If ok Is Nothing OrElse (TypeOf dialog IsNot PrintDialog AndAlso TypeOf dialog IsNot PageSetupDialog) Then Return False
                       ok.PerformClick()
                       Return True
                   End Function)
@@ -186,6 +187,24 @@ Public Class FensterTests
             haupt.mnuListeDrucken.PerformClick()
         Next
         Assert.True(punkte(0) > punkte(1), String.Join(" ", punkte))
+        haupt.Hide()
+    End Sub
+
+    ' Der Druckknopf unter "Anmerkungen": eine lange Anmerkung, deren Zeilen auf Papier umbrechen,
+    ' steht ganz auf einer Seite, bis zu ihrer letzten, kurzen Zeile.
+    <Fact>
+    Public Sub LangeAnmerkungAufEinerSeite()
+        Dim haupt = Hauptfenster()
+        haupt.txtAnm.Text = String.Join(vbCrLf, Enumerable.Range(1, 24).Select(Function(i) "Zeile " & i & String.Concat(Enumerable.Repeat(" Bezug aus Leinen, waschbar", 6)))) & vbCrLf & "Ende"
+        Dim doc = haupt.grdPrint.PrintParameters.PrintDocument, pc As New PreviewPrintController
+        AddHandler doc.BeginPrint, Sub() doc.PrintController = pc
+        DruckdialogOK()
+        DruckdialogOK()
+        haupt.cmdPrintAnm.PerformClick()
+        Dim bilder = pc.GetPreviewPageInfo()
+        Assert.Equal(1, bilder.Length)
+        Dim zeilen = Textzeilen(bilder(0).Image)
+        Assert.True(zeilen.Last().Width * 4 < zeilen.Max(Function(z) z.Width), String.Join(" ", zeilen))
         haupt.Hide()
     End Sub
 

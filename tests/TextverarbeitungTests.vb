@@ -67,12 +67,17 @@ Public Class TextverarbeitungTests
         Assert.Equal("Garantie für Waschmaschine bis 2028", File.ReadAllText(ziel, System.Text.Encoding.Default))
     End Sub
 
-    ' Ein Text von 77 Zeilen wird auf zwei Seiten gedruckt, ohne eine Zeile zu verlieren.
+    ' Eine Textdatei von 77 Zeilen mit Windows-Zeilenenden (CR LF) wird auf zwei Seiten gedruckt,
+    ' ohne eine Zeile zu verlieren.
     <Fact>
     Public Sub LangerTextAufZweiSeiten()
+        TestUmgebung.Leeren()
+        Dim datei As String = Path.Combine(DatenOrdner(), "lang.txt")
+        File.WriteAllText(datei, String.Join(vbCrLf, Enumerable.Range(1, 77).Select(Function(i) "Zeile " & i)))
         Dim bilder As Drawing.Printing.PreviewPageInfo() = Nothing
         MitTextverarbeitung(Sub(tv)
-                                tv.rtbText.Text = String.Join(vbLf, Enumerable.Range(1, 77).Select(Function(i) "Zeile " & i))
+                                TestUmgebung.Antworten(TestUmgebung.Dateiwahl(datei))
+                                tv.mnuOeffnen.PerformClick()
                                 FensterTests.VorschauSeiten(Sub(s) bilder = s)
                                 tv.mnuDrucken.PerformClick()
                             End Sub)
