@@ -123,7 +123,9 @@ Public Class frmDatenToUsb
             End If
 
         Catch ex As Exception
-            MessageBox.Show("Fehler beim kopieren der Dateien")
+            Me.Cursor = Cursors.Default
+            lblMeldungCopy.Visible = False
+            MessageBox.Show("Fehler beim kopieren der Dateien" & vbNewLine & ex.Message, "Daten Hausratverwaltung", MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
         End Try
 
         MessageBox.Show("Die Daten der Hausratverwaltung wurden auf den USB-Stick kopiert!", "Daten Hausratverwaltung", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -181,10 +183,16 @@ Public Class frmDatenToUsb
         Try
             If My.Computer.FileSystem.DirectoryExists(Pfad) Then
                 My.Computer.FileSystem.CopyDirectory(Pfad, PfadAusPc, True)
+            Else
+                Me.Cursor = Cursors.Default
+                lblMeldungCopy.Visible = False
+                MessageBox.Show("Der Ordner  " & Pfad & "  wurde nicht gefunden!", "Daten vom USB-Stick nach PC", MessageBoxButtons.OK, MessageBoxIcon.Information) : Exit Sub
             End If
 
         Catch ex As Exception
-            MessageBox.Show("Fehler beim kopieren der Dateien")
+            Me.Cursor = Cursors.Default
+            lblMeldungCopy.Visible = False
+            MessageBox.Show("Fehler beim kopieren der Dateien" & vbNewLine & ex.Message, "Daten vom USB-Stick nach PC", MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
         End Try
 
         MessageBox.Show("Die Daten der Hausratverwaltung wurden vom USB-Stick auf den PC kopiert!", "Daten vom USB-Stick nach PC", MessageBoxButtons.OK, MessageBoxIcon.Information)

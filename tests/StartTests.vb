@@ -237,6 +237,24 @@ Public Class StartTests
         Directory.Delete(Stick, True)
     End Sub
 
+    ' Ein Stick ohne Datenordner: keine Erfolgsmeldung.
+    <Fact>
+    Public Sub StickOhneDaten()
+        Leeren()
+        If Directory.Exists(Stick) Then Directory.Delete(Stick, True)
+        Directory.CreateDirectory(Stick)
+        SchreibeInventar("Haus.ivw", NeueZeile("Sofa", "Möbel", "Wohnzimmer"))
+        Startfenster(Sub(s)
+                         s.mnuCopyUsbToPc.Visible = True
+                         s.mnuCopyUsbToPc.PerformClick()
+                         Klicken(s.lblStart)
+                     End Sub,
+                     StickKopie(Of frmDatenToUsb)(Function(u) u.btnUsbToPc))
+        Assert.Contains(Meldungen, Function(m) m.Contains("wurde nicht gefunden"))
+        Assert.DoesNotContain(Meldungen, Function(m) m.Contains("auf den PC kopiert"))
+        Directory.Delete(Stick, True)
+    End Sub
+
     <Fact>
     Public Sub ProgrammAufStick()
         Leeren()
