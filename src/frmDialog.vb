@@ -126,9 +126,10 @@ Public Class frmDialog
                         cboOrt.Items.Add(s)
                     End If
                 Next
-                .List1.Redraw = True
             Catch ex As Exception
                 MessageBox.Show("Fehler beim Lesen der Liste Hersteller und Ort")
+            Finally
+                .List1.Redraw = True
             End Try
         End With
 
@@ -229,7 +230,7 @@ Public Class frmDialog
             cboKategorie.Items.Add(cboKategorie.Text)
             ' New categories also go into the main form's list. New descriptions, makers and
             ' places stay in this dialog only.
-            frmHausrat.cboKategorie.Items.Add(cboKategorie.Text)
+            If cboKategorie.Text <> "" AndAlso Not frmHausrat.cboKategorie.Items.Contains(cboKategorie.Text) Then frmHausrat.cboKategorie.Items.Add(cboKategorie.Text)
         End If
         cboKategorie.SelectionLength = 0
     End Sub
@@ -262,7 +263,7 @@ Public Class frmDialog
             newItem = False
             cboRaum.Items.Add(cboRaum.Text)
             ' New rooms also go into the main form's list.
-            frmHausrat.cboRaum.Items.Add(cboRaum.Text)
+            If cboRaum.Text <> "" AndAlso Not frmHausrat.cboRaum.Items.Contains(cboRaum.Text) Then frmHausrat.cboRaum.Items.Add(cboRaum.Text)
         End If
         cboRaum.SelectionLength = 0
     End Sub
@@ -288,9 +289,10 @@ Public Class frmDialog
                         cboBeschreibung.Items.Add(s)
                     End If
                 Next
-                .List1.Redraw = True
             Catch ex As Exception
                 MessageBox.Show("Fehler beim Lesen der Liste Beschreibung")
+            Finally
+                .List1.Redraw = True
             End Try
         End With
 
