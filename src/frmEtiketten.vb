@@ -84,7 +84,7 @@ Partial Public Class frmEtiketten
         Dim tL As C1.Win.C1FlexGrid.C1FlexGrid
         tL = Me.tabDrucken
 
-        For row = 2 To 60
+        For row = 1 To 64
             For col = 0 To 2
                 CR = tL.GetCellRange(row, col)
                 CR.StyleNew.Font = New Font(f, sf, FontStyle.Regular)
@@ -108,6 +108,7 @@ Partial Public Class frmEtiketten
         ' ShowDialog blocks until the help window is closed.
         hilfe.ShowDialog()
         hilfe.Close()
+        hilfe.Dispose()
 
     End Sub
 
