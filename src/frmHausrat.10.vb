@@ -187,10 +187,12 @@ Partial Public Class frmHausrat
         Dim beschr1 = Regex.Replace(txtBeschreibung.Text, "[\\&.,!?;:/()]", "")
         beschr1 = Regex.Replace(beschr1, "[""]", "")
         Dim ext As String = ""
-        ' Timestamp parts are not zero-padded: 5 March 2024, 09:07:08 gives "202435978", so the
-        ' description "TV (Wohnzimmer)" becomes "TV Wohnzimmer_dokument202435978". Different
-        ' moments can yield the same name, and the copy below then overwrites that file.
-        DokName1 = beschr1 & "_dokument" & Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second
+        Dim AltName1 As String = DokName1
+        Dim AltPfad1 As String = FullPfadDok
+        ' Timestamp parts are zero-padded: 5 March 2024, 09:07:08 gives "20240305090708", so the
+        ' description "TV (Wohnzimmer)" becomes "TV Wohnzimmer_dokument20240305090708". Fetches
+        ' within the same second yield the same name, and the copy below then overwrites that file.
+        DokName1 = beschr1 & "_dokument" & Now.ToString("yyyyMMddHHmmss", System.Globalization.CultureInfo.InvariantCulture)
         '
         ext = My.Computer.FileSystem.GetFileInfo(newDok).Extension
         ' Extension carries its leading dot, for example ".pdf", and is appended unchanged.
@@ -218,6 +220,8 @@ Partial Public Class frmHausrat
             End If
         Catch ex As Exception
             MessageBox.Show("Fehler beim kopieren von Datei " & newDok & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            DokName1 = AltName1
+            FullPfadDok = AltPfad1
         End Try
         stbPfadDok.Text = "  Dokument 1: " & DokName1 & "   Dokument 2: " & DokName2
 
@@ -243,26 +247,24 @@ Partial Public Class frmHausrat
         ' Without a full path nothing is deleted, even after the user confirmed.
         If FullPfadDok = "" Then Exit Sub
 
-        If My.Computer.FileSystem.FileExists(FullPfadDok) = True Then        ' Datei ist vorhanden
-            Try
-                System.IO.File.Delete(FullPfadDok)
+        Try
+            If My.Computer.FileSystem.FileExists(FullPfadDok) = True Then System.IO.File.Delete(FullPfadDok)
 
-                ' Names and the grid cell are cleared only after the delete succeeded; if the file
-                ' no longer exists or deletion fails, the reference stays.
-                FullPfadDok = ""
-                DokName1 = ""
+            ' Names and the grid cell are cleared after the delete, also when the file no longer
+            ' exists; if deletion fails, the reference stays.
+            FullPfadDok = ""
+            DokName1 = ""
 
-                stbPfadDok.Text = "  Dokument 1: " & DokName1 & "   Dokument 2: " & DokName2
-                List1.SetData(List1.Row, PfadDok1, "")
+            stbPfadDok.Text = "  Dokument 1: " & DokName1 & "   Dokument 2: " & DokName2
+            List1.SetData(List1.Row, PfadDok1, "")
 
-                mnuDokOpen.Enabled = False
-                mnuDokOpenAuswahl.Enabled = False
-                mnuDelDok.Enabled = False
-                tlbDokZeigen.Enabled = False
-            Catch ex As Exception
-                MessageBox.Show(ex.Message)
-            End Try
-        End If
+            mnuDokOpen.Enabled = False
+            mnuDokOpenAuswahl.Enabled = False
+            mnuDelDok.Enabled = False
+            tlbDokZeigen.Enabled = False
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 
