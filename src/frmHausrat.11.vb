@@ -150,9 +150,10 @@ Partial Public Class frmHausrat
         DokDurchsucht = Regex.Replace(txtBeschreibung.Text, "[\\&.,!?;:/()]", "") ' Zeichen ausschließen
         DokDurchsucht = Regex.Replace(DokDurchsucht, "[""]", "") 'Zeichen ausschließen
         ' The name gets the item description, a fixed "_dokument-2-" marker and the current time.
-        ' The time fields are joined without separators or zero padding, so hour 9 and minute 5
-        ' give "95".
-        Globale_Variablen.DokName2 = DokDurchsucht & "_dokument-2-" & Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second
+        ' The time fields are zero-padded, so 5 March 2024, 09:07:08 gives "20240305090708".
+        Dim AltName2 As String = Globale_Variablen.DokName2
+        Dim AltPfad2 As String = Globale_Variablen.FullPfadDok2
+        Globale_Variablen.DokName2 = DokDurchsucht & "_dokument-2-" & Now.ToString("yyyyMMddHHmmss", System.Globalization.CultureInfo.InvariantCulture)
         Dim Endung As String = My.Computer.FileSystem.GetFileInfo(newDok).Extension
         Globale_Variablen.DokName2 += Endung
         ' This adds the trailing backslash to the shared document folder itself, so every later
@@ -181,10 +182,12 @@ Partial Public Class frmHausrat
             End If
         Catch Ex As Exception
             MessageBox.Show("Fehler beim kopieren von Datei " & newDok & Ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Globale_Variablen.DokName2 = AltName2
+            Globale_Variablen.FullPfadDok2 = AltPfad2
         End Try
 
-        ' Menu and toolbar state follows DokName2, which is already set at this point whether or
-        ' not the copy succeeded.
+        ' Menu and toolbar state follows DokName2, which holds the new name after a successful
+        ' copy and the previous name otherwise.
         If Not Globale_Variablen.DokName2 = "" Then
             mnuDelDok2.Enabled = True
             mnuDok2Open.Enabled = True
@@ -246,24 +249,22 @@ Partial Public Class frmHausrat
 
         If Not Globale_Variablen.DokName2 = "" Then
             If MessageBox.Show("Soll das Dokument 2   " & Globale_Variablen.DokName2 & " gelöscht werden ?", "Dokument löschen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                ' If the file is already gone, neither the globals nor the grid cell are cleared.
-                If My.Computer.FileSystem.FileExists(Globale_Variablen.FullPfadDok2) Then
-                    Try
-                        File.Delete(Globale_Variablen.FullPfadDok2)
-                        ' The name and path are cleared only after Delete succeeds. If Delete
-                        ' throws, everything stays as it was.
-                        Globale_Variablen.FullPfadDok2 = ""
-                        Globale_Variablen.DokName2 = ""
+                ' If the file is already gone, only the globals and the grid cell are cleared.
+                Try
+                    If My.Computer.FileSystem.FileExists(Globale_Variablen.FullPfadDok2) Then File.Delete(Globale_Variablen.FullPfadDok2)
+                    ' The name and path are cleared only after Delete succeeds. If Delete
+                    ' throws, everything stays as it was.
+                    Globale_Variablen.FullPfadDok2 = ""
+                    Globale_Variablen.DokName2 = ""
 
-                        stbPfadDok.Text = "  Dokument 1: " & Globale_Variablen.DokName1 & "   Dokument 2: " & Globale_Variablen.DokName2
-                        Me.List1.SetData(Me.List1.Row, Globale_Variablen.PfadDok2, "")
-                        mnuDok2Open.Enabled = False
-                        mnuDok2OpenAusw.Enabled = False
-                        mnuDelDok2.Enabled = False
-                    Catch ex As Exception
-                        MessageBox.Show(ex.Message)
-                    End Try
-                End If
+                    stbPfadDok.Text = "  Dokument 1: " & Globale_Variablen.DokName1 & "   Dokument 2: " & Globale_Variablen.DokName2
+                    Me.List1.SetData(Me.List1.Row, Globale_Variablen.PfadDok2, "")
+                    mnuDok2Open.Enabled = False
+                    mnuDok2OpenAusw.Enabled = False
+                    mnuDelDok2.Enabled = False
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                End Try
             End If
         End If
 

@@ -238,6 +238,21 @@ Public Class HausratTests
         haupt.Hide()
     End Sub
 
+    ' Verweise auf Dokumente, deren Dateien schon fehlen, lassen sich entfernen.
+    <Fact>
+    Public Sub DokumenteOhneDateiEntfernen()
+        Dim z = NeueZeile("Lampe", "Licht", "Flur")
+        z(PfadDok1) = "weg1.pdf" : z(PfadDok2) = "weg2.pdf"
+        Dim haupt = Starte(z)
+        Antworten(MeldungMit(DialogResult.Yes))
+        haupt.mnuDelDok.PerformClick()
+        Antworten(MeldungMit(DialogResult.Yes))
+        haupt.mnuDelDok2.PerformClick()
+        Assert.Equal("", haupt.List1.GetData(1, PfadDok1))
+        Assert.Equal("", haupt.List1.GetData(1, PfadDok2))
+        haupt.Hide()
+    End Sub
+
     ' Neue Kategorien, Räume und Kaufjahre stehen gleich in den Filterlisten.
     <Fact>
     Public Sub NeueWerteInDenFilterlisten()
