@@ -463,6 +463,7 @@ Partial Public Class frmHausrat
 			stbDsNr.Text = List1.GetData(Zeile, Nr)
 		End If
 		newDs = False
+		frmNe.Dispose()
 		If List1.Rows.Count < 2 Then Exit Sub
 		' This sums EinkPreis over data rows 1 to Count-1. The result replaces the running total
 		' in lblSumGes and is written into SumGes on every row.
