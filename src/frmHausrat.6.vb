@@ -166,7 +166,9 @@ Partial Public Class frmHausrat
         Me.stbAnzDs.Text = "       Anzahl Datensätze: " & List1.Rows.Count - 1
 
         'Jetzt Foto laden
+        Dim imgAlt As Image = Me.Image1.Image
         Me.Image1.Image = Nothing
+        If imgAlt IsNot Nothing Then imgAlt.Dispose()
         Me.Image1.Width = Me.PanelFoto.Width
         Me.Image1.Height = Me.PanelFoto.Height
         ' In VB, Nothing compares equal to "", so a missing name also takes this branch.
