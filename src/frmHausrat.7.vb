@@ -258,6 +258,7 @@ Partial Public Class frmHausrat
 
 
         '***** Image gestalten
+        If Image1.Image IsNot Nothing Then Image1.Image.Dispose()
         Image1.Image = Nothing
         Image1.Width = PanelFoto.Width
         Image1.Height = PanelFoto.Height
