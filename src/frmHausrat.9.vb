@@ -76,7 +76,9 @@ Partial Public Class frmHausrat
                 Input(fnr, Pfad)
                 FileClose(fnr)
             Catch ex As Exception
-                MessageBox.Show("Fehler beim Schreiben der Datei Sicherung.txt")
+                FileClose(fnr)
+                MessageBox.Show("Fehler beim Lesen der Datei Sicherung.txt")
+                Exit Sub
             End Try
 
             ' The backslash is needed so that appending the weekday gives a subfolder, for example
@@ -156,7 +158,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button
         Dim frmEtk As New frmEtiketten
 
         frmEtk.ShowDialog()
-        frmEtk.Close()
+        frmEtk.Dispose()
     End Sub
 
     Private Sub tlbEtikettten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbEtikettten.Click
@@ -166,20 +168,20 @@ MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button
         Dim frmEtk As New frmEtiketten
 
         frmEtk.ShowDialog()
-        frmEtk.Close()
+        frmEtk.Dispose()
     End Sub
 
     Private Sub mnuHilfeEtiketten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHilfeEtiketten.Click
         Dim frmEtkH As New frmHilfeEtiketten
         frmEtkH.ShowDialog()
-        frmEtkH.Close()
+        frmEtkH.Dispose()
     End Sub
 #End Region
 
 #Region "Duplikate entfernen"
     Private Sub mnuDoublesDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDoublesDel.Click
         Dim i, j As Integer
-        Dim se, sa, sk, sh As String
+        Dim se, sa, sk, sh, sr As String
         Dim Anzahl As Int32 = 0
         Dim msg As String
 
@@ -199,13 +201,14 @@ MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button
                     sh = .GetData(i, Beschreibung)          'Beschreibung
                     sk = .GetData(i, Hersteller)            'Hersteller
                     sa = .GetData(i, Einkaufsort)           'Einkaufsort
+                    sr = .GetData(i, Raum)                  'Raum
                     For j = i + 1 To .Rows.Count - 1
                         ' Same guard for the inner loop, whose limit was also fixed before any row
                         ' was removed.
                         If .Rows.Count - 1 < j Then Exit For
-                        ' A row counts as a duplicate only when Kategorie, Beschreibung,
+                        ' A row counts as a duplicate only when Kategorie, Raum, Beschreibung,
                         ' Hersteller and Einkaufsort all equal the outer row's values.
-                        If .GetData(j, Kategorie) = se Then
+                        If .GetData(j, Kategorie) = se AndAlso .GetData(j, Raum) = sr Then
                             If .GetData(j, Beschreibung) = sh Then
                                 If .GetData(j, Hersteller) = sk Then
                                     If .GetData(j, Einkaufsort) = sa Then
@@ -360,6 +363,7 @@ MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button
             Catch ex As Exception
                 FileClose(fnr)
                 MessageBox.Show("Fehler beim lesen in Label.dat")
+                Exit Sub
             End Try
             lblBeschreibung.Text = lab(Beschreibung)
             lblKategorie.Text = lab(Kategorie)

@@ -374,6 +374,21 @@ Public Class HausratMenueTests
         haupt.Hide()
     End Sub
 
+    ' Duplikate sind nur Zeilen, die auch im Raum gleich sind.
+    <Fact>
+    Public Sub DuplikateNurImGleichenRaum()
+        Leeren()
+        SchreibeInventar("Haus.ivw", NeueZeile("Sofa", "Möbel", "Wohnzimmer"), NeueZeile("Sofa", "Möbel", "Flur"), NeueZeile("Sofa", "Möbel", "Wohnzimmer"))
+        Dim haupt = StarteHauptfenster("Haus.ivw")
+        Antworten(MeldungMit(DialogResult.Yes))
+        haupt.mnuDoublesDel.PerformClick()
+        Dim raeume As New List(Of String)
+        For r = 1 To haupt.List1.Rows.Count - 1 : raeume.Add(CStr(haupt.List1.GetData(r, Raum))) : Next
+        raeume.Sort()
+        Assert.Equal({"Flur", "Wohnzimmer"}, raeume)
+        haupt.Hide()
+    End Sub
+
     <Fact>
     Public Sub SummenNeuUndSchaetzwerteZuruecksetzen()
         Dim haupt = Starte()
