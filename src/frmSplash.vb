@@ -15,7 +15,7 @@ Friend Class frmSplash
     Private lade As Boolean
     Private sFile As String
     ''' <summary>
-    ''' True once the user chose to copy existing data to a new path. SavePfadDaten and mnuDbReset
+    ''' True once existing data was copied to a new path. SavePfadDaten and mnuDbReset
     ''' pick their message text from it, and SavePfadDaten clears it again.
     ''' </summary>
     Private ctnp As Boolean = False
@@ -445,6 +445,8 @@ Friend Class frmSplash
             End If
         Catch ex As Exception
             MessageBox.Show("Fehler beim kopieren der Dateien")
+            Me.Cursor = Cursors.Default
+            Exit Sub
         End Try
         MessageBox.Show("Die Daten der Hausratverwaltung wurden nach:  " & ControlChars.CrLf & pfad & "  kopiert!", "Auf Standardpfad zurücksetzen", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.Cursor = Cursors.Default
@@ -481,8 +483,9 @@ Friend Class frmSplash
             If MessageBox.Show("Sollen vorhandene Daten zum neuen Pfad kopiert werden? ", "Daten kopieren", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
                 ' This must run before SavePfadDaten. CopyToNewPath moves PfadDatenbank into its
                 ' subfolder, so choosing "E:\Daten" saves "E:\Daten\Hausratverwaltung\".
+                Dim altPfad As String = PfadDatenbank
                 CopyToNewPath()
-                ctnp = True
+                ctnp = (PfadDatenbank <> altPfad)
             End If
             SavePfadDaten()
             MessageBox.Show("Neuer Pfad ist " & ControlChars.CrLf & PfadDatenbank & ControlChars.CrLf & "Die Hausratverwaltung muss jetzt neu gestartet werden!")
@@ -519,6 +522,8 @@ Friend Class frmSplash
                 End If
             Catch ex As Exception
                 MessageBox.Show("Fehler beim kopieren der Dateien")
+                Me.Cursor = Cursors.Default
+                Exit Sub
             End Try
             PfadDatenbank = pfad
             MessageBox.Show("Die Daten der Hausratverwaltung wurden nach " & pfad & " kopiert!", "Daten Hausratverwaltung", MessageBoxButtons.OK, MessageBoxIcon.Information)
