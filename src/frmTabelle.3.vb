@@ -58,6 +58,7 @@ Partial Public Class frmTabelle
         ADRPfad &= "\SpaltenOnOff.dat"
         Datei = FreeFile()
         Dim i As Short = 0
+        Dim gelesen As Boolean = False
         If My.Computer.FileSystem.FileExists(ADRPfad) = True Then
             Try
                 Datei = FreeFile()
@@ -68,10 +69,13 @@ Partial Public Class frmTabelle
                     Input(Datei, markieren(i))
                 Next
                 FileClose(Datei)
+                gelesen = True
             Catch ex As Exception
                 FileClose(Datei)
                 MessageBox.Show("Fehler beim lesen in Label.dat")
             End Try
+        End If
+        If gelesen Then
             ' The grid is set first and the menu checks are copied from it, so menu and grid
             ' cannot disagree after loading.
             With grdTabelle
@@ -134,40 +138,10 @@ Partial Public Class frmTabelle
                 mnuPfadDok2.Checked = .Cols(PfadDok2).Visible
                 mnuPfadFoto.Checked = .Cols(PfadFoto).Visible
             End With
-            ' Menu captions follow the field labels of the main form, so renamed labels show up
-            ' here as well. The three path entries are not covered and keep their own text.
-            With frmHausrat  'Alle Texte setzen
-                mnuBeschreibung.Text = .lblBeschreibung.Text
-                mnuKategorie.Text = .lblKategorie.Text
-                mnuRaum.Text = .lblRaum.Text
-                mnuHersteller.Text = .lblHersteller.Text
-                mnuEinkaufsort.Text = .lblEinkOrt.Text
-                mnuKaufdatum.Text = .lblKaufdatum.Text
-                mnuModellTyp.Text = .lblModellTyp.Text
-                mnuModellNr.Text = .lblModellNr.Text
-                mnuSerienNr.Text = .lblSerienNr.Text
-                mnuInventarNr.Text = .lblInventarNr.Text
-                mnuServiceEmail.Text = .lblServiceEmail.Text
-                mnuInternet.Text = .lblInternet.Text
-                mnuServiceTel.Text = .lblServiceTel.Text
-                mnuFrei.Text = .lblFreiX.Text
-                mnuStueck.Text = .lblStck.Text
-                mnuPreisJeStck.Text = .lblPreisJeStck.Text
-                mnuEinkPreis.Text = .lblEinkPreis.Text
-                mnuSumGes.Text = .lblSumGesamt.Text
-                mnuSchaetzwert.Text = .lblSchaetzwert.Text
-                mnuDifferenz.Text = .lblDifferenz.Text
-                mnuSumSchaetzw.Text = .lblSumSchaetzw.Text
-                mnuGarAnfang.Text = .lblGarAnfang.Text
-                mnuGarLaufzeit.Text = .lblGarDauer.Text
-                mnuGarRest.Text = .lblGarRest.Text
-                mnuGarEnde.Text = .lblGarEnde.Text
-                mnuAnmerkung.Text = .lblAnmerkung.Text
-            End With
         Else
             'Keine Einstellung vorhanden: Einstellung übernehmen
             With grdTabelle
-                ' No file exists here, so the menu is left as it is and only the grid follows it.
+                ' No usable file was read here, so the menu is left as it is and only the grid follows it.
                 .Cols(Beschreibung).Visible = mnuBeschreibung.Checked
                 .Cols(Kategorie).Visible = mnuKategorie.Checked
                 .Cols(Raum).Visible = mnuRaum.Checked
@@ -199,6 +173,36 @@ Partial Public Class frmTabelle
                 .Cols(PfadDok2).Visible = mnuPfadDok2.Checked
             End With
         End If
+        ' Menu captions follow the field labels of the main form, so renamed labels show up
+        ' here as well. The three path entries are not covered and keep their own text.
+        With frmHausrat  'Alle Texte setzen
+            mnuBeschreibung.Text = .lblBeschreibung.Text
+            mnuKategorie.Text = .lblKategorie.Text
+            mnuRaum.Text = .lblRaum.Text
+            mnuHersteller.Text = .lblHersteller.Text
+            mnuEinkaufsort.Text = .lblEinkOrt.Text
+            mnuKaufdatum.Text = .lblKaufdatum.Text
+            mnuModellTyp.Text = .lblModellTyp.Text
+            mnuModellNr.Text = .lblModellNr.Text
+            mnuSerienNr.Text = .lblSerienNr.Text
+            mnuInventarNr.Text = .lblInventarNr.Text
+            mnuServiceEmail.Text = .lblServiceEmail.Text
+            mnuInternet.Text = .lblInternet.Text
+            mnuServiceTel.Text = .lblServiceTel.Text
+            mnuFrei.Text = .lblFreiX.Text
+            mnuStueck.Text = .lblStck.Text
+            mnuPreisJeStck.Text = .lblPreisJeStck.Text
+            mnuEinkPreis.Text = .lblEinkPreis.Text
+            mnuSumGes.Text = .lblSumGesamt.Text
+            mnuSchaetzwert.Text = .lblSchaetzwert.Text
+            mnuDifferenz.Text = .lblDifferenz.Text
+            mnuSumSchaetzw.Text = .lblSumSchaetzw.Text
+            mnuGarAnfang.Text = .lblGarAnfang.Text
+            mnuGarLaufzeit.Text = .lblGarDauer.Text
+            mnuGarRest.Text = .lblGarRest.Text
+            mnuGarEnde.Text = .lblGarEnde.Text
+            mnuAnmerkung.Text = .lblAnmerkung.Text
+        End With
         tlbZeilenUmbr.Enabled = grdTabelle.Cols(Anmerkung).Visible 'Nur wenn Anmerkung sichtbar zeilenumbruch möglich
     End Sub
 
