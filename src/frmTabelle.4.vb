@@ -141,6 +141,7 @@ Partial Public Class frmTabelle
             ' Row height adjustment is only offered while word wrap is on.
             tlbRowAnp.Enabled = True
         Else
+            zUmbr = False
             grdTabelle.Styles.Normal.WordWrap = False
             grdTabelle.Cols(Anmerkung).StyleDisplay.WordWrap = False
 
@@ -192,8 +193,8 @@ Partial Public Class frmTabelle
             aktKategorie = .GetData(1, Kategorie) 'aktuelle Kategorie
             katAnzahl = 1
             .Redraw = False
-            ' Only visible rows are counted here, while the insert loop below walks every row,
-            ' hidden ones included.
+            ' Only visible rows are counted here, as the insert loop below also skips hidden
+            ' rows.
             For zeile = 1 To .Rows.Count - 1
                 If .Rows(zeile).Visible = True Then
                     If .GetData(zeile, Kategorie) = aktKategorie Then
@@ -238,10 +239,24 @@ Partial Public Class frmTabelle
                 .Redraw = False
 
                 ' The loop end is fixed before any rows are inserted, so it is extended by one per
-                ' expected category change. For example, 11 rows and 4 combo items give kCount 3
-                ' and gesZeilen 13, leaving room for 2 subtotal rows.
-                gesZeilen = .Rows.Count + kCount - 1 'Anzahl Kategorien abziehen
+                ' category change among the visible rows. The first category is taken from the
+                ' first visible row.
+                Dim ersteZeile As Boolean = True
+                gesZeilen = .Rows.Count - 1
+                For row = 1 To .Rows.Count - 1
+                    If .Rows(row).Visible Then
+                        If ersteZeile Then
+                            bezeichnung = .GetData(row, Kategorie)
+                            gefundenKat = bezeichnung
+                            ersteZeile = False
+                        ElseIf CStr(.GetData(row, Kategorie)) <> gefundenKat Then
+                            gefundenKat = .GetData(row, Kategorie)
+                            gesZeilen = gesZeilen + 1
+                        End If
+                    End If
+                Next
                 For lastRow = 1 To gesZeilen Step 1 'Kategorie Grenzen festlegen 
+                    If Not .Rows(lastRow).Visible Then Continue For
                     gefundenKat = .GetData(lastRow, Kategorie) ' neue Kategorie
                     If gefundenKat = bezeichnung Then 'alte Kategorie
                         Summe = .GetData(lastRow, EinkPreis)
@@ -266,6 +281,16 @@ Partial Public Class frmTabelle
                         bezeichnung = gefundenKat
                     End If
                 Next lastRow
+
+                'Summe letzte Kategorie
+                .Rows.Count = .Rows.Count + 1
+                row = .Rows.Count - 1
+                gSumme = Format(gSumme, "Standard")
+                .SetData(row, Beschreibung, "Summe " & bezeichnung)
+                .SetData(row, EinkPreis, gSumme)
+                .SetData(row, 0, "s")
+                .Rows(row - 1).Style = .Styles("Border")
+                .Rows(row).Style = .Styles("Linie")
 
                 'Gesamtsumme 
                 .Rows.Count = .Rows.Count + 1
@@ -368,6 +393,7 @@ Partial Public Class frmTabelle
             ' An empty header prints the list without a title.
             txt = ""
         End If
+        frmText.Dispose()
 
         ListeDrucken(txt)
     End Sub
@@ -376,6 +402,8 @@ Partial Public Class frmTabelle
 
         Dim c As Integer
 
+        Dim altRand As C1.Win.C1FlexGrid.Util.BaseControls.BorderStyleEnum = grdTabelle.BorderStyle
+        Dim fixFarbe As Color = grdTabelle.Styles.Fixed.BackColor
         grdTabelle.BorderStyle = C1.Win.C1FlexGrid.Util.BaseControls.BorderStyleEnum.None
         grdTabelle.Styles.Fixed.BackColor = Color.White
         For c = 0 To grdTabelle.Cols.Count - 1
@@ -385,6 +413,8 @@ Partial Public Class frmTabelle
         Dim pDrk As System.Drawing.Printing.PrintDocument = grdTabelle.PrintParameters.PrintDocument
 
         If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+            grdTabelle.BorderStyle = altRand
+            grdTabelle.Styles.Fixed.BackColor = fixFarbe
             Exit Sub
         Else
             pDrk.PrinterSettings = PrintDialog1.PrinterSettings
@@ -415,6 +445,7 @@ Partial Public Class frmTabelle
             grdTabelle.PrintGrid("Daten Hausrat", PrintGridFlags.ShowPreviewDialog Or PrintGridFlags.FitToPageWidth, txt, vbTab & vbTab & "Seite {0} von {1}")
             grdTabelle.Cols(0).Visible = True
             grdTabelle.Styles.Alternate.BackColor = aktColor
+            grdTabelle.Styles.Fixed.BackColor = fixFarbe
             grdTabelle.BorderStyle = C1.Win.C1FlexGrid.Util.BaseControls.BorderStyleEnum.XpThemes
         End If
 
@@ -534,6 +565,7 @@ Partial Public Class frmTabelle
             .AutoSizeCols(Anmerkung)
         End With
 
+        zUmbr = False
         tlbRowAnp.Enabled = False
 
     End Sub

@@ -118,6 +118,21 @@ Public Class TabelleTests
     End Sub
 
     <Fact>
+    Public Sub Zwischensummen_nur_ueber_die_gefilterten_Zeilen()
+        Dim haupt = Starten()
+        Dim zeilen As New List(Of String)
+        InTabelle(haupt, Sub(t)
+                             Waehle(t.cboSorted, t.cboSorted.Items(1).ToString)      'Kategorie
+                             Waehle(t.cboYear, "2020")
+                             t.mnuZwSum.PerformClick()
+                             For r = 1 To t.grdTabelle.Rows.Count - 1
+                                 If t.grdTabelle.Rows(r).Visible Then zeilen.Add(CStr(t.grdTabelle.GetData(r, Beschreibung)) & "=" & CStr(t.grdTabelle.GetData(r, EinkPreis)))
+                             Next
+                         End Sub)
+        Assert.Equal({"Fernseher=300,00", "Summe Elektro=300,00", "Tisch=50,00", "Summe Möbel=50,00", "Summe gesamt=350,00"}, zeilen)
+    End Sub
+
+    <Fact>
     Public Sub Ausgeblendete_Spalte_bleibt_nach_neuem_Oeffnen_verborgen()
         Dim haupt = Starten()
         Dim sichtbar As Boolean = True, haken As Boolean = True
