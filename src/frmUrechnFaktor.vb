@@ -17,7 +17,12 @@ Public Class frmUrechnFaktor
 
         ' CDbl reads the text with the current culture, so "1,0685" means 1.0685 only where the
         ' comma is the decimal separator. This matches the "0," that the KeyPress handler inserts.
-        Vwert = CDbl(TextBox1.Text)
+        Try
+            Vwert = CDbl(TextBox1.Text)
+        Catch ex As InvalidCastException
+            MessageBox.Show("Bitte nur Zahlen eingeben.", "Eingabe Umrechnungsfaktor", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Return
+        End Try
         optUmrFaktor = Vwert.ToString
         optWaehrung = ComboBox1.Text
 
@@ -76,10 +81,12 @@ Public Class frmUrechnFaktor
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        ' EUR has no case, so choosing it leaves the factor and the currency name unchanged. A
-        ' code typed by hand never raises this event.
+        ' A code typed by hand never raises this event.
         Select Case ComboBox1.Text
 
+            Case "EUR"
+                TextBox1.Text = 1
+                lblLand.Text = "Euro"
             Case "USD"
                 ' Assigning a Double to Text converts it with the current culture, so under a
                 ' German culture 1.0685 appears as "1,0685".

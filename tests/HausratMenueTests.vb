@@ -153,6 +153,21 @@ Public Class HausratMenueTests
         haupt.Hide()
     End Sub
 
+    ' Ein Faktor mit Minus zwischen den Ziffern wird abgewiesen, der Dialog bleibt offen.
+    <Fact>
+    Public Sub FaktorMitMinusZwischenZiffern()
+        Dim haupt = Starte()
+        Antwort(Of frmUrechnFaktor)(Sub(u)
+                                        u.ComboBox1.Text = "USD"
+                                        u.TextBox1.Text = "1-2"
+                                    End Sub, Function(u) u.OK_Button)
+        Antwort(Of frmUrechnFaktor)(Sub(u) Return)
+        haupt.mnuZweiteWaehrung2.PerformClick()
+        Assert.Equal("", optUmrFaktor)
+        Assert.Contains(Meldungen, Function(m) m.Contains("Bitte nur Zahlen"))
+        haupt.Hide()
+    End Sub
+
     <Fact>
     Public Sub FarbeUndFotosInDerListe()
         Dim haupt = Starte()
