@@ -197,7 +197,7 @@ Partial Public Class frmHausrat
         If List1.Row <= 0 Then Exit Sub
         Dim beschr1 As String = Regex.Replace(txtBeschreibung.Text, "[\\&.,!?;:/()]", "")
         beschr1 = Regex.Replace(beschr1, "[""]", "")
-        Dim neuName As String = beschr1 & "_foto" & Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Path.GetExtension(PfadNewFoto)
+        Dim neuName As String = beschr1 & "_foto" & Now.ToString("yyyyMMddHHmmss", System.Globalization.CultureInfo.InvariantCulture) & Path.GetExtension(PfadNewFoto)
         If PfadFotos.EndsWith("\") = False Then PfadFotos = PfadFotos & "\"
 
         Try
