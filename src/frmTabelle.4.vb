@@ -249,7 +249,7 @@ Partial Public Class frmTabelle
                             bezeichnung = .GetData(row, Kategorie)
                             gefundenKat = bezeichnung
                             ersteZeile = False
-                        ElseIf CStr(.GetData(row, Kategorie)) <> gefundenKat Then
+                        ElseIf .GetData(row, Kategorie) <> gefundenKat Then
                             gefundenKat = .GetData(row, Kategorie)
                             gesZeilen = gesZeilen + 1
                         End If
