@@ -43,6 +43,14 @@ Public Class StartTests
                End Function
     End Function
 
+    ' Leerer Datenordner mit Haus.ivw (Sofa) und ein leerer Ersatz-Stick.
+    Private Shared Sub LeererStickUndSofa()
+        Leeren()
+        If Directory.Exists(Stick) Then Directory.Delete(Stick, True)
+        Directory.CreateDirectory(Stick)
+        SchreibeInventar("Haus.ivw", NeueZeile("Sofa", "Möbel", "Wohnzimmer"))
+    End Sub
+
     ' Trägt den Ersatz-Stick in die Laufwerksliste ein und klickt die Kopier-Schaltfläche.
     Private Function StickKopie(Of T As Form)(knopf As Func(Of T, Button)) As Func(Of Form, Boolean)
         Return Dialog(Of T)(Sub(f)
@@ -219,10 +227,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub DatenAufStickUndZurueck()
-        Leeren()
-        If Directory.Exists(Stick) Then Directory.Delete(Stick, True)
-        Directory.CreateDirectory(Stick)
-        SchreibeInventar("Haus.ivw", NeueZeile("Sofa", "Möbel", "Wohnzimmer"))
+        LeererStickUndSofa()
         Startfenster(Sub(s)
                          s.mnuDatenToUSB.PerformClick()
                          File.Delete(Daten("Haus.ivw"))
@@ -240,10 +245,7 @@ Public Class StartTests
     ' Ein Stick ohne Datenordner: keine Erfolgsmeldung.
     <Fact>
     Public Sub StickOhneDaten()
-        Leeren()
-        If Directory.Exists(Stick) Then Directory.Delete(Stick, True)
-        Directory.CreateDirectory(Stick)
-        SchreibeInventar("Haus.ivw", NeueZeile("Sofa", "Möbel", "Wohnzimmer"))
+        LeererStickUndSofa()
         Startfenster(Sub(s)
                          s.mnuCopyUsbToPc.Visible = True
                          s.mnuCopyUsbToPc.PerformClick()
@@ -257,10 +259,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub ProgrammAufStick()
-        Leeren()
-        If Directory.Exists(Stick) Then Directory.Delete(Stick, True)
-        Directory.CreateDirectory(Stick)
-        SchreibeInventar("Haus.ivw", NeueZeile("Sofa", "Möbel", "Wohnzimmer"))
+        LeererStickUndSofa()
         Startfenster(Sub(s)
                          s.mnuAdrToUsb.PerformClick()
                          Klicken(s.lblStart)
