@@ -479,7 +479,6 @@ Partial Public Class frmHausrat
 		Next
 		List1.Redraw = True
 		Me.Cursor = Cursors.Default
-		frmNe.Close()
 		NoRowColChange = False
 		' The count excludes the header row.
 		stbAnzDs.Text = "       Anzahl Datensätze: " & List1.Rows.Count - 1
