@@ -350,7 +350,10 @@ Public Class frmAlleBilder
 
                         Dim fStream As New System.IO.FileStream(size, IO.FileMode.Open, IO.FileAccess.Read)
 
-                        Picture1.Image = New System.Drawing.Bitmap(fStream)
+                        ' A copy, since a bitmap read from a stream needs that stream for its whole life.
+                        Using bild As New System.Drawing.Bitmap(fStream)
+                            Picture1.Image = New System.Drawing.Bitmap(bild)
+                        End Using
                         fStream.Close()
 
                         If Not Picture1.Image Is Nothing Then

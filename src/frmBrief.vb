@@ -361,26 +361,32 @@ Partial Public Class frmBrief
         End If
     End Sub
     ''' <summary>
-    ''' Unlike the text boxes, the combo boxes write to the grid regardless of VersToBrief.
+    ''' Like the text boxes, the combo boxes write to the grid only while VersToBrief is False.
     ''' </summary>
     Private Sub cboAnrede_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboAnrede.SelectedIndexChanged
         If AdrLaden Then Exit Sub
 
-        List1.SetData(List1.Row, 9, cboAnrede.Text)
+        If VersToBrief = False Then
+            List1.SetData(List1.Row, 9, cboAnrede.Text)
+        End If
 
     End Sub
 
     Private Sub cboBriefanrede_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboBriefanrede.SelectedIndexChanged
         If AdrLaden Then Exit Sub
 
-        List1.SetData(List1.Row, 13, cboBriefanrede.Text)
+        If VersToBrief = False Then
+            List1.SetData(List1.Row, 13, cboBriefanrede.Text)
+        End If
 
     End Sub
 
     Private Sub cboTitel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboTitel.SelectedIndexChanged
         If AdrLaden Then Exit Sub
 
-        List1.SetData(List1.Row, 12, cboTitel.Text)
+        If VersToBrief = False Then
+            List1.SetData(List1.Row, 12, cboTitel.Text)
+        End If
 
     End Sub
     Private Sub txtMtglnr_TextChanged(sender As Object, e As EventArgs) Handles txtMtglnr.TextChanged

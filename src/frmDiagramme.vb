@@ -877,11 +877,11 @@ Public Class frmDiagramme
                 FileAtt = GetAttr(PfadUser & "Diagr.txt")
                 If (FileAtt And vbReadOnly) Then SetAttr(PfadUser & "Diagr.txt", vbNormal)
                 Kill(PfadUser & "Diagr.txt")
-                MessageBox.Show("Die gespeicherten Einstellungen wurden gelöscht. Starten Sie jetzt die Diagrammansicht neu")
-                ' Saving is turned off and hidden so that deactivating the window does not write
-                ' the file again in this session.
+                ' Saving is turned off and hidden before the message box takes the focus, so that
+                ' deactivating the window does not write the file again in this session.
                 chkSaveEinst.Checked = False
                 chkSaveEinst.Visible = False
+                MessageBox.Show("Die gespeicherten Einstellungen wurden gelöscht. Starten Sie jetzt die Diagrammansicht neu")
             End If
 
         Catch ex As Exception

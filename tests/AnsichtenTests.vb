@@ -32,7 +32,8 @@ Public Class AnsichtenTests
         haupt.Hide()
     End Sub
 
-    ' Summen je Kategorie als Beschriftung; Süd verschiebt die Beschriftungen; die Einstellungen bleiben gespeichert.
+    ' Summen je Kategorie als Beschriftung; Süd verschiebt die Beschriftungen; die Einstellungen bleiben gespeichert,
+    ' bis sie zurückgesetzt werden.
     <Fact>
     Public Sub DiagrammSummenJeKategorie()
         Dim haupt = Inventar()
@@ -56,16 +57,26 @@ Public Class AnsichtenTests
         Assert.Equal("20,00", texte("Licht"))
         Assert.Equal("10,00", texte("Möbel"))
         Assert.Equal(4, lage)
-        Dim wieder As Integer = -1
+        Dim wieder As Integer = -1, geloescht As Boolean = False
         TestUmgebung.Antworten(Function(f)
                                    Dim d = TryCast(f, frmDiagramme)
                                    If d Is Nothing Then Return False
                                    wieder = d.ComboBox2.SelectedIndex
+                                   ' Die Meldung nach dem Zurücksetzen nimmt dem Diagramm den Fokus.
+                                   TestUmgebung.Antworten(Function(m)
+                                                              If Not m.GetType().Name.Contains("MessageBox") Then Return False
+                                                              GetType(Form).GetMethod("OnDeactivate", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(d, {EventArgs.Empty})
+                                                              m.Controls.OfType(Of Button).First().PerformClick()
+                                                              Return True
+                                                          End Function)
+                                   d.mnuResetEinst.PerformClick()
+                                   geloescht = Not File.Exists(PfadUser & "Diagr.txt")
                                    d.Close()
                                    Return True
                                End Function)
         haupt.mnuDiagrKat.PerformClick()
         Assert.Equal(4, wieder)
+        Assert.True(geloescht)
         haupt.Hide()
     End Sub
 

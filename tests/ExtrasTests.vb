@@ -113,7 +113,7 @@ Public Class ExtrasTests
                                  Ausloesen(x.txtVers_1, "OnKeyDown", New KeyEventArgs(Keys.A))
                                  x.btnClose.PerformClick()
                              End Sub)
-        Dim anmerkung As String = "", brief As String = ""
+        Dim anmerkung As String = "", brief As String = "", anrede As Object = Nothing
         Extras(h.mnuInfVers, Sub(x)
                                  anmerkung = x.txtVers_10.Text
                                  x.btnClose.PerformClick()
@@ -121,12 +121,15 @@ Public Class ExtrasTests
         Antworten(StartTests.Dialog(Of frmBrief)(Sub(b)
                                                      b.btnLoadAdrVers.PerformClick()
                                                      brief = String.Join("|", b.txtNachname.Text, b.txtPlZ.Text, b.txtOrt.Text, b.txtStrasse.Text, b.txtBetreff.Text)
+                                                     anrede = b.List1.GetData(b.List1.Row, 9)
                                                      b.Close()
                                                  End Sub))
         h.mnuBrief.PerformClick()
         Assert.Equal("Zeile 1" & vbCrLf & "Zeile 2", anmerkung)
         Assert.Empty(Directory.GetFiles(DatenOrdner(), "*.dat"))
         Assert.Equal("Muster Versicherung AG|12345|Musterstadt|Hauptstraße 1|Versicherungs-Nr.: HR-4711", brief)
+        ' Die Anschrift der Versicherung ändert die Zeile des aktuellen Empfängers nicht.
+        Assert.NotEqual("Firma", CStr(anrede))
     End Sub
 
 End Class
