@@ -66,8 +66,7 @@ Public Class AnsichtenTests
                                    TestUmgebung.Antworten(Function(m)
                                                               If Not m.GetType().Name.Contains("MessageBox") Then Return False
                                                               GetType(Form).GetMethod("OnDeactivate", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(d, {EventArgs.Empty})
-                                                              m.Controls.OfType(Of Button).First().PerformClick()
-                                                              Return True
+                                                              Return TestUmgebung.MeldungMit(DialogResult.OK)(m)
                                                           End Function)
                                    d.mnuResetEinst.PerformClick()
                                    geloescht = Not File.Exists(PfadUser & "Diagr.txt")
